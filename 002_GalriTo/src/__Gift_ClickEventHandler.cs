@@ -1,0 +1,10 @@
+using System.Runtime.CompilerServices;
+using System.Runtime.InteropServices;
+namespace GalriTo
+{
+	/// <summary>
+	/// Handler for gift Click; hidden from COM because it is managed-only.
+	/// </summary>
+	[ComVisible(false)]
+	public delegate void __Gift_ClickEventHandler();
+}
