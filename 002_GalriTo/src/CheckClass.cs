@@ -114,6 +114,46 @@ namespace GalriTo
         [DispId(1610809436), MethodImpl(MethodImplOptions.InternalCall)]
         [return: MarshalAs(UnmanagedType.Struct)]
         public virtual extern object SetSSLCertificate([In, Out, MarshalAs(UnmanagedType.BStr)] ref string CertificateName, [In, Out, MarshalAs(UnmanagedType.BStr)] ref string CertificateLocation, [In, Out, MarshalAs(UnmanagedType.BStr)] ref string CertificateIssuedBy, [In, Out, MarshalAs(UnmanagedType.BStr)] ref string CertificateSerialNumber);
+        /// <summary>
+        /// The add_/remove_ pairs of __Check_Event. The runtime hands each call to
+        /// __Check_EventProvider; like the members above, none has a managed body.
+        /// </summary>
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        public virtual extern void add_Resize(__Check_ResizeEventHandler handler);
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        public virtual extern void remove_Resize(__Check_ResizeEventHandler handler);
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        public virtual extern void add_Click(__Check_ClickEventHandler handler);
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        public virtual extern void remove_Click(__Check_ClickEventHandler handler);
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        public virtual extern void add_DblClick(__Check_DblClickEventHandler handler);
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        public virtual extern void remove_DblClick(__Check_DblClickEventHandler handler);
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        public virtual extern void add_KeyDown(__Check_KeyDownEventHandler handler);
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        public virtual extern void remove_KeyDown(__Check_KeyDownEventHandler handler);
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        public virtual extern void add_KeyPress(__Check_KeyPressEventHandler handler);
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        public virtual extern void remove_KeyPress(__Check_KeyPressEventHandler handler);
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        public virtual extern void add_KeyUp(__Check_KeyUpEventHandler handler);
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        public virtual extern void remove_KeyUp(__Check_KeyUpEventHandler handler);
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        public virtual extern void add_MouseDown(__Check_MouseDownEventHandler handler);
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        public virtual extern void remove_MouseDown(__Check_MouseDownEventHandler handler);
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        public virtual extern void add_MouseMove(__Check_MouseMoveEventHandler handler);
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        public virtual extern void remove_MouseMove(__Check_MouseMoveEventHandler handler);
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        public virtual extern void add_MouseUp(__Check_MouseUpEventHandler handler);
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        public virtual extern void remove_MouseUp(__Check_MouseUpEventHandler handler);
     }
 
     /// <summary>

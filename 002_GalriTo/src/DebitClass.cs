@@ -153,5 +153,41 @@ namespace GalriTo
         [DispId(1610809430), MethodImpl(MethodImplOptions.InternalCall)]
         [return: MarshalAs(UnmanagedType.Struct)]
         public virtual extern object SetSSLCertificate([In, Out, MarshalAs(UnmanagedType.BStr)] ref string CertificateName, [In, Out, MarshalAs(UnmanagedType.BStr)] ref string CertificateLocation, [In, Out, MarshalAs(UnmanagedType.BStr)] ref string CertificateIssuedBy, [In, Out, MarshalAs(UnmanagedType.BStr)] ref string CertificateSerialNumber);
+        /// <summary>
+        /// The add_/remove_ pairs of __Debit_Event. Like the members
+        /// above, none has a managed body.
+        /// </summary>
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        public virtual extern void add_Click(__Debit_ClickEventHandler handler);
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        public virtual extern void remove_Click(__Debit_ClickEventHandler handler);
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        public virtual extern void add_DblClick(__Debit_DblClickEventHandler handler);
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        public virtual extern void remove_DblClick(__Debit_DblClickEventHandler handler);
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        public virtual extern void add_KeyDown(__Debit_KeyDownEventHandler handler);
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        public virtual extern void remove_KeyDown(__Debit_KeyDownEventHandler handler);
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        public virtual extern void add_KeyPress(__Debit_KeyPressEventHandler handler);
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        public virtual extern void remove_KeyPress(__Debit_KeyPressEventHandler handler);
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        public virtual extern void add_KeyUp(__Debit_KeyUpEventHandler handler);
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        public virtual extern void remove_KeyUp(__Debit_KeyUpEventHandler handler);
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        public virtual extern void add_MouseDown(__Debit_MouseDownEventHandler handler);
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        public virtual extern void remove_MouseDown(__Debit_MouseDownEventHandler handler);
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        public virtual extern void add_MouseMove(__Debit_MouseMoveEventHandler handler);
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        public virtual extern void remove_MouseMove(__Debit_MouseMoveEventHandler handler);
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        public virtual extern void add_MouseUp(__Debit_MouseUpEventHandler handler);
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        public virtual extern void remove_MouseUp(__Debit_MouseUpEventHandler handler);
     }
 }

@@ -1,7 +1,6 @@
 namespace GalriTo
 {
     using System.Runtime.InteropServices;
-    using stdole;
 
 
     /// <summary>

@@ -273,7 +273,7 @@ namespace GalriTo
         /// </summary>
         public void Dispose()
         {
-            this.Finalize();
+            this.UnadviseAll();
             GC.SuppressFinalize(this);
         }
 

@@ -605,7 +605,7 @@ namespace GalriTo
 		{
 			// Disposal runs the same teardown as finalization. SuppressFinalize follows so the GC
 			// does not run it a second time.
-			Finalize();
+			UnadviseAll();
 			System.GC.SuppressFinalize(this);
 		}
 	}

@@ -6,29 +6,11 @@ namespace GalriTo
     using System.Runtime.InteropServices;
     using CT = System.Runtime.InteropServices.ComTypes;
 
-    internal delegate void __Check_ResizeEventHandler();
-
-    internal delegate void __Check_ClickEventHandler();
-
-    internal delegate void __Check_DblClickEventHandler();
-
-    internal delegate void __Check_KeyDownEventHandler();
-
-    internal delegate void __Check_KeyPressEventHandler();
-
-    internal delegate void __Check_KeyUpEventHandler();
-
-    internal delegate void __Check_MouseDownEventHandler();
-
-    internal delegate void __Check_MouseMoveEventHandler();
-
-    internal delegate void __Check_MouseUpEventHandler();
-
     /// <summary>
-    /// Each event is an add_/remove_ pair matching C# event accessors. The delegates take no
-    /// arguments, so handlers receive no key or mouse data.
+    /// Each event is an add_/remove_ pair matching C# event accessors.
     /// </summary>
-    internal interface __Check_Event
+    [ComEventInterface(typeof(__Check), typeof(__Check_EventProvider))]
+    public interface __Check_Event
     {
         void add_Resize(__Check_ResizeEventHandler handler);
 
@@ -738,9 +720,9 @@ namespace GalriTo
 
         public void Dispose()
         {
-            // After Finalize() has run here, SuppressFinalize stops the runtime from also queuing
+            // After UnadviseAll() has run here, SuppressFinalize stops the runtime from also queuing
             // this object for finalization.
-            Finalize();
+            UnadviseAll();
             System.GC.SuppressFinalize(this);
         }
     }

@@ -642,7 +642,7 @@ namespace GalriTo
 
         public void Dispose()
         {
-            Finalize();
+            UnadviseAll();
             System.GC.SuppressFinalize(this);
         }
 
