@@ -7,7 +7,14 @@ Public Class Startup
         Dim AppName As String = "AccessDatafileBackup"
 
         ' The count includes this process, so more than one means another copy is already running.
-        If Process.GetProcessesByName(AppName).Length > 1 Then
+        Dim Copies As Integer = Process.GetProcessesByName(AppName).Length
+        ' Under Mono the other copies are named after the runtime; they are known by the program file they loaded.
+        For Each p As Process In Process.GetProcessesByName("mono-sgen")
+            For Each m As ProcessModule In p.Modules
+                If m.ModuleName = AppName & ".exe" Then Copies += 1
+            Next
+        Next
+        If Copies > 1 Then
             MessageBox.Show("You already have an instance of this application running.  You cannot open another!", "Backup Already Running!", MessageBoxButtons.OK, MessageBoxIcon.Hand)
             Exit Sub
         End If

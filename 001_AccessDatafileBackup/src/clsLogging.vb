@@ -47,7 +47,7 @@ Public Class clsLogging
 
     Public Sub NewLogEntry(ByVal datDateTime As Date, ByVal strEntry As String)
         'Make sure the text log file was set up successfully
-        If txtLog Is Nothing Then
+        If txtLog Is Nothing OrElse Not txtLog.Directory.Exists Then
             Exit Sub
         End If
 

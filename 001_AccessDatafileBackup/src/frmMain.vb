@@ -483,6 +483,9 @@ Public Class frmMain
 
             'Show that the backup was completed.
             MessageBox.Show("Backup for " & Now.ToShortDateString & " completed at " & Now.ToShortTimeString & ".", Application.ProductName & " - Backup Completed!", MessageBoxButtons.OK)
+        Else
+            'Not time yet; keep checking.
+            timBackupTimer.Start()
         End If
     End Sub
 
