@@ -15,4 +15,7 @@ dotnet build 002_GalriTo/example -c Release -v q -nologo
 run 002_GalriTo/tests/bin/Release/net48/GalriTo.Tests.dll
 mono 002_GalriTo/example/bin/Release/net48/GalriToExample.exe || fail=1
 
+dotnet build 003_CalteRio/tests -c Release -v q -nologo
+run 003_CalteRio/tests/bin/Release/net48/CalteRio.Tests.dll
+
 exit $fail

@@ -198,7 +198,7 @@ Partial Public Class frmNewOrder
         If Me.multiLineLstOrder.SelectedIndex > -1 Then
             Dim ndx As Integer = multiLineLstOrder.SelectedIndex
             Dim orderItem As cOrderItem = CType(cOrderDetails.GetByIndex(ndx), cOrderItem)
-            Dim frmPriceChange As New frmNewPrice(orderItem)
+            Dim frmPriceChange As New frmSeasonPrice(orderItem)
             frmPriceChange.ShowDialog(Me)
             ReloadLstOrders(ndx)
 
@@ -506,7 +506,7 @@ Partial Public Class frmNewOrder
     End Sub
 
 
-    Private Sub Employee_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Employee_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnEmp1.Click, btnEmp2.Click, btnEmp3.Click, btnEmp4.Click, btnEmp5.Click, btnEmp6.Click
 
         If Me.multiLineLstOrder.SelectedIndex > -1 Then
             Dim ndx As Integer = multiLineLstOrder.SelectedIndex

@@ -530,7 +530,7 @@ Partial Public Class frmPay
         Call ExecuteNonQuery(sSQL)
     End Sub
 
-    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
         bCancel = True
         Me.Close()
 
