@@ -3,6 +3,7 @@
 set -e
 cd "$(dirname "$0")"
 export LANG=en_US.UTF-8 MONO_IOMAP=all COMPUTERNAME=${COMPUTERNAME:-POS1} DISPLAY=${DISPLAY:-:99}
+export FONTCONFIG_FILE=$PWD/003_CalteRio/fonts.conf
 XUNIT=~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe
 fail=0
 run() { mono "$XUNIT" "$@" -parallel none || fail=1; }

@@ -72,10 +72,8 @@ Public Class cFormula
                 hairFormula.Formula = rd("Formula") & ""
                 hairFormula.Product = rd("Product") & ""
                 hairFormula.Color = rd("Color") & ""
-                ' The Comments column is read into Coms, but InsertFormula and Updateformula write
-                ' formula.Comments. A loaded formula saved unchanged writes whatever Comments
-                ' holds.
                 hairFormula.Coms = rd("Comments") & ""
+                hairFormula.Comments = hairFormula.Coms
                 hairFormula.OZ = rd("OZ") & ""
                 hairFormula.bOther = rd("Other") & ""
                 hairFormula.LiftTime = rd("LiftTime") & ""
@@ -155,9 +153,9 @@ Public Class cFormula
     Public Shared Function InsertFormula(ByVal formula As cFormula) As String
         Dim ID As Integer
 
-        ' The new ID is one more than this customer's highest ID. For example, if the latest row
-        ' has ID 7, the new row gets ID 8. With no rows for the customer it gets 1.
-        sSQL = "SELECT Top 1 * FROM CustomerHairFormula WHERE CusID=" & formula.CusID & " ORDER BY ID DESC"
+        ' The new ID is one more than the highest ID. For example, if the latest row has ID 7,
+        ' the new row gets ID 8. With no rows it gets 1.
+        sSQL = "SELECT Top 1 * FROM CustomerHairFormula ORDER BY ID DESC"
         OleDBCon.Open()
         cmd = New OleDbCommand(sSQL, OleDBCon)
         Dim rd As OleDbDataReader = cmd.ExecuteReader

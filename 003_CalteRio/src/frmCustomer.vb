@@ -96,7 +96,7 @@ Public Class frmCustomer
             Try
                 Pic.Image = Image.FromFile(sPictureDir)
             Catch ex As Exception
-                Pic.Image = Image.FromFile(Application.StartupPath & "\Picture\NoImg120.gif")
+                Pic.Image = Image.FromFile(IO.Path.Combine(Application.StartupPath, "Picture", "NoImg120.gif"))
             End Try
             Pic.SizeMode = PictureBoxSizeMode.CenterImage
         End If
@@ -248,7 +248,7 @@ Public Class frmCustomer
     Private Sub btnRemove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRemove.Click
         ' The placeholder path itself is stored, so a saved record points at NoImg120.gif rather
         ' than being blank.
-        sPictureDir = Application.StartupPath & "\Picture\NoImg120.gif"
+        sPictureDir = IO.Path.Combine(Application.StartupPath, "Picture", "NoImg120.gif")
         Pic.Image = Image.FromFile(sPictureDir)
     End Sub
 
