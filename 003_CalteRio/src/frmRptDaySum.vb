@@ -69,7 +69,7 @@ Public Class frmRptDaySum
         btnExit = Nothing
 
         ' Closes the form along with its controls.
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub LoadReport()

@@ -8,7 +8,7 @@ Public Class frmRptGiftCard
         Call LoadReport()
     End Sub
     Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
     Private Sub LoadReport()
         ' Lines are joined with CR LF, for example name, street, then "City,ST 12345".
@@ -35,9 +35,8 @@ Public Class frmRptGiftCard
         paramValues.Clear()
         paramValues.Add(discreteParam)
         paramField.ApplyCurrentValues(paramValues)
-        ' The filter is only set for a non-blank card number; blank input leaves SelectionFormula
-        ' as it was.
-        If Trim(txtGiftCardNo.Text) <> "" Then CrystalReportViewer1.SelectionFormula = sSelection
+        ' A non-blank card number shows that card's sales; blank input shows every sale again.
+        If Trim(txtGiftCardNo.Text) <> "" Then CrystalReportViewer1.SelectionFormula = sSelection Else CrystalReportViewer1.SelectionFormula = ""
         CrystalReportViewer1.ReportSource = Report
         CrystalReportViewer1.Refresh()
     End Sub

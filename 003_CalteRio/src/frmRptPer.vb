@@ -240,7 +240,7 @@ Partial Public Class frmRptPer
     End Sub
     Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
         CrystalReportViewer1 = Nothing
-        Me.Dispose()
+        Me.Close()
 
     End Sub
 
@@ -256,6 +256,7 @@ Partial Public Class frmRptPer
         End If
     End Sub
     Private Sub btnCommiSplit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCommiSplit.Click
+        sOption = "CommiSplit"
         LoadCommiSplitReport()
     End Sub
 

@@ -27,7 +27,7 @@ Public Class frmRptVIP
         LoadReport("", "", "")
     End Sub
     Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
     Private Sub LoadReport(ByVal pVIPNo As String, ByVal pTel As String, ByVal pDOB As String)
         ' T24 is emptied on every load, so the report shows only the rows inserted by this call.
