@@ -23,7 +23,7 @@ Partial Public Class frmLogin
 
         Label2.Text = "www.salonsuite.example"
 
-        imgLogo.Image = System.Drawing.Image.FromFile(Application.StartupPath & "\Picture\Logo.jpg")
+        imgLogo.Image = System.Drawing.Image.FromFile(IO.Path.Combine(Application.StartupPath, "Picture", "Logo.jpg"))
 
         lblCompanyName.Visible = True
         lblTel.Visible = True

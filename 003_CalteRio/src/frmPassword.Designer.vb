@@ -312,7 +312,7 @@ Partial Class frmPassword
             '
             Me.lblVersion.AutoSize = True
             Me.lblVersion.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-            Me.lblVersion.Location = New System.Drawing.Point(50, 140)
+            Me.lblVersion.Location = New System.Drawing.Point(50, 168)
             Me.lblVersion.Name = "lblVersion"
             Me.lblVersion.Size = New System.Drawing.Size(168, 24)
             Me.lblVersion.TabIndex = 348
