@@ -422,6 +422,7 @@ Public Class cOrderItem
         Me.DiscAmt = RW("DiscAmt")
         Me.DiscPC = RW("DiscPC")
         Me.DiscMO = RW("DiscMO")
+        Me.DiscType = RW("DiscType") & ""
         Me.DiscEnglish = RW("DiscEnglish") & ""
         Me.DiscChinese = RW("DiscChinese") & ""
         Me.CategoryType = RW("CategoryType") & ""

@@ -205,7 +205,7 @@ Public Class frmDiscItem
         End With
         ' Only this line clears the flag, so it stays True when the dialog closes through Exit.
         bCExit = False
-        Me.Dispose()
+        Me.Close()
     End Sub
     ' Extra 
     Private Sub DisableDiscount()
@@ -229,7 +229,7 @@ Public Class frmDiscItem
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 
 

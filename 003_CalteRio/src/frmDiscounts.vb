@@ -74,12 +74,12 @@ Public Class frmDiscounts
         curOrder.DiscountDesc = ""
         curOrder.Discount = 0
         sDiscType = "RemoveOrderDisc"
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub btnDelItemDisc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelItemDisc.Click
         ' Leaves curOrder unchanged; only the flag reports the choice.
         sDiscType = "RemoveItemDisc"
-        Me.Dispose()
+        Me.Close()
     End Sub
 End Class

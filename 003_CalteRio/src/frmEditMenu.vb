@@ -69,6 +69,7 @@ Public Class frmEditMenu
         For iCnt = 1 To sEnglish.Length - 1
             cIt = New cEditedModifier
             cIt.English = sEnglish(iCnt)
+            cIt.Chinese = sChinese(iCnt)
             sModifierText = ""
             If Language = "English" Then
                 sModifierText = "  " & sEnglish(iCnt)

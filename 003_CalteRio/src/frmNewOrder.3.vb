@@ -173,7 +173,7 @@ Partial Public Class frmNewOrder
 	End Sub
 
 	''' <summary>
-	''' Handles btnExit. Only an answer of "YES", in any case, clears the employee name and disposes
+	''' Handles btnExit. Only an answer of "YES", in any case, clears the employee name and closes
 	''' the form.
 	''' </summary>
 	Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
@@ -183,7 +183,7 @@ Partial Public Class frmNewOrder
 		oMessage.ShowDialog(Me)
 		If frmYesNoMessage.sAction.ToUpper = "YES" Then
 			sgEmployeeName = ""
-			Me.Dispose()
+			Me.Close()
 		End If
 	End Sub
 
@@ -222,9 +222,9 @@ Partial Public Class frmNewOrder
 		If bKitchen = False Then LoadDataToPrinter()
 
 		' Stock is reduced only after a payment that was not cancelled, and never for an order
-		' already marked PAID. This keeps a paid order that is reopened from reducing stock a
+		' already marked Paid. This keeps a paid order that is reopened from reducing stock a
 		' second time.
-		If cOrder.PayStatus <> "PAID" Then
+		If cOrder.PayStatus <> "Paid" Then
 			Dim oPay As New frmPay(cOrder, cOrderDetails)
 			oPay.ShowDialog(Me.ParentForm)
 			If frmPay.bCancel = True Then Exit Sub
@@ -512,7 +512,7 @@ Next_Detail:
 	End Sub
 	Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
 		Save()
-		Me.Dispose()
+		Me.Close()
 
 	End Sub
 

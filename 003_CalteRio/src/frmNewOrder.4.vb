@@ -56,19 +56,18 @@ Partial Public Class frmNewOrder
             If .DiscAmt > 0 Then
                 If .DiscType.ToUpper = "DISCPC" Then
                     oldAmt = Math.Round(.Amt * .DiscPC, 2)
-                    ' Every place the old discount text appears in the description is replaced
-                    ' with the new figure.
-                    .English = .English.Replace(.DiscAmt, oldAmt)
-                    .Chinese = .Chinese.Replace(.DiscAmt, oldAmt)
+                    ' The "($-old)" the discount added to the description takes the new figure.
+                    .English = .English.Replace("($-" & .DiscAmt & ")", "($-" & oldAmt & ")")
+                    .Chinese = .Chinese.Replace("($-" & .DiscAmt & ")", "($-" & oldAmt & ")")
                     .DiscAmt = oldAmt
                 Else
                     If .Amt > .DiscMO Then
-                        .English = .English.Replace(.DiscAmt, .DiscMO)
-                        .Chinese = .Chinese.Replace(.DiscAmt, .DiscMO)
+                        .English = .English.Replace("($-" & .DiscAmt & ")", "($-" & .DiscMO & ")")
+                        .Chinese = .Chinese.Replace("($-" & .DiscAmt & ")", "($-" & .DiscMO & ")")
                         .DiscAmt = .DiscMO
                     Else
-                        .English = .English.Replace(.DiscAmt, .Amt)
-                        .Chinese = .Chinese.Replace(.DiscAmt, .Amt)
+                        .English = .English.Replace("($-" & .DiscAmt & ")", "($-" & .Amt & ")")
+                        .Chinese = .Chinese.Replace("($-" & .DiscAmt & ")", "($-" & .Amt & ")")
                         .DiscAmt = .Amt
                     End If
                 End If

@@ -522,7 +522,11 @@ Partial Public Class frmNewOrder
         If sPrinter = "" Or aReceipt.Count = 0 Then Exit Sub
 
         sCPrintType = "Receipt"
+        ' No language set prints English, as the receipt of frmOrderDetail does.
         sPLanguage = getPrintLanguage("Receipt")
+        If sPLanguage = "" Then sPLanguage = "English"
+        ' The lines are measured to fit their rectangles; Mono's printer graphics would clip them away.
+        string_format.FormatFlags = StringFormatFlags.NoClip
         Dim oPrinterDoc As New PrintDocument
         oPrinterDoc.PrinterSettings.PrinterName = sPrinter
         AddHandler oPrinterDoc.PrintPage, AddressOf ToPrinter

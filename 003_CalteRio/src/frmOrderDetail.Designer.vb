@@ -469,6 +469,7 @@ Partial Class frmOrderDetail
         '
         'multiLineLstOrder
         '
+        Me.multiLineLstOrder.BackColor = System.Drawing.SystemColors.Window
         Me.multiLineLstOrder.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.multiLineLstOrder.DrawMode = System.Windows.Forms.DrawMode.OwnerDrawVariable
         Me.multiLineLstOrder.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))

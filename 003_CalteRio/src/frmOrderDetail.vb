@@ -419,7 +419,7 @@ Public Class frmOrderDetail
                                 e.Graphics.DrawString(Space(4) + sDetail2(j), Font, Brushes.Black, _
                                                              startX, startY)
                             End If
-                        Case "English"
+                        Case "English", ""
                             Font = New Font("Arial", CSng(12), FontStyle.Regular)
                             If gColorPrinter <> "YES" Then
                                 e.Graphics.DrawString(Space(4) + sDetail1(j), Font, Brushes.Black, _
