@@ -139,7 +139,7 @@ Partial Public Class frmLogin
         PasssWordFrm.ShowDialog(Me)
         If frmPassword.sResponse = "Cancel" Then Return
         txtPassword.Text = frmPassword.sNumber
-        Dim giftFrm As New frmGiftCertificate
+        Dim giftFrm As New frmGiftCertificate(frmPassword.sNumber)
         giftFrm.ShowDialog(Me)
     End Sub
 

@@ -406,7 +406,7 @@ Partial Public Class frmNewOrder
         With cOrder
             .CustomerId = iCustID.ToString
             .CustomerName = Trim(txtName.Text)
-            If iCustID > 0 Then .Address = customer.FullName & "|" & customer.Address & "|" & customer.City & " " & customer.State & " " & customer.ZipCode
+            If iCustID > 0 Then .Address = customer.FullName & "|" & customer.Address & "|" & customer.City & " " & customer.State & " " & customer.ZipCode Else .Address = ""
             If .PayStatus & "" = "" Then .PayStatus = "UnPay"
         End With
         iOrderId = cOrder.OrderId

@@ -123,6 +123,7 @@ Partial Public Class frmPay
                 If sMSR <> "" Then
                     txtPayAmt.Text = frmPayGiftCard.sPayAmt
                     dGiftAmt = Double.Parse(frmPayGiftCard.sPayAmt)
+                    AddPayGiftCard(sMSR, dGiftAmt)
                     EnterAmt()
                 End If
             ' This button toggles. When tips already exist, it offers to remove them. Otherwise
@@ -306,6 +307,20 @@ Partial Public Class frmPay
             CalcReceived()
 
         End If
+    End Sub
+    ''' <summary>
+    ''' Adds the amount charged to the card to its f6, which SavePayment takes off its balance.
+    ''' </summary>
+    Private Sub AddPayGiftCard(ByVal pCardId As String, ByVal dPayAmt As Double)
+        OleDBCon.Open()
+        Try
+            cmd = New OleDbCommand("UPDATE GiftCard SET f6=cast(f6 AS decimal(12,2))+? WHERE CardId=?", OleDBCon)
+            cmd.Parameters.AddWithValue("@f6", dPayAmt)
+            cmd.Parameters.AddWithValue("@CardId", pCardId)
+            cmd.ExecuteNonQuery()
+        Finally
+            OleDBCon.Close()
+        End Try
     End Sub
     Private Sub RemovePayGiftCard(ByVal pCardId As String, ByVal sPayAmt As String)
 
@@ -514,11 +529,6 @@ Partial Public Class frmPay
         sSQL = sSQL & ",Charge=" & cOrder.Charge & ",ChargeType='" & cOrder.ChargeType & "',f2='" & Replace(cOrder.ChargeDesc, "'", "''") & "',f3=" & cOrder.ChargeAmt
         sSQL = sSQL & ",SubTotal=" & cOrder.SubTotal & ",Total=" & cOrder.Total & ",Tax=" & cOrder.Tax
         sSQL = sSQL & " WHERE OrderDate='" & sOrderDate & "' AND OrderId=" & iOrderId
-        Call ExecuteNonQuery(sSQL)
-        ' This must run after the update above has written Total. It then stores the total less
-        ' the change, and running it twice would subtract the change twice.
-        sSQL = " Update OrderHeader SET OrderHeader.Total = OrderHeader.Total-OrderHeader.Change"
-        sSQL = sSQL & " WHERE OrderHeader.OrderDate='" & sOrderDate & "' AND OrderHeader.OrderId=" & iOrderId
         Call ExecuteNonQuery(sSQL)
 
     End Sub

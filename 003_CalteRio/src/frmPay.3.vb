@@ -555,7 +555,9 @@ Partial Public Class frmPay
         ' i still indexes the slot filled above, so the gift text box stays paired with that
         ' button and label.
         tblPayArray(i).Text = sMSR
-
+        ' The card number belongs to this payment alone.
+        sMSR = ""
+        sCCreditCardNum = ""
 
     End Sub
 

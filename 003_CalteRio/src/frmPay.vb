@@ -93,6 +93,12 @@ Partial Public Class frmPay
         sOrderType = curOrder.OrderType
         dblTotal = curOrder.Total
         dblSubTotal = curOrder.SubTotal
+        ' The tax stays as the ticket reckoned it: its taxed lines, less their item discounts, at
+        ' the ticket's own rate.
+        For Each myItem As cOrderItem In curOrderDetails.Values
+            If Trim(myItem.Tax) = "Y" Then dblTaxableTotal += myItem.Amt - myItem.DiscAmt
+        Next
+        If dblTaxableTotal <> 0 Then dTaxPc = curOrder.Tax / dblTaxableTotal
 
         Dim cPayExist As cPayment = New cPayment()
         ' Earlier payments are looked up by order date and order id together.

@@ -33,13 +33,13 @@ Public Class frmPayout
     End Sub
 
     Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         ' A blank or whitespace-only payee closes the screen without saving.
         If Trim(txtPayTo.Text) <> "" Then SavePayOut()
-        Me.Dispose()
+        Me.Close()
     End Sub
 
 
