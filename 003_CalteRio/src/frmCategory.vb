@@ -124,7 +124,7 @@ Public Class frmCategory
 #Region "Exit"
 
     Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 
 #End Region
@@ -197,6 +197,7 @@ Public Class frmCategory
 
         fillTables(sSQL, "Category")
 
+        ds.Tables("Category").DefaultView.AllowNew = False
         dgrCategory.DataSource = ds.Tables("Category")
 
         bFound = False

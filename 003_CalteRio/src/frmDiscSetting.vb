@@ -192,6 +192,7 @@ Public Class frmDiscSetting
 
         sSQL = "SELECT * FROM DiscCharge WHERE (Type='Disc' OR Type='DiscPc') ORDER BY English"
         fillTables(sSQL, "Disc")
+        ds.Tables("Disc").DefaultView.AllowNew = False
         dgrDisc.DataSource = ds.Tables("Disc")
         bFound = False
 

@@ -49,6 +49,7 @@ Partial Public Class frmMenu
 		sSQL = "SELECT * FROM Category WHERE f1='S' ORDER BY English ASC"
 		fillTables(sSQL, "Category")
 		FormatGridCategory()
+		ds.Tables("Category").DefaultView.AllowNew = False
 		dgrCategory.DataSource = ds.Tables("Category")
 
 		' A negative position means no category was loaded.
@@ -401,6 +402,7 @@ Partial Public Class frmMenu
 		fillTables(sSQL, "Menu")
 		Call FormatGridMenu()
 
+		ds.Tables("Menu").DefaultView.AllowNew = False
 		dgrMenu.DataSource = ds.Tables("Menu")
 		dgrMenu.Refresh()
 

@@ -263,6 +263,7 @@ Public Class frmModifyPayOut
         End If
         sSQL = "SELECT * FROM PayOut ORDER BY PayTo"
         fillTables(sSQL, "PayOut")
+        ds.Tables("PayOut").DefaultView.AllowNew = False
         dgrPayOut.DataSource = ds.Tables("PayOut")
         Dim blnFound As Boolean = False
         Dim i As Integer

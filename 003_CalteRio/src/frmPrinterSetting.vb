@@ -14,7 +14,7 @@ Public Class frmPrinterSetting
         ' Must run before Load_Printer: these combos are DropDownList, so setting Text only
         ' selects a name already in Items.
         findPrinter()
-        cboLOffice.Text = "English"
+        cboLReceipt.Text = "English"
         sSQL = "SELECT * FROM PrinterSetting WHERE ComputerName='" + Replace(txtComputerName.Text, "'", "''") + "'"
         ' Each row sets the combo for its PrintType. If one type has several rows, the last one
         ' read wins.
@@ -84,7 +84,7 @@ Public Class frmPrinterSetting
     End Sub
 
     Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub LanguageSwitch()

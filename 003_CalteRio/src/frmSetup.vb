@@ -209,7 +209,7 @@ Public Class frmSetup
         cur.Show()
     End Sub
 
-    Private Sub MenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem7.Click
         cur = New frmEmployee
         cur.MdiParent = Me
         cur.Show()
@@ -572,7 +572,6 @@ Public Class frmSetup
     End Sub
 
     Private Sub MenuItem19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem19.Click
-        ' Disposes the form directly. Closing and FormClosing handlers do not run on this exit.
-        Me.Dispose()
+        Me.Close()
     End Sub
 End Class

@@ -318,6 +318,7 @@ Public Class frmTimeCard
         End If
 
         fillTables(sSQL, "TimeCard")
+        ds.Tables("TimeCard").DefaultView.AllowNew = False
         dgrTimeCard.DataSource = ds.Tables("TimeCard")
 
         Dim i As Integer
@@ -406,7 +407,7 @@ Public Class frmTimeCard
                     dt = dg.Item(dgHitInfo.Row, 2)
                     Dim s11() As String
                     Dim s2() As String
-                    txtWorkDate.Text = dt.ToShortDateString
+                    txtWorkDate.Value = dt.ToShortDateString
                     sTimeIn = dt.ToShortTimeString
                     ' Splits the short time text, such as "9:05 AM", into hour, minute and AM/PM.
                     ' If the culture's pattern has no designator, s2(1) is out of range. The empty
@@ -476,6 +477,7 @@ Public Class frmTimeCard
         End If
 
         fillTables(sSQL, "TimeCard")
+        ds.Tables("TimeCard").DefaultView.AllowNew = False
         dgrTimeCard.DataSource = ds.Tables("TimeCard")
         dgrTimeCard.Refresh()
     End Sub
