@@ -227,6 +227,7 @@ Public Class TextPrint
         stringFormat = New StringFormat()
         stringFormat.Alignment = StringAlignment.Near
         stringFormat.Trimming = StringTrimming.Word
+        stringFormat.FormatFlags = StringFormatFlags.NoClip
         Dim sizef, drawSize As System.Drawing.SizeF
         Dim LineColArray(,) As String 'Array written to print queue
         sizef = e.Graphics.MeasureString("W", FooterFont)
@@ -286,9 +287,9 @@ Public Class TextPrint
                         ReDim rectQueue(0)
                         LineCount += 1
                     End If
-                    ' Advance by the measured width less a quarter of a "W", e.g. 12 - 16 * 0.25 =
-                    ' 8.
-                    varLeft += CInt(drawSize.Width) - (sizef.Width * 0.25)
+                    ' Advance by the measured width less the padding MeasureString adds to it (two
+                    ' "W" measured apart less "WW" measured together).
+                    varLeft += CInt(drawSize.Width) - (2 * sizef.Width - e.Graphics.MeasureString("WW", FooterFont).Width)
                     ReDim Preserve rectQueue(rectQueue.GetUpperBound(0) + 1)
                 ElseIf Asc(LineColArray(0, _charsUsed).Chars(0)) >= 30 Then
                     ' If no word finished on this line, the partial word is drawn as is, so a word
