@@ -187,7 +187,8 @@ Public Class frmTimeCard
 
             If iRow > 0 Then
                 ds.Tables("TimeCard").Rows.RemoveAt(iRow)
-                dgrTimeCard.Select(dgrTimeCard.CurrentRowIndex)
+                ' Mono's DataGrid keeps the index of a removed last row: the row before it is selected.
+                dgrTimeCard.Select(Math.Min(dgrTimeCard.CurrentRowIndex, ds.Tables("TimeCard").Rows.Count - 1))
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message)

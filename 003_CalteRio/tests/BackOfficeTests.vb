@@ -69,11 +69,13 @@ Public Class BackOfficeTests
     ''' Each time a form of that type (a dialog, or Mono's MessageBoxForm) is shown, runs act on it
     ''' from a timer that ticks inside the modal loop. Returns the texts of the forms it acted on.
     ''' </summary>
-    Private Shared Function OnShown(ByVal sType As String, ByVal act As Action(Of Form), Optional ByVal iTimes As Integer = 1) As List(Of String)
+    Private Shared Function OnShown(ByVal sType As String, ByVal act As Action(Of Form), Optional ByVal iTimes As Integer = 1, Optional ByVal fUntil As Form = Nothing) As List(Of String)
         Dim seen As New List(Of String)
         Dim done As New HashSet(Of Form)
         Dim t As New Timer With {.Interval = 50}
         AddHandler t.Tick, Sub()
+                               ' Stops waiting once fUntil is closed, if fewer forms came.
+                               If fUntil IsNot Nothing AndAlso fUntil.IsDisposed Then t.Stop() : Exit Sub
                                Dim f As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType().Name = sType And x.Visible And Not done.Contains(x))
                                If f Is Nothing Then Exit Sub
                                done.Add(f)
@@ -323,11 +325,13 @@ Public Class BackOfficeTests
         Ctl(f, "btnSave").PerformClick()
         Assert.Equal({"1|Anna Lee|03/04/2024 9:15 AM |IN|", "2|Demo User|03/05/2024 9:00 AM |IN|", "3|Anna Lee|03/04/2024 05:40 PM|OUT|8:25"},
                      Rows("SELECT TimeCardId,Name,ClockTime,ClockType,f1 FROM TimeCard ORDER BY TimeCardId"))
-        ClickRow(grid, 0)
-        Answer(DialogResult.Yes)
+        ' The last row of the day deleted: the confirmation is the only box.
+        ClickRow(grid, 1)
+        Dim boxes As List(Of String) = OnShown("MessageBoxForm", Sub(box) box.DialogResult = DialogResult.Yes, 2, f)
         Ctl(f, "btnDelete").PerformClick()
         f.Close()
-        Assert.Equal({"2", "3"}, Rows("SELECT TimeCardId FROM TimeCard ORDER BY TimeCardId"))
+        Assert.Equal(1, boxes.Count)
+        Assert.Equal({"1", "2"}, Rows("SELECT TimeCardId FROM TimeCard ORDER BY TimeCardId"))
     End Sub
 
     <Fact>
@@ -350,6 +354,28 @@ Public Class BackOfficeTests
         Ctl(card, "btnSave").PerformClick()
         card.Close()
         Assert.Equal("0:07", Query("SELECT f1 FROM TimeCard WHERE TimeCardId=5").Rows(0)(0))
+    End Sub
+
+    <Fact>
+    Public Sub EditedOutAfterAOneDigitMinuteInGetsItsHours()
+        Dim f As frmTimeCard = Shown(Of frmTimeCard)()
+        CType(Ctl(f, "txtWorkDate"), DateTimePicker).Value = #1/2/2024#
+        ' IN 9:00 AM, as its NumericUpDowns give it ("9:0 AM"), then OUT 5:30 PM.
+        For Each sPunch As String In {"9:0:rdoClockIn", "5:30:rdoClockOut"}
+            Ctl(f, "cboName").Text = "Demo User"
+            Ctl(f, "btnAddNew").PerformClick()
+            Ctl(f, sPunch.Split(":"c)(2)).Checked = True
+            Ctl(f, "txtINHH").Value = CInt(sPunch.Split(":"c)(0))
+            Ctl(f, "txtINMM").Value = CInt(sPunch.Split(":"c)(1))
+            If sPunch.EndsWith("Out") Then Ctl(f, "btnInAPM").PerformClick()
+            Ctl(f, "btnSave").PerformClick()
+        Next
+        ' The OUT follows the IN in time order; edited to 6:30 PM it holds 9:30 hours.
+        ClickRow(Ctl(f, "dgrTimeCard"), 1)
+        Ctl(f, "txtINHH").Value = 6
+        Ctl(f, "btnSave").PerformClick()
+        f.Close()
+        Assert.Equal({"01/02/2024 9:0 AM|IN|", "01/02/2024 06:30 PM|OUT|9:30"}, Rows("SELECT ClockTime,ClockType,f1 FROM TimeCard ORDER BY TimeCardId"))
     End Sub
 
     <Fact>
@@ -459,7 +485,7 @@ Public Class BackOfficeTests
     <Fact>
     Public Sub DuplicatesAreRefused()
         AddEmployee("Anna Lee", "22")
-        Dim boxes As List(Of String) = OnShown("MessageBoxForm", Sub(box) box.DialogResult = DialogResult.OK, 5)
+        Dim boxes As List(Of String) = OnShown("MessageBoxForm", Sub(box) box.DialogResult = DialogResult.OK, 6)
         AddEmployee("Anna Lee", "33")
         AddEmployee("Bob Stone", "1")
 
@@ -474,15 +500,17 @@ Public Class BackOfficeTests
 
         Dim m As frmMenu = Shown(Of frmMenu)()
         AddCategory(m, "Hair")
+        AddCategory(m, "Hair")
         For i As Integer = 1 To 2
             Ctl(m, "btnNew").PerformClick()
             Ctl(m, "txtEnglish").Text = "Haircut"
             Ctl(m, "btnSave").PerformClick()
         Next
         m.Close()
-        Assert.Equal({"Duplicate Name.", "Duplicate Password.", "Description has been used", "Invalid Discount %", "Duplicate English Item"}, boxes)
+        Assert.Equal({"Duplicate Name.", "Duplicate Password.", "Description has been used", "Invalid Discount %", "Duplicate Category", "Duplicate English Item"}, boxes)
         Assert.Equal({"Anna Lee|22", "Demo User|1"}, Rows("SELECT Name,Passwd FROM Employee ORDER BY Name"))
         Assert.Equal({"Senior"}, Rows("SELECT English FROM DiscCharge"))
         Assert.Equal(1, Query("SELECT * FROM Menu").Rows.Count)
+        Assert.Equal(1, Query("SELECT * FROM Category").Rows.Count)
     End Sub
 End Class

@@ -161,6 +161,18 @@ Public Class OleDbStandInTests
     End Sub
 
     <Fact>
+    Public Sub EqualIgnoresTrailingSpacesAndOneDigitMinutesReadAsTimes()
+        ' frmCategory keeps 'Hair ' and looks for 'Hair': = finds it, LIKE does not.
+        ExecuteNonQuery("INSERT INTO Category(CategoryID,English,f1) VALUES(1,'Hair ','S')")
+        Assert.Equal(1, Query("SELECT * FROM Category WHERE English = ?", "Hair").Rows.Count)
+        Assert.Equal(0, Query("SELECT * FROM Category WHERE English LIKE ?", "Hair").Rows.Count)
+        ' frmTimeCard writes "9:0 AM": it is a time, before 10:30 AM and before 6:30 PM.
+        ExecuteNonQuery("INSERT INTO TimeCard(TimeCardId,Name,ClockTime,ClockType) VALUES(1,'Demo User','12/15/2026 10:30 AM','IN')")
+        ExecuteNonQuery("INSERT INTO TimeCard(TimeCardId,Name,ClockTime,ClockType) VALUES(2,'Demo User','12/15/2026 9:0 AM','IN')")
+        Assert.Equal({2, 1}, (From r As DataRow In Query("SELECT TimeCardId FROM TimeCard WHERE ClockTime < '12/15/2026 6:30:00 PM' ORDER BY ClockTime").Rows Select CInt(r(0))).ToArray())
+    End Sub
+
+    <Fact>
     Public Sub SalesByItemNamesItsRowsWithUpdateFrom()
         ExecuteNonQuery("INSERT INTO Category(CategoryID,English,Chinese,f1) VALUES(3,'Hair','头发','S')")
         ExecuteNonQuery("INSERT INTO Menu(CategoryID,MenuId,English,Chinese,Price) VALUES(3,5,'Haircut','剪发',40)")

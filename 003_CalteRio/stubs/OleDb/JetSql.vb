@@ -5,8 +5,8 @@
 ' @name markers, which bind by position like ?. CDate and Format are SQLite functions registered
 ' here. The program keeps dates as the text it writes ("5/1/2024", "9:15 AM",
 ' "05/01/2024 9:15 AM "); Jet compares text without case and date values as dates, and so does the
-' NOCASE collation here: two texts that both read as US dates or times compare as those, any other
-' texts without case.
+' NOCASE collation here: two texts that both read as US dates or times ("9:0 AM" too) compare as
+' those, any other texts without case and trailing spaces, as Jet's = does (LIKE still sees them).
 Imports System.Globalization
 Imports System.IO
 Imports System.Text.RegularExpressions
@@ -17,7 +17,7 @@ Namespace Global.System.Data.OleDb
     Friend NotInheritable Class JetSql
         Private Shared ReadOnly US As New CultureInfo("en-US")
         Private Shared ReadOnly reToken As New Regex("'(?:[^']|'')*'|\[[^\]]*\]|#[^#']*#|@\w+|[A-Za-z_][\w$]*(?:\.[A-Za-z_][\w$]*)*|\d+(?:\.\d+)?(?:[eE][-+]?\d+)?|\s+|.", RegexOptions.Singleline)
-        Private Shared ReadOnly reUSDate As New Regex("^\s*(\d{1,2}/\d{1,2}/\d{4}(\s+\d{1,2}:\d{2}(:\d{2})?(\s*[AaPp][Mm])?)?|\d{1,2}:\d{2}(:\d{2})?(\s*[AaPp][Mm])?)\s*$")
+        Private Shared ReadOnly reUSDate As New Regex("^\s*(\d{1,2}/\d{1,2}/\d{4}(\s+\d{1,2}:\d{1,2}(:\d{2})?(\s*[AaPp][Mm])?)?|\d{1,2}:\d{1,2}(:\d{2})?(\s*[AaPp][Mm])?)\s*$")
 
         Shared Sub New()
             SqliteFunction.RegisterFunction(GetType(JetText))
@@ -199,7 +199,7 @@ Namespace Global.System.Data.OleDb
         End Function
     End Class
 
-    ''' <summary>Jet's text comparison: without case, and dates as dates (see the top of this file).</summary>
+    ''' <summary>Jet's text comparison: without case or trailing spaces, and dates as dates (see the top of this file).</summary>
     <SqliteFunction(Name:="NOCASE", FuncType:=FunctionType.Collation)>
     Friend Class JetText
         Inherits SqliteFunction
@@ -210,7 +210,7 @@ Namespace Global.System.Data.OleDb
             Dim b2 As Boolean = JetSql.AsDate(param2, d2)
             If b1 AndAlso b2 Then Return DateTime.Compare(d1, d2)
             If b1 <> b2 Then Return If(b1, -1, 1)
-            Return String.Compare(param1, param2, StringComparison.OrdinalIgnoreCase)
+            Return String.Compare(param1.TrimEnd(" "c), param2.TrimEnd(" "c), StringComparison.OrdinalIgnoreCase)
         End Function
     End Class
 
