@@ -116,6 +116,17 @@ Public Class BackOfficeTests
         f.Close()
     End Sub
 
+    ''' <summary>A punch added in frmTimeCard: Add, IN or OUT, the time, Save.</summary>
+    Private Shared Sub AddPunch(ByVal f As frmTimeCard, ByVal sName As String, ByVal bOut As Boolean, ByVal iHH As Integer, ByVal iMM As Integer, ByVal bPM As Boolean)
+        Ctl(f, "cboName").Text = sName
+        Ctl(f, "btnAddNew").PerformClick()
+        Ctl(f, If(bOut, "rdoClockOut", "rdoClockIn")).Checked = True
+        Ctl(f, "txtINHH").Value = iHH
+        Ctl(f, "txtINMM").Value = iMM
+        If bPM Then Ctl(f, "btnInAPM").PerformClick()
+        Ctl(f, "btnSave").PerformClick()
+    End Sub
+
     ''' <summary>True when the password screen lets this password through to the request.</summary>
     Private Shared Function Passes(ByVal sRequest As String, ByVal sPasswd As String) As Boolean
         Dim f As New frmPassword(sRequest)
@@ -315,12 +326,7 @@ Public Class BackOfficeTests
         CType(Ctl(f, "txtWorkDate"), DateTimePicker).Value = #3/4/2024#
         Ctl(f, "btnSearch").PerformClick()
         Assert.Equal(1, CType(grid.DataSource, DataTable).Rows.Count)
-        Ctl(f, "btnAddNew").PerformClick()
-        Ctl(f, "rdoClockOut").Checked = True
-        Ctl(f, "txtINHH").Value = 5
-        Ctl(f, "txtINMM").Value = 40
-        Ctl(f, "btnInAPM").PerformClick()
-        Ctl(f, "btnSave").PerformClick()
+        AddPunch(f, "Anna Lee", True, 5, 40, True)
         ClickRow(grid, 1)
         Ctl(f, "btnSave").PerformClick()
         Assert.Equal({"1|Anna Lee|03/04/2024 9:15 AM |IN|", "2|Demo User|03/05/2024 9:00 AM |IN|", "3|Anna Lee|03/04/2024 05:40 PM|OUT|8:25"},
@@ -361,15 +367,8 @@ Public Class BackOfficeTests
         Dim f As frmTimeCard = Shown(Of frmTimeCard)()
         CType(Ctl(f, "txtWorkDate"), DateTimePicker).Value = #1/2/2024#
         ' IN 9:00 AM, as its NumericUpDowns give it ("9:0 AM"), then OUT 5:30 PM.
-        For Each sPunch As String In {"9:0:rdoClockIn", "5:30:rdoClockOut"}
-            Ctl(f, "cboName").Text = "Demo User"
-            Ctl(f, "btnAddNew").PerformClick()
-            Ctl(f, sPunch.Split(":"c)(2)).Checked = True
-            Ctl(f, "txtINHH").Value = CInt(sPunch.Split(":"c)(0))
-            Ctl(f, "txtINMM").Value = CInt(sPunch.Split(":"c)(1))
-            If sPunch.EndsWith("Out") Then Ctl(f, "btnInAPM").PerformClick()
-            Ctl(f, "btnSave").PerformClick()
-        Next
+        AddPunch(f, "Demo User", False, 9, 0, False)
+        AddPunch(f, "Demo User", True, 5, 30, True)
         ' The OUT follows the IN in time order; edited to 6:30 PM it holds 9:30 hours.
         ClickRow(Ctl(f, "dgrTimeCard"), 1)
         Ctl(f, "txtINHH").Value = 6
