@@ -202,7 +202,6 @@ Namespace CrystalDecisions.CrystalReports.Engine
 
     Public Class Table
         Private ReadOnly _name As String
-        Private _logOnInfo As New TableLogOnInfo()
 
         Public Sub New(ByVal name As String)
             _name = name
@@ -214,8 +213,8 @@ Namespace CrystalDecisions.CrystalReports.Engine
             End Get
         End Property
 
+        ' The rows come from the program's own connection, so there is nothing to log on to.
         Public Sub ApplyLogOnInfo(ByVal info As TableLogOnInfo)
-            _logOnInfo = info
         End Sub
     End Class
 

@@ -13,53 +13,27 @@ Namespace SoftActivate.Licensing
         LICENSE_INVALIDVALIDUNTILDATE
     End Enum
 
-    ' The shape of a licence key and the public key that signs it.
+    ' The shape of a licence key and the public key that signs it; no key is checked against it here.
     Public Class KeyTemplate
-        Private ReadOnly groups As Integer
-        Private ReadOnly charsPerGroup As Integer
-        Private ReadOnly publicKey As String
-        Private ReadOnly privateKey As String
-        Private ReadOnly signatureBits As Byte
-        Private ReadOnly dataBits As Byte
-        Private ReadOnly validationField As String
-
         Public Sub New(ByVal groups As Integer, ByVal charsPerGroup As Integer, ByVal publicKey As String, _
                        ByVal privateKey As String, ByVal signatureBits As Byte, ByVal dataBits As Byte, _
                        ByVal validationField As String)
-            Me.groups = groups
-            Me.charsPerGroup = charsPerGroup
-            Me.publicKey = publicKey
-            Me.privateKey = privateKey
-            Me.signatureBits = signatureBits
-            Me.dataBits = dataBits
-            Me.validationField = validationField
         End Sub
     End Class
 
     Public Class LicensingClient
-        Private ReadOnly template As KeyTemplate
-        Private ReadOnly licenseKey As String
-        Private ReadOnly hardwareId As String
-        Private ReadOnly activationKey As String
-        Private _status As LICENSE_STATUS = LICENSE_STATUS.LICENSE_INVALIDKEY
-
         Public Sub New(ByVal template As KeyTemplate, ByVal licenseKey As String, ByVal validationData As Object, _
                        ByVal hardwareId As String, ByVal activationKey As String)
-            Me.template = template
-            Me.licenseKey = licenseKey
-            Me.hardwareId = hardwareId
-            Me.activationKey = activationKey
         End Sub
 
         ' No key validates here.
         Public Function IsLicenseValid() As Boolean
-            _status = LICENSE_STATUS.LICENSE_INVALIDKEY
             Return False
         End Function
 
         Public ReadOnly Property LicenseStatus() As LICENSE_STATUS
             Get
-                Return _status
+                Return LICENSE_STATUS.LICENSE_INVALIDKEY
             End Get
         End Property
 
@@ -75,11 +49,7 @@ Namespace SoftActivate.Licensing
     Public Class ActivationForm
         Inherits Form
 
-        Private ReadOnly licenseKey As String
-        Private _isActivated As Boolean
-
         Public Sub New(ByVal caption As String, ByVal licenseKey As String)
-            Me.licenseKey = licenseKey
             Text = caption
             FormBorderStyle = FormBorderStyle.FixedDialog
             StartPosition = FormStartPosition.CenterScreen
@@ -99,13 +69,12 @@ Namespace SoftActivate.Licensing
         End Sub
 
         Public Sub ActivateLicense()
-            _isActivated = False
             ShowDialog()
         End Sub
 
         Public ReadOnly Property IsActivated() As Boolean
             Get
-                Return _isActivated
+                Return False
             End Get
         End Property
 

@@ -162,16 +162,19 @@ Namespace VistaButtonTest
 
             If _buttonText <> "" Then
                 Using sf As New StringFormat()
-                    sf.Alignment = Part(TextAlign, ContentAlignment.TopLeft Or ContentAlignment.MiddleLeft Or ContentAlignment.BottomLeft, _
-                                        ContentAlignment.TopRight Or ContentAlignment.MiddleRight Or ContentAlignment.BottomRight)
-                    sf.LineAlignment = Part(TextAlign, ContentAlignment.TopLeft Or ContentAlignment.TopCenter Or ContentAlignment.TopRight, _
-                                            ContentAlignment.BottomLeft Or ContentAlignment.BottomCenter Or ContentAlignment.BottomRight)
+                    sf.Alignment = Part(TextAlign, LeftSide, RightSide)
+                    sf.LineAlignment = Part(TextAlign, TopSide, BottomSide)
                     Using b As New SolidBrush(If(Enabled, ForeColor, SystemColors.GrayText))
                         g.DrawString(_buttonText, Font, b, rcText, sf)
                     End Using
                 End Using
             End If
         End Sub
+
+        Private Const LeftSide As ContentAlignment = ContentAlignment.TopLeft Or ContentAlignment.MiddleLeft Or ContentAlignment.BottomLeft
+        Private Const RightSide As ContentAlignment = ContentAlignment.TopRight Or ContentAlignment.MiddleRight Or ContentAlignment.BottomRight
+        Private Const TopSide As ContentAlignment = ContentAlignment.TopLeft Or ContentAlignment.TopCenter Or ContentAlignment.TopRight
+        Private Const BottomSide As ContentAlignment = ContentAlignment.BottomLeft Or ContentAlignment.BottomCenter Or ContentAlignment.BottomRight
 
         ' Near, Center or Far for an alignment, given the values that mean near and far.
         Private Shared Function Part(ByVal a As ContentAlignment, ByVal nearSet As ContentAlignment, ByVal farSet As ContentAlignment) As StringAlignment
@@ -183,13 +186,11 @@ Namespace VistaButtonTest
         Private Shared Function Align(ByVal rc As Rectangle, ByVal sz As Size, ByVal a As ContentAlignment) As Point
             Dim x As Integer = rc.X + (rc.Width - sz.Width) \ 2
             Dim y As Integer = rc.Y + (rc.Height - sz.Height) \ 2
-            Select Case Part(a, ContentAlignment.TopLeft Or ContentAlignment.MiddleLeft Or ContentAlignment.BottomLeft, _
-                             ContentAlignment.TopRight Or ContentAlignment.MiddleRight Or ContentAlignment.BottomRight)
+            Select Case Part(a, LeftSide, RightSide)
                 Case StringAlignment.Near : x = rc.X
                 Case StringAlignment.Far : x = rc.Right - sz.Width
             End Select
-            Select Case Part(a, ContentAlignment.TopLeft Or ContentAlignment.TopCenter Or ContentAlignment.TopRight, _
-                             ContentAlignment.BottomLeft Or ContentAlignment.BottomCenter Or ContentAlignment.BottomRight)
+            Select Case Part(a, TopSide, BottomSide)
                 Case StringAlignment.Near : y = rc.Y
                 Case StringAlignment.Far : y = rc.Bottom - sz.Height
             End Select

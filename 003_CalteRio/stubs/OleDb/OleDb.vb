@@ -142,10 +142,9 @@ Namespace Global.System.Data.OleDb
         ''' <summary>The column of that name, found without regard to case.</summary>
         Default Public ReadOnly Property Item(ByVal name As String) As Object
             Get
-                For n As Integer = 0 To oReader.FieldCount - 1
-                    If String.Equals(oReader.GetName(n), name, StringComparison.OrdinalIgnoreCase) Then Return oReader.GetValue(n)
-                Next
-                Throw New IndexOutOfRangeException(name)
+                Dim n As Integer = oReader.GetOrdinal(name)
+                If n < 0 Then Throw New IndexOutOfRangeException(name)
+                Return oReader.GetValue(n)
             End Get
         End Property
 
