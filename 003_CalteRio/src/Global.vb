@@ -96,6 +96,27 @@ Public Module [Global]
     End Function
 
     ''' <summary>
+    ''' A grid style for the table: a text column for each name, with its header and width, blank
+    ''' for null; the money column shows two decimals.
+    ''' </summary>
+    Public Function TextColumnsStyle(ByVal sTable As String, ByVal sColumns() As String, ByVal sHeaders() As String, _
+                                     ByVal iWidths() As Integer, ByVal sMoney As String) As DataGridTableStyle
+        Dim ts As New DataGridTableStyle
+        ts.MappingName = sTable
+        ts.AllowSorting = False
+        For n As Integer = 0 To sColumns.Length - 1
+            Dim col As New DataGridTextBoxColumn
+            col.MappingName = sColumns(n)
+            col.HeaderText = sHeaders(n)
+            col.Width = iWidths(n)
+            col.NullText = ""
+            If sColumns(n) = sMoney Then col.Format = "#0.00"
+            ts.GridColumnStyles.Add(col)
+        Next
+        Return ts
+    End Function
+
+    ''' <summary>
     ''' Loads the store row into the sg*/g* values. False (after a message) when the database
     ''' cannot be read.
     ''' </summary>
@@ -168,7 +189,6 @@ Public Module [Global]
         Finally
             OleDBCon.Close()
         End Try
-        DrawerPrinterName = getPrinterName("Receipt")
     End Sub
 
     ''' <summary>
@@ -187,6 +207,7 @@ Public Module [Global]
             If sgDrawerPort.ToUpper = "LPT" Then
                 Out(&H378S, sKick)
             Else
+                DrawerPrinterName = getPrinterName("Receipt")
                 Dim oDoc As New PrintDocument
                 oDoc.PrinterSettings.PrinterName = DrawerPrinterName
                 AddHandler oDoc.PrintPage, AddressOf KickPage

@@ -231,6 +231,8 @@ Public Class TextPrint
         Dim sizef, drawSize As System.Drawing.SizeF
         Dim LineColArray(,) As String 'Array written to print queue
         sizef = e.Graphics.MeasureString("W", FooterFont)
+        ' The padding MeasureString adds to a width: two "W" measured apart less "WW" measured together.
+        Dim sngPadding As Single = 2 * sizef.Width - e.Graphics.MeasureString("WW", FooterFont).Width
         For lineIndex = varStart To MySplitLine.GetUpperBound(0) ' Execute the following block of code for each line in SplitLine
             varLeft = e.PageBounds.Left
             ReDim rectQueue(1)
@@ -287,9 +289,8 @@ Public Class TextPrint
                         ReDim rectQueue(0)
                         LineCount += 1
                     End If
-                    ' Advance by the measured width less the padding MeasureString adds to it (two
-                    ' "W" measured apart less "WW" measured together).
-                    varLeft += CInt(drawSize.Width) - (2 * sizef.Width - e.Graphics.MeasureString("WW", FooterFont).Width)
+                    ' Advance by the measured width less the padding MeasureString adds to it.
+                    varLeft += CInt(drawSize.Width) - sngPadding
                     ReDim Preserve rectQueue(rectQueue.GetUpperBound(0) + 1)
                 ElseIf Asc(LineColArray(0, _charsUsed).Chars(0)) >= 30 Then
                     ' If no word finished on this line, the partial word is drawn as is, so a word

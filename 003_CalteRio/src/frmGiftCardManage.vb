@@ -18,24 +18,12 @@ Public Class frmGiftCardManage
     End Sub
 
     Private Sub FormatGridCard()
-        Dim ts As New DataGridTableStyle
-        ts.MappingName = "GiftCard"
-        ts.AllowSorting = False
         Dim sColumns() As String = {"CardId", "Balance", "f1"}
         Dim sHeaders() As String = {"Card No.", "Balance", "Holder"}
         If Language = "Chinese" Then sHeaders = New String() {"卡號", "餘額", "持卡人"}
         Dim iWidths() As Integer = {250, 120, 250}
-        For i As Integer = 0 To sColumns.Length - 1
-            Dim col As New DataGridTextBoxColumn
-            col.MappingName = sColumns(i)
-            col.HeaderText = sHeaders(i)
-            col.Width = iWidths(i)
-            col.NullText = ""
-            If sColumns(i) = "Balance" Then col.Format = "#0.00"
-            ts.GridColumnStyles.Add(col)
-        Next
         dgrCard.TableStyles.Clear()
-        dgrCard.TableStyles.Add(ts)
+        dgrCard.TableStyles.Add(TextColumnsStyle("GiftCard", sColumns, sHeaders, iWidths, "Balance"))
     End Sub
 
     Private Sub Refresh_Card()

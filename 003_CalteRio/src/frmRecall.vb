@@ -31,24 +31,12 @@ Public Class frmRecall
     End Sub
 
     Private Sub FormatGridOrder()
-        Dim ts As New DataGridTableStyle
-        ts.MappingName = "OrderHeader"
-        ts.AllowSorting = False
         Dim sColumns() As String = {"OrderId", "OrderDate", "OrderTime", "CustomerName", "Total", "PayStatus"}
         Dim sHeaders() As String = {"Ticket #", "Date", "Time", "Customer", "Total", "Status"}
         If Language = "Chinese" Then sHeaders = New String() {"單號", "日期", "時間", "顧客", "總額", "狀態"}
         Dim iWidths() As Integer = {80, 110, 110, 300, 100, 100}
-        For i As Integer = 0 To sColumns.Length - 1
-            Dim col As New DataGridTextBoxColumn
-            col.MappingName = sColumns(i)
-            col.HeaderText = sHeaders(i)
-            col.Width = iWidths(i)
-            col.NullText = ""
-            If sColumns(i) = "Total" Then col.Format = "#0.00"
-            ts.GridColumnStyles.Add(col)
-        Next
         dgrOrder.TableStyles.Clear()
-        dgrOrder.TableStyles.Add(ts)
+        dgrOrder.TableStyles.Add(TextColumnsStyle("OrderHeader", sColumns, sHeaders, iWidths, "Total"))
     End Sub
 
     ''' <summary>

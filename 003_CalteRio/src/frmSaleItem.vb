@@ -49,24 +49,12 @@ Public Class frmSaleItem
         dgrCategory.TableStyles.Clear()
         dgrCategory.TableStyles.Add(tsCategory)
 
-        Dim tsItem As New DataGridTableStyle
-        tsItem.MappingName = "SaleItem"
-        tsItem.AllowSorting = False
         Dim sColumns() As String = {"Code", "English", "Price", "Tax", "EmpCommission", "InStock"}
         Dim sHeaders() As String = {"Code", "Description", "Price", "Tax", "Commission", "In Stock"}
         If Language = "Chinese" Then sHeaders = New String() {"代号", "名称", "价格", "税", "佣金", "库存"}
         Dim iWidths() As Integer = {80, 240, 80, 60, 80, 80}
-        For i As Integer = 0 To sColumns.Length - 1
-            Dim col As New DataGridTextBoxColumn
-            col.MappingName = sColumns(i)
-            col.HeaderText = sHeaders(i)
-            col.Width = iWidths(i)
-            col.NullText = ""
-            If sColumns(i) = "Price" Then col.Format = "#0.00"
-            tsItem.GridColumnStyles.Add(col)
-        Next
         dgrItem.TableStyles.Clear()
-        dgrItem.TableStyles.Add(tsItem)
+        dgrItem.TableStyles.Add(TextColumnsStyle("SaleItem", sColumns, sHeaders, iWidths, "Price"))
     End Sub
 
     ''' <summary>
