@@ -11,32 +11,14 @@ Imports System.Reflection
 Public Class BackOfficeTests
 
     Public Sub New()
-        Dim sDir As String = Path.Combine(Path.GetTempPath(), "CalteRioTest" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(sDir)
-        [Global].con = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source= " & sDir & "\CalteRioDB.mdb"
-        [Global].OleDBCon = Activator.CreateInstance(GetType([Global]).GetField("OleDBCon").FieldType, [Global].con)
+        NewDatabase()
         [Global].Language = "English"
         [Global].gsServer = Nothing
         [Global].sgWSName = (Environment.GetEnvironmentVariable("COMPUTERNAME") & "").ToUpper
     End Sub
 
-    Private Shared Function Query(ByVal sql As String, ByVal ParamArray values() As Object) As DataTable
-        Dim asm As Assembly = GetType([Global]).Assembly
-        Dim oCmd As Object = Activator.CreateInstance(asm.GetType("System.Data.OleDb.OleDbCommand"), sql, [Global].OleDBCon)
-        For Each v As Object In values
-            oCmd.Parameters.AddWithValue("?", v)
-        Next
-        Dim dt As New DataTable
-        Activator.CreateInstance(asm.GetType("System.Data.OleDb.OleDbDataAdapter"), oCmd).Fill(dt)
-        Return dt
-    End Function
-
     Private Shared Function Rows(ByVal sql As String) As String()
         Return Query(sql).Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray.Select(Function(o) CStr(o & "")))).ToArray()
-    End Function
-
-    Private Shared Function Ctl(ByVal f As Form, ByVal sName As String) As Object
-        Return f.Controls.Find(sName, True)(0)
     End Function
 
     Private Shared Function Shown(Of T As {Form, New})() As T
@@ -63,34 +45,6 @@ Public Class BackOfficeTests
         For Each sMethod As String In {"OnMouseDown", "OnMouseUp"}
             grid.GetType().GetMethod(sMethod, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, New Type() {GetType(MouseEventArgs)}, Nothing).Invoke(grid, New Object() {e})
         Next
-    End Sub
-
-    ''' <summary>
-    ''' Each time a form of that type (a dialog, or Mono's MessageBoxForm) is shown, runs act on it
-    ''' from a timer that ticks inside the modal loop. Returns the texts of the forms it acted on.
-    ''' </summary>
-    Private Shared Function OnShown(ByVal sType As String, ByVal act As Action(Of Form), Optional ByVal iTimes As Integer = 1, Optional ByVal fUntil As Form = Nothing) As List(Of String)
-        Dim seen As New List(Of String)
-        Dim done As New HashSet(Of Form)
-        Dim t As New Timer With {.Interval = 50}
-        AddHandler t.Tick, Sub()
-                               ' Stops waiting once fUntil is closed, if fewer forms came.
-                               If fUntil IsNot Nothing AndAlso fUntil.IsDisposed Then t.Stop() : Exit Sub
-                               Dim f As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType().Name = sType And x.Visible And Not done.Contains(x))
-                               If f Is Nothing Then Exit Sub
-                               done.Add(f)
-                               If done.Count = iTimes Then t.Stop()
-                               ' Mono's message box keeps its text in a field of its own.
-                               Dim fText As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                               seen.Add(If(fText Is Nothing, f.Text, CStr(fText.GetValue(f))))
-                               act(f)
-                           End Sub
-        t.Start()
-        Return seen
-    End Function
-
-    Private Shared Sub Answer(ByVal result As DialogResult)
-        OnShown("MessageBoxForm", Sub(box) box.DialogResult = result)
     End Sub
 
     ''' <summary>A category made in frmCategory, opened from the screen's Category button.</summary>
@@ -454,13 +408,14 @@ Public Class BackOfficeTests
         Dim watch As New Threading.Thread(Sub()
                                               ' Ends the copy this test started (a child of this process) once it runs.
                                               Dim dEnd As Date = Now.AddSeconds(30)
+                                              Dim iMe As Integer = Process.GetCurrentProcess().Id
                                               Do While iStarted = 0 And Now < dEnd
                                                   Threading.Thread.Sleep(200)
                                                   For Each sDir As String In Directory.GetDirectories("/proc")
                                                       Try
                                                           Dim sStat As String = File.ReadAllText(sDir & "/stat")
                                                           Dim iParent As Integer = CInt(sStat.Substring(sStat.LastIndexOf(")"c) + 2).Split(" "c)(1))
-                                                          If iParent = Process.GetCurrentProcess().Id AndAlso File.ReadAllText(sDir & "/cmdline").Contains("AccessDatafileBackup.exe") Then
+                                                          If iParent = iMe AndAlso File.ReadAllText(sDir & "/cmdline").Contains("AccessDatafileBackup.exe") Then
                                                               iStarted = CInt(Path.GetFileName(sDir))
                                                               Threading.Thread.Sleep(1000)
                                                               Process.GetProcessById(iStarted).Kill()

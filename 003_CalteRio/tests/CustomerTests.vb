@@ -9,61 +9,20 @@ Imports System.Reflection
 Public Class CustomerTests
 
     Public Sub New()
-        Dim sDir As String = Path.Combine(Path.GetTempPath(), "CalteRioTest" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(sDir)
-        [Global].con = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source= " & sDir & "\CalteRioDB.mdb"
-        [Global].OleDBCon = Activator.CreateInstance(GetType([Global]).GetField("OleDBCon").FieldType, [Global].con)
+        NewDatabase()
         [Global].Language = "English"
         [Global].gsAreaCode = "212"
     End Sub
-
-    Private Shared Function Query(ByVal sql As String, ByVal ParamArray values() As Object) As DataTable
-        Dim asm As Assembly = GetType([Global]).Assembly
-        Dim oCmd As Object = Activator.CreateInstance(asm.GetType("System.Data.OleDb.OleDbCommand"), sql, [Global].OleDBCon)
-        For Each v As Object In values
-            oCmd.Parameters.AddWithValue("?", v)
-        Next
-        Dim dt As New DataTable
-        Activator.CreateInstance(asm.GetType("System.Data.OleDb.OleDbDataAdapter"), oCmd).Fill(dt)
-        Return dt
-    End Function
 
     Private Shared Function AddCustomer(ByVal sFirst As String, ByVal sLast As String) As Integer
         cCustomer.InsertCustomer(New cCustomer With {.FirstName = sFirst, .LastName = sLast, .PhoneNumber = "212-555-0100", .Address = ""})
         Return CInt(Query("SELECT MAX(CustomerId) FROM Customers").Rows(0)(0))
     End Function
 
-    Private Shared Function Ctl(ByVal f As Form, ByVal sName As String) As Object
-        Return f.Controls.Find(sName, True)(0)
-    End Function
-
-    ''' <summary>Raises a protected On... event method of a control, as a click on it does.</summary>
-    Private Shared Sub Raise(ByVal c As Control, ByVal sMethod As String, ByVal e As EventArgs)
-        c.GetType().GetMethod(sMethod, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, New Type() {e.GetType()}, Nothing).Invoke(c, New Object() {e})
-    End Sub
-
     Private Shared Sub ClickRow(ByVal grid As DataGrid, ByVal iRow As Integer)
         Dim r As Drawing.Rectangle = grid.GetCellBounds(iRow, 0)
         Raise(grid, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, r.X + 2, r.Y + 2, 0))
     End Sub
-
-    ''' <summary>
-    ''' Once a form of that type (a dialog, or Mono's MessageBoxForm) is shown, runs act on it from
-    ''' a timer that ticks inside the modal loop. Returns the names of the forms it acted on.
-    ''' </summary>
-    Private Shared Function OnShown(ByVal sType As String, ByVal act As Action(Of Form)) As List(Of String)
-        Dim seen As New List(Of String)
-        Dim t As New Timer With {.Interval = 50}
-        AddHandler t.Tick, Sub()
-                               Dim f As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType().Name = sType And x.Visible)
-                               If f Is Nothing Then Exit Sub
-                               t.Stop()
-                               seen.Add(f.Text)
-                               act(f)
-                           End Sub
-        t.Start()
-        Return seen
-    End Function
 
     Private Shared Sub FillCard(ByVal f As Form, ByVal sFirst As String, ByVal sLast As String, ByVal sTel As String, ByVal sEmail As String)
         Ctl(f, "txtFirstName").Text = sFirst
@@ -136,7 +95,7 @@ Public Class CustomerTests
         Dim iBob As Integer = AddCustomer("Bob", "Stone")
         Dim f As frmFindClient = ShowFind()
         Pick(f, 1)
-        OnShown("MessageBoxForm", Sub(box) box.DialogResult = DialogResult.Yes)
+        Answer(DialogResult.Yes)
         Ctl(f, "btnRemove").PerformClick()
         Assert.Equal(0, Query("SELECT * FROM Customers WHERE CustomerId=?", iBob).Rows.Count)
         Assert.Equal("Ann", CType(Ctl(f, "lstCustomer"), ListView).Items.Cast(Of ListViewItem).Single().Text)
@@ -190,7 +149,7 @@ Public Class CustomerTests
         ClickRow(grid, 0)
         Assert.Equal({"Dry", "True", "True"}, {Ctl(f, "cboSkinType").Text, CStr(Ctl(f, "rdFair").Checked), CStr(Ctl(f, "chkFlaking").Checked)})
         Assert.Equal("Fair", Query("SELECT MusdeTone FROM FacialFormula WHERE CusID=?", iAnn).Rows(0)(0))
-        OnShown("MessageBoxForm", Sub(box) box.DialogResult = DialogResult.Yes)
+        Answer(DialogResult.Yes)
         Ctl(f, "btnDelete1").PerformClick()
         Assert.Equal(0, Query("SELECT * FROM FacialFormula").Rows.Count)
         Assert.Equal(0, CType(grid.DataSource, DataTable).Rows.Count)

@@ -7,25 +7,8 @@ Imports System.IO
 Public Class GlobalTests
 
     Public Sub New()
-        Dim sDir As String = Path.Combine(Path.GetTempPath(), "CalteRioTest" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(sDir)
-        [Global].con = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source= " & sDir & "\CalteRioDB.mdb"
-        [Global].OleDBCon = Activator.CreateInstance(GetType([Global]).GetField("OleDBCon").FieldType, [Global].con)
+        NewDatabase()
         [Global].sgWSName = "POS1"
-    End Sub
-
-    ''' <summary>Runs SQL through the program's OleDb stand-in; values bind in order.</summary>
-    Private Shared Sub Exec(ByVal sql As String, ByVal ParamArray values() As Object)
-        Dim oCmd As Object = Activator.CreateInstance(GetType([Global]).Assembly.GetType("System.Data.OleDb.OleDbCommand"), sql, [Global].OleDBCon)
-        For Each v As Object In values
-            oCmd.Parameters.AddWithValue("?", v)
-        Next
-        [Global].OleDBCon.Open()
-        Try
-            oCmd.ExecuteNonQuery()
-        Finally
-            [Global].OleDBCon.Close()
-        End Try
     End Sub
 
     <Fact>

@@ -8,31 +8,13 @@ Imports System.Linq
 ''' </summary>
 Public Class OleDbStandInTests
     Implements IDisposable
-    Private ReadOnly sDir As String = Path.Combine(Path.GetTempPath(), "CalteRioTest" & Guid.NewGuid().ToString("N"))
-
     ''' <summary>Each test starts on a database that does not exist yet, as on a first run.</summary>
-    Public Sub New()
-        Directory.CreateDirectory(sDir)
-        [Global].con = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source= " & sDir & "\CalteRioDB.mdb;Jet OLEDB:Database Password=x"
-        [Global].OleDBCon = Activator.CreateInstance(GetType([Global]).GetField("OleDBCon").FieldType, [Global].con)
-    End Sub
+    Private ReadOnly sDir As String = NewDatabase(";Jet OLEDB:Database Password=x")
 
     Public Sub Dispose() Implements IDisposable.Dispose
         [Global].OleDBCon.Close()
         Directory.Delete(sDir, True)
     End Sub
-
-    ''' <summary>Rows of a SELECT, run by the program's OleDbDataAdapter; values bind in order.</summary>
-    Private Shared Function Query(ByVal sql As String, ByVal ParamArray values() As Object) As DataTable
-        Dim asm As Reflection.Assembly = GetType([Global]).Assembly
-        Dim oCmd As Object = Activator.CreateInstance(asm.GetType("System.Data.OleDb.OleDbCommand"), sql, [Global].OleDBCon)
-        For Each v As Object In values
-            oCmd.Parameters.AddWithValue("?", v)
-        Next
-        Dim dt As New DataTable
-        Activator.CreateInstance(asm.GetType("System.Data.OleDb.OleDbDataAdapter"), oCmd).Fill(dt)
-        Return dt
-    End Function
 
     <Fact>
     Public Sub FirstOpenMakesTheDatabaseWithTheDemoEmployee()

@@ -11,39 +11,12 @@ Public Class PaymentTests
     Private Const sDay As String = "5/1/2024"
 
     Public Sub New()
-        Dim sDir As String = Path.Combine(Path.GetTempPath(), "CalteRioTest" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(sDir)
-        [Global].con = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source= " & sDir & "\CalteRioDB.mdb"
-        [Global].OleDBCon = Activator.CreateInstance(GetType([Global]).GetField("OleDBCon").FieldType, [Global].con)
+        Dim sDir As String = NewDatabase()
         [Global].sgWSName = "POS1"
         [Global].Language = "English"
         [Global].gsActivePCCharge = "NO"
         [Global].sgCompanyName = "Pay Co " & sDir.Substring(sDir.Length - 6)
         [Global].sgAddress = "1 Main St"
-    End Sub
-
-    Private Shared Function Query(ByVal sql As String, ByVal ParamArray values() As Object) As DataTable
-        Dim asm As Assembly = GetType([Global]).Assembly
-        Dim oCmd As Object = Activator.CreateInstance(asm.GetType("System.Data.OleDb.OleDbCommand"), sql, [Global].OleDBCon)
-        For Each v As Object In values
-            oCmd.Parameters.AddWithValue("?", v)
-        Next
-        Dim dt As New DataTable
-        Activator.CreateInstance(asm.GetType("System.Data.OleDb.OleDbDataAdapter"), oCmd).Fill(dt)
-        Return dt
-    End Function
-
-    Private Shared Sub Exec(ByVal sql As String, ByVal ParamArray values() As Object)
-        Dim oCmd As Object = Activator.CreateInstance(GetType([Global]).Assembly.GetType("System.Data.OleDb.OleDbCommand"), sql, [Global].OleDBCon)
-        For Each v As Object In values
-            oCmd.Parameters.AddWithValue("?", v)
-        Next
-        [Global].OleDBCon.Open()
-        Try
-            oCmd.ExecuteNonQuery()
-        Finally
-            [Global].OleDBCon.Close()
-        End Try
     End Sub
 
     ''' <summary>
@@ -66,10 +39,6 @@ Public Class PaymentTests
         Return f
     End Function
 
-    Private Shared Function Ctl(ByVal f As Form, ByVal sName As String) As Object
-        Return f.Controls.Find(sName, True)(0)
-    End Function
-
     ''' <summary>Keys an amount on the keypad (digits as cents) and taps the tender button.</summary>
     Private Shared Sub Tender(ByVal f As Form, ByVal sDigits As String, ByVal sButton As String)
         For Each c As Char In sDigits
@@ -77,24 +46,6 @@ Public Class PaymentTests
         Next
         Ctl(f, sButton).PerformClick()
     End Sub
-
-    ''' <summary>
-    ''' Once a form of that type is shown (a dialog, or Mono's MessageBoxForm), runs act on it from a
-    ''' timer that ticks inside the modal loop. Returns the texts of what it acted on.
-    ''' </summary>
-    Private Shared Function OnShown(ByVal sType As String, ByVal act As Action(Of Form)) As List(Of String)
-        Dim seen As New List(Of String)
-        Dim t As New Timer With {.Interval = 50}
-        AddHandler t.Tick, Sub()
-                               Dim f As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType().Name = sType And x.Visible)
-                               If f Is Nothing Then Exit Sub
-                               t.Stop()
-                               seen.Add(f.Text)
-                               act(f)
-                           End Sub
-        t.Start()
-        Return seen
-    End Function
 
     ''' <summary>Closes the paid summary with Exit (or Receipt) and returns its due, paid and change.</summary>
     Private Shared Function Summary(ByVal sButton As String) As List(Of String)
@@ -131,23 +82,6 @@ Public Class PaymentTests
         Return File.ReadAllLines(sFile)
     End Function
 
-    ''' <summary>The text of the receipt the CUPS "Receipt" printer makes of this test's store, once it lands in ~/PDF.</summary>
-    Private Shared Function PrintedReceipt(ByVal dFrom As Date) As String
-        Dim sDir As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
-        For n As Integer = 1 To 150
-            If Directory.Exists(sDir) Then
-                For Each sPdf As String In Directory.GetFiles(sDir, "*.pdf").Where(Function(p) File.GetLastWriteTime(p) >= dFrom.AddSeconds(-1))
-                    Dim p As Process = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & sPdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-                    Dim sText As String = p.StandardOutput.ReadToEnd()
-                    p.WaitForExit()
-                    If sText.Contains([Global].sgCompanyName) Then Return sText
-                Next
-            End If
-            Threading.Thread.Sleep(200)
-        Next
-        Return ""
-    End Function
-
     Private Shared Sub ReceiptPrinter()
         Exec("INSERT INTO PrinterSetting(ComputerName,PrintType,PrinterName,[Language],Copy) VALUES('POS1','Receipt','Receipt','English','1')")
     End Sub
@@ -166,8 +100,9 @@ Public Class PaymentTests
         Assert.Equal(56.8, CDbl(Header()("Change")), 6)
         Assert.Equal(43.2, CDbl(Header()("Total")), 6)
         Assert.Equal("Paid", Query("SELECT Status FROM OrderDetail").Rows(0)(0))
-        Assert.Equal(iBefore + 1, DrawerRecord().Length)
-        Assert.EndsWith("Out32 port 0x378: 1B 70", DrawerRecord().Last())
+        Dim aRecord As String() = DrawerRecord()
+        Assert.Equal(iBefore + 1, aRecord.Length)
+        Assert.EndsWith("Out32 port 0x378: 1B 70", aRecord.Last())
     End Sub
 
     <Fact>
@@ -337,8 +272,9 @@ Public Class PaymentTests
         Exec("INSERT INTO CashDrawerSetting VALUES('POS1','LPT','STAR','Y')")
         Dim iBefore As Integer = DrawerRecord().Length
         [Global].OpenCashDrawer()
-        Assert.Equal(iBefore + 1, DrawerRecord().Length)
-        Assert.EndsWith("Out32 port 0x378: 07", DrawerRecord().Last())
+        Dim aRecord As String() = DrawerRecord()
+        Assert.Equal(iBefore + 1, aRecord.Length)
+        Assert.EndsWith("Out32 port 0x378: 07", aRecord.Last())
     End Sub
 
     <Fact>

@@ -9,43 +9,12 @@ Imports System.Reflection
 Public Class ReceiptFooterTests
 
     Public Sub New()
-        Dim sDir As String = Path.Combine(Path.GetTempPath(), "CalteRioTest" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(sDir)
-        [Global].con = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source= " & sDir & "\CalteRioDB.mdb"
-        [Global].OleDBCon = Activator.CreateInstance(GetType([Global]).GetField("OleDBCon").FieldType, [Global].con)
+        Dim sDir As String = NewDatabase()
         [Global].sgWSName = "POS1"
         [Global].Language = "English"
         [Global].sgCompanyName = "Footer Co " & sDir.Substring(sDir.Length - 6)
         [Global].sgAddress = "1 Main St"
     End Sub
-
-    Private Shared Function Query(ByVal sql As String, ByVal ParamArray values() As Object) As DataTable
-        Dim asm As Assembly = GetType([Global]).Assembly
-        Dim oCmd As Object = Activator.CreateInstance(asm.GetType("System.Data.OleDb.OleDbCommand"), sql, [Global].OleDBCon)
-        For Each v As Object In values
-            oCmd.Parameters.AddWithValue("?", v)
-        Next
-        Dim dt As New DataTable
-        Activator.CreateInstance(asm.GetType("System.Data.OleDb.OleDbDataAdapter"), oCmd).Fill(dt)
-        Return dt
-    End Function
-
-    ''' <summary>The text of the newest PDF in ~/PDF that holds this test's store name.</summary>
-    Private Shared Function PrintedReceipt(ByVal dFrom As Date) As String
-        Dim sDir As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
-        For n As Integer = 1 To 150
-            If Directory.Exists(sDir) Then
-                For Each sPdf As String In Directory.GetFiles(sDir, "*.pdf").Where(Function(p) File.GetLastWriteTime(p) >= dFrom.AddSeconds(-1))
-                    Dim p As Process = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & sPdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-                    Dim sText As String = p.StandardOutput.ReadToEnd()
-                    p.WaitForExit()
-                    If sText.Contains([Global].sgCompanyName) Then Return sText
-                Next
-            End If
-            Threading.Thread.Sleep(200)
-        Next
-        Return ""
-    End Function
 
     <Fact>
     Public Sub FooterFilePrintsUnderTheTicketReceipt()
@@ -61,7 +30,7 @@ Public Class ReceiptFooterTests
             Dim f As New frmOrderDetail(order)
             f.Show()
             Dim dFrom As Date = Now
-            CType(f.Controls.Find("btnPrint", True)(0), Button).PerformClick()
+            Ctl(f, "btnPrint").PerformClick()
             Assert.Matches("Total\s+40\.00[\s\S]*Thank\s+you\s+Come\s+again", PrintedReceipt(dFrom))
         Finally
             If sKept Is Nothing Then File.Delete(sFooter) Else File.WriteAllText(sFooter, sKept)

@@ -12,13 +12,10 @@ Imports CrystalDecisions.Windows.Forms
 ''' </summary>
 Public Class ReportTests
     Implements IDisposable
-    Private ReadOnly sDir As String = Path.Combine(Path.GetTempPath(), "CalteRioTest" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly sDir As String = NewDatabase()
     Private ReadOnly aForm As New List(Of Form)
 
     Public Sub New()
-        Directory.CreateDirectory(sDir)
-        [Global].con = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source= " & sDir & "\CalteRioDB.mdb"
-        [Global].OleDBCon = Activator.CreateInstance(GetType([Global]).GetField("OleDBCon").FieldType, [Global].con)
         [Global].Language = "English"
         Exec("UPDATE Store SET Name='Hair Co',Street='1 Main St',City='Springfield',State='IL',ZipCode='62701'")
         Exec("INSERT INTO Employee(Name,FirstName,LastName,Passwd) VALUES('Bo Ko','Bo','Ko','2')")
@@ -71,19 +68,6 @@ Public Class ReportTests
         Next
         [Global].OleDBCon.Close()
         Directory.Delete(sDir, True)
-    End Sub
-
-    Private Shared Sub Exec(ByVal sql As String, ByVal ParamArray values() As Object)
-        Dim oCmd As Object = Activator.CreateInstance(GetType([Global]).Assembly.GetType("System.Data.OleDb.OleDbCommand"), sql, [Global].OleDBCon)
-        For Each v As Object In values
-            oCmd.Parameters.AddWithValue("?", v)
-        Next
-        [Global].OleDBCon.Open()
-        Try
-            oCmd.ExecuteNonQuery()
-        Finally
-            [Global].OleDBCon.Close()
-        End Try
     End Sub
 
     ''' <summary>The form shown, its Load run.</summary>

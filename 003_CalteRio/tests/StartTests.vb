@@ -22,10 +22,7 @@ Public Class StartTests
                 File.Copy(sFile, Path.Combine(sTo, Path.GetFileName(sFile)))
             Next
         Next
-        Dim sDir As String = Path.Combine(Path.GetTempPath(), "CalteRioTest" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(sDir)
-        [Global].con = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source= " & sDir & "\CalteRioDB.mdb"
-        [Global].OleDBCon = Activator.CreateInstance(GetType([Global]).GetField("OleDBCon").FieldType, [Global].con)
+        NewDatabase()
         [Global].Language = "English"
     End Sub
 
@@ -34,22 +31,6 @@ Public Class StartTests
         For Each sDir As String In sMade
             Directory.Delete(sDir, True)
         Next
-    End Sub
-
-    Private Shared Function Ctl(ByVal f As Form, ByVal sName As String) As Object
-        Return f.Controls.Find(sName, True)(0)
-    End Function
-
-    ''' <summary>Once a form of that type is shown (a dialog too), runs act on it from a timer.</summary>
-    Private Shared Sub OnShown(ByVal sType As String, ByVal act As Action(Of Form))
-        Dim t As New Timer With {.Interval = 50}
-        AddHandler t.Tick, Sub()
-                               Dim f As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType().Name = sType And x.Visible)
-                               If f Is Nothing Then Exit Sub
-                               t.Stop()
-                               act(f)
-                           End Sub
-        t.Start()
     End Sub
 
     <Fact>
@@ -78,13 +59,7 @@ Public Class StartTests
 
     <Fact>
     Public Sub PasswordLetsTheDemoUserInAndTellsWhyOthersAreNot()
-        Dim oCmd As Object = Activator.CreateInstance(GetType([Global]).Assembly.GetType("System.Data.OleDb.OleDbCommand"),
-            "INSERT INTO Employee(Name,Passwd,bConfig,bReport) VALUES('Ann Lee','2',?,?)", [Global].OleDBCon)
-        oCmd.Parameters.AddWithValue("?", False)
-        oCmd.Parameters.AddWithValue("?", True)
-        [Global].OleDBCon.Open()
-        oCmd.ExecuteNonQuery()
-        [Global].OleDBCon.Close()
+        Exec("INSERT INTO Employee(Name,Passwd,bConfig,bReport) VALUES('Ann Lee','2',?,?)", False, True)
 
         Dim f As New frmPassword("Manage")
         f.Show()

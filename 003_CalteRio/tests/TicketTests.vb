@@ -18,10 +18,7 @@ Public Class TicketTests
     ''' <summary>Seven service categories (Haircut with thirteen cuts), one of products, seven
     ''' stylists, a customer, two discounts; service tax 10%, sales tax 8%.</summary>
     Public Sub New()
-        Dim sDir As String = Path.Combine(Path.GetTempPath(), "CalteRioTest" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(sDir)
-        [Global].con = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source= " & sDir & "\CalteRioDB.mdb"
-        [Global].OleDBCon = Activator.CreateInstance(GetType([Global]).GetField("OleDBCon").FieldType, [Global].con)
+        NewDatabase()
         [Global].Language = "English"
         [Global].sgWSName = "POS1"
         [Global].sgEmployeeName = ""
@@ -52,25 +49,9 @@ Public Class TicketTests
         Next
     End Sub
 
-    Private Shared Function Query(ByVal sql As String, ByVal ParamArray values() As Object) As DataTable
-        Dim asm As Assembly = GetType([Global]).Assembly
-        Dim oCmd As Object = Activator.CreateInstance(asm.GetType("System.Data.OleDb.OleDbCommand"), sql, [Global].OleDBCon)
-        For Each v As Object In values
-            oCmd.Parameters.AddWithValue("?", v)
-        Next
-        Dim dt As New DataTable
-        Activator.CreateInstance(asm.GetType("System.Data.OleDb.OleDbDataAdapter"), oCmd).Fill(dt)
-        Return dt
-    End Function
-
     Private Shared Function Ctl(ByVal f As Form, ByVal sName As String) As Control
         Return f.Controls.Find(sName, True)(0)
     End Function
-
-    ''' <summary>Raises the control's protected On... method, as a click or key does.</summary>
-    Private Shared Sub Raise(ByVal c As Control, ByVal sMethod As String, ByVal e As EventArgs)
-        c.GetType().GetMethod(sMethod, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, New Type() {e.GetType()}, Nothing).Invoke(c, New Object() {e})
-    End Sub
 
     Private Shared Sub Click(ByVal f As Form, ByVal sName As String)
         Raise(Ctl(f, sName), "OnClick", EventArgs.Empty)
@@ -357,10 +338,7 @@ Public Class TicketTests
         Next
         Assert.NotNull(sFile)
         Threading.Thread.Sleep(500)
-        Dim p As Process = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & sFile & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-        Dim sText As String = p.StandardOutput.ReadToEnd()
-        p.WaitForExit()
-        Return sText
+        Return PdfText(sFile)
     End Function
 
     <Fact>
