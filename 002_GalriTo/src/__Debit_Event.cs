@@ -1,8 +1,12 @@
 namespace GalriTo
 {
+    using System.Runtime.InteropServices;
+
     /// <summary>
-    /// Each event is an add_/remove_ pair matching C# event accessors.
+    /// Each event is an add_/remove_ pair matching C# event accessors. The runtime hands each call
+    /// to __Debit_EventProvider, which advises a sink on the control's connection point.
     /// </summary>
+    [ComEventInterface(typeof(__Debit), typeof(__Debit_EventProvider))]
     public interface __Debit_Event
     {
         void add_Click(__Debit_ClickEventHandler handler);

@@ -1,8 +1,12 @@
 namespace GalriTo
 {
+    using System.Runtime.InteropServices;
+
     /// <summary>
-    /// Each event is an add_/remove_ pair matching C# event accessors.
+    /// Each event is an add_/remove_ pair matching C# event accessors. The runtime hands each call
+    /// to __Gift_EventProvider, which advises a sink on the control's connection point.
     /// </summary>
+    [ComEventInterface(typeof(__Gift), typeof(__Gift_EventProvider))]
     public interface __Gift_Event
     {
         void add_Resize(__Gift_ResizeEventHandler handler);

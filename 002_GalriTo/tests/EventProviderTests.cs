@@ -87,6 +87,48 @@ namespace GalriTo.Tests
         }
 
         [Fact]
+        public void GiftHandlersRunUntilRemoved()
+        {
+            ConnectionPointContainer control = new ConnectionPointContainer(typeof(__Gift));
+            __Gift_Event events = control.Events<__Gift_Event>();
+            int clicked = 0, downs = 0;
+            __Gift_ClickEventHandler onClick = () => clicked++;
+            events.add_Click(onClick);
+            events.add_KeyDown((ref short keyCode, ref short shift) => { downs++; keyCode = 0; });
+            short key = 65, s = 0;
+
+            control.Fire<__Gift>(sink => { sink.Click(); sink.KeyDown(ref key, ref s); });
+            events.remove_Click(onClick);
+            control.Fire<__Gift>(sink => sink.Click());
+
+            Assert.Equal(1, clicked);
+            Assert.Equal(1, downs);
+            Assert.Equal(0, key);
+        }
+
+        [Fact]
+        public void DebitHandlersRunUntilRemoved()
+        {
+            ConnectionPointContainer control = new ConnectionPointContainer(typeof(__Debit));
+            __Debit_Event events = control.Events<__Debit_Event>();
+            int clicked = 0, downs = 0;
+            __Debit_KeyDownEventHandler onKeyDown = (ref short keyCode, ref short shift) => { downs++; keyCode = 0; };
+            events.add_KeyDown(onKeyDown);
+            events.add_Click(() => clicked++);
+            short key = 65, s = 0;
+
+            control.Fire<__Debit>(sink => sink.KeyDown(ref key, ref s));
+            events.remove_KeyDown(onKeyDown);
+            short again = 66;
+            control.Fire<__Debit>(sink => { sink.KeyDown(ref again, ref s); sink.Click(); });
+
+            Assert.Equal(1, downs);
+            Assert.Equal(0, key);
+            Assert.Equal(66, again);
+            Assert.Equal(1, clicked);
+        }
+
+        [Fact]
         public void RefArgumentsAHandlerChangesComeBackToTheEngine()
         {
             ConnectionPointContainer control = new ConnectionPointContainer(typeof(__Check));
