@@ -224,10 +224,10 @@ Public Class frmMain
         timBackupTimer.Stop()
 
         'Previously, the date was cleared out when the backups had been manually stopped by the user.
-        'Now that has been changed to a check of the DayOfYear.  If they match up, it has backed
+        'Now that has been changed to a check of the date.  If they match up, it has backed
         'up already.  If not, then either one was manually batched or the application has been
         'turned off and on.  It should back up in that case.
-        If datLastBackupDate.DayOfYear = Now.DayOfYear Then
+        If datLastBackupDate.Date = Now.Date Then
             timBackupTimer.Start()
             Exit Sub
         End If
@@ -341,6 +341,8 @@ Public Class frmMain
             'Create a new instance of the frmBackup dialog
             'so that we can show how far along the progress is.
             Dim frmBackup As New frmBackupNotice
+            Dim fsSrc As IO.FileStream = Nothing
+            Dim fsDest As IO.FileStream = Nothing
 
             'Perform the file copy process.
             Try
@@ -355,7 +357,6 @@ Public Class frmMain
                 'Create a FileInfo object for the source file.
                 Dim fiSrc As New FileInfo(Me.strSrcFile)
                 'Create a stream to the source file and open it.
-                Dim fsSrc As IO.FileStream
 
                 ' OpenRead shares the file for reading, so the lock test above is the only check
                 ' that no one is writing to it.
@@ -385,7 +386,6 @@ Public Class frmMain
 
 
                 'Create a stream to the destination file and open it.
-                Dim fsDest As IO.FileStream
                 ' File.Create opens the new file for writing right away.
                 fsDest = IO.File.Create(strDestFile) '.Create() automatically opens the stream.
 
@@ -426,6 +426,8 @@ Public Class frmMain
                 'seem to have these problems.
                 frmBackup.Close()
             Catch ex As Exception
+                If fsDest IsNot Nothing Then fsDest.Close()
+                If fsSrc IsNot Nothing Then fsSrc.Close()
                 'Unload the Backup In Progress dialog.
                 'It seems a little dodgy that we do it this way instead of putting
                 'the window into a separate thread and passing messages back and forth.
@@ -466,7 +468,7 @@ Public Class frmMain
             'off backups will turn this bolean flag back to false so that the program will
             'back up again today.
             fBackedUp = True
-            ' This sets the guard that the DayOfYear check at the top of this handler reads on
+            ' This sets the guard that the date check at the top of this handler reads on
             ' every later tick today.
             datLastBackupDate = Now
 
@@ -524,21 +526,27 @@ Public Class frmMain
             Dim datTester As Date = CDate(strDate)
         Catch ex As Exception
             'We need the time in a different format.
-            'Just drop it here.  Notify the user and let
-            'them type in the correct format.
-            MessageBox.Show("The time you entered is incorrect.  Please make sure it is in the format of ##:##.", "Incorrect Date Format!", MessageBoxButtons.OK)
+            'Just drop it here.  The user is notified when
+            'leaving the box and can type in the correct format.
             tbBackupTime.Focus()
             Exit Sub
         End Try
 
         'Compare it.  If it is different, push the new time.
-        If strDate <> datBackupTime.ToShortDateString Then
+        If strDate <> datBackupTime.ToShortTimeString Then
             ' CDate of a time-only string gives that time on the minimum date. Only its TimeOfDay
             ' is used later.
             BackupTime = CDate(strDate)
 
             'Post our change in the log.
             clsLog.NewLogEntry(Now, "Backup time changed.")
+        End If
+    End Sub
+
+    Private Sub tbBackupTime_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbBackupTime.Leave
+        If fLoadingSettings = True Then Exit Sub
+        If Not IsDate(tbBackupTime.Text & " " & cbAmPm.SelectedItem) Then
+            MessageBox.Show("The time you entered is incorrect.  Please make sure it is in the format of ##:##.", "Incorrect Date Format!", MessageBoxButtons.OK)
         End If
     End Sub
 
@@ -556,7 +564,7 @@ Public Class frmMain
         Dim strDate As String = tbBackupTime.Text & " " & cbAmPm.SelectedItem
 
         'Compare it.  If it is different, push the new time.
-        If strDate <> datBackupTime.ToShortDateString Then
+        If IsDate(strDate) AndAlso strDate <> datBackupTime.ToShortDateString Then
             ' Unlike the text box handler, this writes no log entry.
             BackupTime = CDate(strDate)
         End If

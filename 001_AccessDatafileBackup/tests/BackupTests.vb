@@ -173,6 +173,9 @@ Public Class BackupTests
         Assert.Contains("-- Backup time changed.", Log())
 
         Ctl(Of TextBox)("tbBackupTime").Text = "half past"
+        Ctl(Of ComboBox)("cbAmPm").SelectedItem = "AM"
+        Assert.Empty(Answered)
+        Handler("tbBackupTime_Leave", EventArgs.Empty)
         AssertAnswered("Incorrect Date Format!")
         Assert.Equal("11:30:00 PM", Reg.GetValue("BackupTime"))
     End Sub
