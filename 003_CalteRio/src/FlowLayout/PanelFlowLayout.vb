@@ -35,8 +35,8 @@ Partial Public Class PanelFlowLayout
         If myLayoutStyle = FlowLayout.LayoutStyle.FlowLayout Then
             Dim rowH As Integer = 0 ' We need explicitly intialize the variables.
             Dim colW As Integer = 0
-            ' These running maxima cover every control so far and are never reset when a new row
-            ' starts.
+            ' The width maximum covers every control so far; the height maximum covers the
+            ' current row and is reset when a new row starts.
             Dim rowHShouldIncrease As Integer = 0
             Dim colWShouldIncrease As Integer = 0
             ' The outer width of the panel is the limit for each row.
@@ -53,7 +53,8 @@ Partial Public Class PanelFlowLayout
                 If colW + ctrl.Width + colWShouldIncrease >= maxAllowedWidth Then
                     ' Write multiline ifthen-else-endif block. The one-line version 
                     ' is not good in this case.
-                    rowH += ctrl.Height
+                    rowH += rowHShouldIncrease
+                    rowHShouldIncrease = 0
                     ' Example: with a width of 300 and controls 100 wide, 0+100+100 stays under
                     ' 300 but 100+100+100 reaches it, so each row holds two.
                     colW = 0
