@@ -101,8 +101,9 @@ Public Class PaymentTests
         Assert.Equal(43.2, CDbl(Header()("Total")), 6)
         Assert.Equal("Paid", Query("SELECT Status FROM OrderDetail").Rows(0)(0))
         Dim aRecord As String() = DrawerRecord()
-        Assert.Equal(iBefore + 1, aRecord.Length)
-        Assert.EndsWith("Out32 port 0x378: 1B 70", aRecord.Last())
+        Assert.Equal(iBefore + 5, aRecord.Length)
+        Assert.Equal({"1B", "70", "00", "19", "FA"}, aRecord.Skip(iBefore).Select(Function(s) s.Substring(s.Length - 2)))
+        Assert.EndsWith("Out32 port 0x378: FA", aRecord.Last())
     End Sub
 
     <Fact>

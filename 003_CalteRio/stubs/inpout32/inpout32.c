@@ -1,17 +1,16 @@
 /* Stand-in for inpout32.dll, the Windows port-I/O library through which the program opens a cash
-   drawer on the parallel port; there is no port or drawer here. The program declares
-   Out32(port As Short, value As String) and sends the drawer kick as text, so each call arrives as a
-   port number and a C string (which ends at the kick's first zero byte). Every write is appended as
-   one line "<date time> Out32 port 0x378: 1B 70" (the bytes in hex) to inpout32.log beside this
-   library, which the build puts beside the program. Mono loads it for inpout32.dll through the
-   dllmap in CalteRio.exe.config. */
+   drawer on the parallel port; there is no port or drawer here. Out32(port, value) writes one byte,
+   and the program sends the drawer kick one character per call. Every write is appended as one line
+   "<date time> Out32 port 0x378: 1B" (the byte in hex) to inpout32.log beside this library, which
+   the build puts beside the program. Mono loads it for inpout32.dll through the dllmap in
+   CalteRio.exe.config. */
 #define _GNU_SOURCE
 #include <dlfcn.h>
 #include <stdio.h>
 #include <string.h>
 #include <time.h>
 
-void Out32(short port, const char *value)
+void Out32(short port, short value)
 {
     Dl_info info;
     char path[4096] = "inpout32.log";
@@ -24,9 +23,6 @@ void Out32(short port, const char *value)
     char stamp[32];
     time_t now = time(NULL);
     strftime(stamp, sizeof stamp, "%Y-%m-%d %H:%M:%S", localtime(&now));
-    fprintf(f, "%s Out32 port 0x%X:", stamp, (unsigned short)port);
-    for (const unsigned char *p = (const unsigned char *)value; p && *p; p++)
-        fprintf(f, " %02X", *p);
-    fputc('\n', f);
+    fprintf(f, "%s Out32 port 0x%X: %02X\n", stamp, (unsigned short)port, (unsigned char)value);
     fclose(f);
 }
