@@ -38,6 +38,9 @@ Public Class TextPrint
         strText = Text
         PrinterSettings.PrinterName = pName
         MySplitLine = strText.Split(Chr(13))
+        HeaderFontSize = 12
+        HeaderFontName = "Times New Roman"
+        headerFont = New Font(HeaderFontName, HeaderFontSize, FontStyle.Regular, GraphicsUnit.Point)
     End Sub
 
     Public Sub New(ByVal pOrder As cOrderHeader, ByVal pDetail As ArrayList, ByVal pTableName As String)
@@ -119,8 +122,9 @@ Public Class TextPrint
 
     Protected Overrides Sub OnPrintPage(ByVal e As System.Drawing.Printing.PrintPageEventArgs)
         MyBase.OnPrintPage(e)
-        ' The body always starts at y 0 and HasMorePages is never set, so a job prints one page.
+        ' The body starts at y 0 on every page, and goes on to the next page while text remains.
         PrintWord(e, 0)
+        e.HasMorePages = varStart > 0 Or varChar > 0
     End Sub
     Public Sub PrintHeader(ByVal e As System.Drawing.Printing.PrintPageEventArgs)
         Dim LineHeight As Single
@@ -142,8 +146,8 @@ Public Class TextPrint
                 Dim imgSize As SizeF = New SizeF(100 * img.Width / img.HorizontalResolution, 100 * img.Height / img.VerticalResolution)
 
                 e.Graphics.DrawImage(img, ((e.Graphics.VisibleClipBounds.Width - imgSize.Width) / 2) - 10, 0)
-                ' The next line moves down by the bitmap's pixel height.
-                ddim += img.Height
+                ' The next line moves down by the logo's height in hundredths of an inch.
+                ddim += CInt(imgSize.Height)
                 img.Dispose()
             Catch
             End Try
@@ -238,7 +242,7 @@ Public Class TextPrint
             ReDim rectQueue(1)
             LineCount = 0
             'Get the text of one line minus the formatting tags
-            If Trim(Len(MySplitLine(lineIndex))) = 1 Then
+            If MySplitLine(lineIndex) = VB.vbLf Then
                 ReDim LineColArray(3, 1)
                 LineColArray(0, 0) = ""
                 LineColArray(1, 0) = 0
@@ -312,15 +316,23 @@ Public Class TextPrint
                     ReDim rectQueue(1)
                     varLeft = e.PageBounds.Left
                     ymin += varFont.Height
-                    ' Stops this line's characters when less than one font height remains above
-                    ' the bottom margin. The outer loop still goes on to the next lines.
+                    ' Stops printing when less than one font height remains above the bottom
+                    ' margin; OnPrintPage resumes at this line and character on the next page.
                     If e.MarginBounds.Bottom - ymin < varFont.Height Then
-                        Exit For
+                        varStart = lineIndex
+                        varChar = _charsUsed + 1
+                        Return
                     End If
                 End If
             Next
+            varChar = 0
             ymin += varFont.Height
+            If lineIndex < MySplitLine.GetUpperBound(0) AndAlso e.MarginBounds.Bottom - ymin < varFont.Height Then
+                varStart = lineIndex + 1
+                Return
+            End If
         Next
+        varStart = 0
     End Sub
 
     ''' <summary>
