@@ -27,6 +27,7 @@ Public Sub LogFile(ByVal s As String)
         Dim Account As String = ""
         Dim sWindows As String = ""
         Dim sDir As New DirectoryInfo(strPath)
+        sDir.Create()
         Dim sFirst As System.Security.Principal.IdentityReference = sDir.GetAccessControl.GetOwner(GetType(System.Security.Principal.NTAccount))
 
 
@@ -82,7 +83,16 @@ Public Sub LogFile(ByVal s As String)
         Exit Sub
 L1:
         strErr = "LogFile - " & Err.Number & " " & Err.Description
+        CloseWriter(oWrite)
 
+    End Sub
+
+    Private Sub CloseWriter(ByVal w As StreamWriter)
+        If w Is Nothing Then Return
+        Try
+            w.Close()
+        Catch
+        End Try
     End Sub
 
     Public Sub AddDirectorySecurity(ByVal FileName As String, ByVal Account As String, _
@@ -122,7 +132,7 @@ L1:
         Dim strExePath = Application.ExecutablePath
         Dim iPos As Integer = 0
         Dim i As Integer = 0
-        iPos = InStr(1, strExePath, ".")
+        iPos = InStrRev(strExePath, ".")
         For i = 0 To strExePath.Length
             Select Case strExePath.Substring(iPos - 1, 1)
                 Case "\"
