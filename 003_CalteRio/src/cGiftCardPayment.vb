@@ -33,8 +33,9 @@ Public Class cGiftCardPayment
         ' OLE DB parameters are matched by position to the ? marks, not by name, so they must be
         ' added in query order.
         cmd.Parameters.AddWithValue("@f1", If(sCardId, ""))
-        Dim RW As OleDbDataReader = cmd.ExecuteReader
+        Dim RW As OleDbDataReader
         Try
+            RW = cmd.ExecuteReader
 
             ' Amounts are summed per tender, so several payments of one type add up. A tender name
             ' not listed here adds nothing.
@@ -71,7 +72,7 @@ Public Class cGiftCardPayment
                             GetPayment.dCheck += RW("f3")
                         End If
                     Case "Coupon"
-                        If RW("Amt") Is DBNull.Value = False Then
+                        If RW("f3") Is DBNull.Value = False Then
                             GetPayment.dCoupon += RW("f3")
                         End If
                     Case "VIP"
@@ -89,8 +90,8 @@ Public Class cGiftCardPayment
         OleDBCon.Open()
         cmd = New OleDbCommand(sSQL, OleDBCon)
         cmd.Parameters.AddWithValue("@CardId", If(sCardId, ""))
-        RW = cmd.ExecuteReader
         Try
+            RW = cmd.ExecuteReader
 
 
             ' Only the first matching card row is read. With no match, dChange stays 0 and
