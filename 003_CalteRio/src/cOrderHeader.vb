@@ -241,6 +241,7 @@ Public Class cOrderHeader
         sSQL = "SELECT * FROM OrderHeader WHERE OrderDate=? AND OrderId=?"
 
         OleDBCon.Open()
+        Try
         cmd = New OleDbCommand(sSQL, OleDBCon)
         ' Positional OLE DB parameters must stay in the order of the ? marks, date first and id
         ' second.
@@ -248,7 +249,6 @@ Public Class cOrderHeader
         cmd.Parameters.AddWithValue("@OrderId", iOrderId)
         Dim RW As OleDbDataReader
         RW = cmd.ExecuteReader
-        Try
 
             ' Only non-null columns overwrite fields. With no matching row, the object keeps what
             ' it had.
