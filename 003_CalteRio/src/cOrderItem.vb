@@ -370,11 +370,11 @@ Public Class cOrderItem
         For Each s As String In arSplit
             sTmp1 &= " " & s
             If sTmp1.Length > 28 Then
-                toRecallList = toRecallList & sTmp1 & vbCrLf & Space(5)
+                toRecallList = toRecallList & " " & s & vbCrLf & Space(5)
+                sTmp1 = ""
             Else
-                toRecallList &= sTmp1
+                toRecallList &= " " & s
             End If
-            sTmp1 = ""
         Next
         toRecallList = Trim(toRecallList)
     End Function
