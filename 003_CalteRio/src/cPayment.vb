@@ -32,15 +32,15 @@ Public Class cPayment
         Dim sPayType As String
 
         sSQL = "SELECT * FROM Payment WHERE OrderId=? AND OrderDate=?"
-        OleDBCon.Open()
-        cmd = New OleDbCommand(sSQL, OleDBCon)
-        ' OleDb binds "?" placeholders by position, not name, so OrderId must be added before
-        ' OrderDate.
-        cmd.Parameters.AddWithValue("@OrderId", iOrderId)
-        cmd.Parameters.AddWithValue("@OrderDate", sOrderDate)
         Dim dr As OleDbDataReader
-        dr = cmd.ExecuteReader()
         Try
+            OleDBCon.Open()
+            cmd = New OleDbCommand(sSQL, OleDBCon)
+            ' OleDb binds "?" placeholders by position, not name, so OrderId must be added before
+            ' OrderDate.
+            cmd.Parameters.AddWithValue("@OrderId", iOrderId)
+            cmd.Parameters.AddWithValue("@OrderDate", sOrderDate)
+            dr = cmd.ExecuteReader()
             While dr.Read
                 ' Appending "" turns a DBNull PayType into an empty string, which matches no Case,
                 ' so that row is skipped.
@@ -106,12 +106,12 @@ Public Class cPayment
         End Try
 
         sSQL = "SELECT * FROM OrderHeader WHERE OrderId=? AND OrderDate=?"
-        OleDBCon.Open()
-        cmd = New OleDbCommand(sSQL, OleDBCon)
-        cmd.Parameters.AddWithValue("@OrderId", iOrderId)
-        cmd.Parameters.AddWithValue("@OrderDate", sOrderDate)
-        dr = cmd.ExecuteReader()
         Try
+            OleDBCon.Open()
+            cmd = New OleDbCommand(sSQL, OleDBCon)
+            cmd.Parameters.AddWithValue("@OrderId", iOrderId)
+            cmd.Parameters.AddWithValue("@OrderDate", sOrderDate)
+            dr = cmd.ExecuteReader()
             ' Only the first header row is read. With no row, change, tips, discount and charge
             ' stay 0 and sPayStatus stays Nothing.
             If dr.Read Then
@@ -128,7 +128,7 @@ Public Class cPayment
                 If Not dr("Charge") Is DBNull.Value Then
                     oPayment.dCharge = Math.Round(CDbl(dr("Charge")), 2)
                 End If
-                oPayment.sPayStatus = dr("PayStatus")
+                oPayment.sPayStatus = dr("PayStatus") & ""
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
