@@ -88,9 +88,8 @@ Public Class frmCategory
                 ' An empty colour name is replaced with LightBlue, the same default used by
                 ' ClearInput and a grid click.
                 If cboColor.SelectedColor.Name = "" Then cboColor.SelectedColor = Color.LightBlue
-                ' The grid row index is used as the row index of the dataset table, which relies
-                ' on the grid showing that table in its loaded order.
-                iCategoryId = ds.Tables("Category").Rows(dgrCategory.CurrentRowIndex).Item("CategoryId")
+                ' The id is read from the current grid row, so it follows the order the grid shows.
+                iCategoryId = dgrCategory.Item(dgrCategory.CurrentRowIndex, 0)
                 sSQL = "UPDATE Category SET English=?,Chinese=?,f1=?,"
                 sSQL = sSQL & "f4=? WHERE CategoryId = ?"
 
@@ -176,6 +175,8 @@ Public Class frmCategory
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            OleDBCon.Close()
         End Try
 
     End Sub
@@ -401,6 +402,8 @@ Public Class frmCategory
             OleDBCon.Close()
         Catch myEx As Exception
             MessageBox.Show(myEx.Message, "Data base error")
+        Finally
+            OleDBCon.Close()
         End Try
     End Function
 
