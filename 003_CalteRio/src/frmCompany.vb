@@ -16,6 +16,7 @@ Public Class frmCompany
         Dim dTimeHHMMAPm() As String
         Dim tString As String
         OleDBCon.Open()
+        Try
         Dim ocmd As New OleDbCommand("SELECT * FROM store", OleDBCon)
         Dim rs As OleDbDataReader
         rs = ocmd.ExecuteReader
@@ -49,7 +50,9 @@ Public Class frmCompany
             End If
             DAPM.Text = dTimeHHMMAPm(1)
         End If
-        OleDBCon.Close()
+        Finally
+            OleDBCon.Close()
+        End Try
     End Sub
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
