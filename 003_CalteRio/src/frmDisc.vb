@@ -148,6 +148,8 @@ Public Class frmDisc
         If Pg = 0 Then
             btnDiscNext.Visible = False
             btnDiscPreview.Visible = False
+        Else
+            btnDiscPreview.Visible = True
         End If
 
         If Pg < iDiscPages - 1 Then
