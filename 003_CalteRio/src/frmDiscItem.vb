@@ -64,8 +64,10 @@ Public Class frmDiscItem
     ' populate all itemG's charge
     Private Sub PopulateDiscount()
         OleDBCon.Open()
+        Dim dataReader As OleDb.OleDbDataReader = Nothing
+        Try
         cmd = New OleDb.OleDbCommand("SELECT * FROM DiscCharge WHERE Type LIKE 'Disc%'", OleDBCon)
-        Dim dataReader As OleDb.OleDbDataReader = cmd.ExecuteReader()
+        dataReader = cmd.ExecuteReader()
         If dataReader.HasRows = True Then
             Me.grpDiscount.Visible = True
             Me.btnDiscNext.Visible = True
@@ -73,9 +75,9 @@ Public Class frmDiscItem
             Do While dataReader.Read()
                 curDisc = New cDiscCharge
                 With curDisc
-                    .Type = CStr(dataReader("Type")) & ""
-                    .English = CStr(dataReader("English")) & ""
-                    .Chinese = CStr(dataReader("Chinese")) & ""
+                    .Type = dataReader("Type").ToString()
+                    .English = dataReader("English").ToString()
+                    .Chinese = dataReader("Chinese").ToString()
                     ' A null Amt or AmtPC leaves that property at its default.
                     If dataReader("Amt") IsNot DBNull.Value Then
                         .Amt = CDec(dataReader("Amt"))
@@ -96,7 +98,10 @@ Public Class frmDiscItem
             Return
         End If
 
-        OleDBCon.Close()
+        Finally
+            If dataReader IsNot Nothing Then dataReader.Close()
+            OleDBCon.Close()
+        End Try
 
         iTotalDisc = DiscLst.Count
         ' This rounds the page count up: 24 discounts make 1 page and 25 make 2.
@@ -147,6 +152,8 @@ Public Class frmDiscItem
         If (Pg = 0) Then
             btnDiscNext.Visible = False
             btnDiscPreview.Visible = False
+        Else
+            btnDiscPreview.Visible = True
         End If
 
         If (Pg < (iDiscPages - 1)) Then
