@@ -1,5 +1,6 @@
 Public Class frmDiscSetting
     Private bNew As Boolean = False
+    Private bSaved As Boolean = False
     Private sType As String
     Private Sub frmDiscSetting_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The panel is centred on the form and raised by 20 pixels.
@@ -24,6 +25,8 @@ Public Class frmDiscSetting
             da.Fill(ds, sTableName)
             OleDBCon.Close()
         Catch ex As Exception
+            OleDBCon.Close()
+            If ds IsNot Nothing AndAlso Not ds.Tables.Contains(sTableName) Then ds.Tables.Add(sTableName)
             MessageBox.Show(ex.Message, "Data base error")
         End Try
     End Sub
@@ -123,17 +126,19 @@ Public Class frmDiscSetting
         Try
             OleDBCon.Open()
             cmd = New OleDb.OleDbCommand(sSQL, OleDBCon)
-            cmd.Parameters.AddWithValue("?", Trim(txtEnglishDesc.Text))
+            cmd.Parameters.AddWithValue("?", Trim(txtEnglishDesc.Text.Replace("(", "").Replace(")", "")))
             Dim rdrX As OleDb.OleDbDataReader
             rdrX = cmd.ExecuteReader
             If rdrX.Read Then
-                ' On a database error the message is shown and the result stays False.
+                ' On a database error the message is shown and the result is True.
                 chkDuplicate = True
             Else
                 chkDuplicate = False
             End If
             OleDBCon.Close()
         Catch ex As Exception
+            OleDBCon.Close()
+            chkDuplicate = True
             MessageBox.Show(ex.Message, "Data base error")
         End Try
     End Function
@@ -242,7 +247,7 @@ Public Class frmDiscSetting
         Try
             Dim xRow As DataRow
             Dim lDiscId As Integer
-            xRow = ds.Tables("Disc").Rows(dgrDisc.CurrentRowIndex)
+            xRow = ds.Tables("Disc").DefaultView(dgrDisc.CurrentRowIndex).Row
             lDiscId = Integer.Parse(xRow("DiscChargeId").ToString())
             sSQL = "Delete from DiscCharge where DiscChargeId=" & lDiscId
             OleDBCon.Open()
@@ -252,7 +257,7 @@ Public Class frmDiscSetting
             iRowCnt = dgrDisc.CurrentRowIndex
             ' The row is also removed from the local table so the grid updates without another
             ' query.
-            ds.Tables("Disc").Rows.RemoveAt(iRowCnt)
+            ds.Tables("Disc").Rows.Remove(xRow)
         Catch ex As Exception
             MessageBox.Show("Database error on deleting disc setting")
         Finally
@@ -289,21 +294,17 @@ Public Class frmDiscSetting
 
         Try
             Dim iDiscId As Integer
+            Dim sOldEnglish As String = ""
             If ValidateData() = False Then Exit Sub
-            ' An edit is a delete followed by a fresh insert. The old row goes first so that
-            ' keeping the same description does not trip the duplicate check, and the saved record
-            ' gets a new id.
+            ' An edit is a fresh insert followed by a delete of the old row, so the saved record
+            ' gets a new id. Keeping the same description does not trip the duplicate check.
             If bNew = False Then
-                iDiscId = Integer.Parse(ds.Tables("Disc").Rows(dgrDisc.CurrentRowIndex)("DiscChargeId").ToString)
-                sSQL = "DELETE FROM DiscCharge WHERE DiscChargeId = " & iDiscId
-                OleDBCon.Open()
-                cmd = New OleDb.OleDbCommand(sSQL, OleDBCon)
-                cmd.ExecuteNonQuery()
-                OleDBCon.Close()
+                iDiscId = Integer.Parse(ds.Tables("Disc").DefaultView(dgrDisc.CurrentRowIndex)("DiscChargeId").ToString)
+                sOldEnglish = ds.Tables("Disc").DefaultView(dgrDisc.CurrentRowIndex)("English").ToString
             End If
             ' The check runs on the trimmed English text against percentage and amount discounts
             ' only.
-            If chkDuplicate() = True Then
+            If (bNew OrElse String.Compare(Trim(txtEnglishDesc.Text.Replace("(", "").Replace(")", "")), Trim(sOldEnglish), True) <> 0) AndAlso chkDuplicate() = True Then
                 If Language = "Chinese" Then
                     MsgBox("英文描述已被使用", MsgBoxStyle.Information)
 
@@ -316,8 +317,17 @@ Public Class frmDiscSetting
                 Exit Sub
             End If
             Save_New()
+            If bNew = False AndAlso bSaved Then
+                sSQL = "DELETE FROM DiscCharge WHERE DiscChargeId = " & iDiscId
+                OleDBCon.Open()
+                cmd = New OleDb.OleDbCommand(sSQL, OleDBCon)
+                cmd.ExecuteNonQuery()
+                OleDBCon.Close()
+                Refresh_Disc(1, txtEnglishDesc.Text)
+            End If
             txtEnglishDesc.Focus()
         Catch ex As Exception
+            OleDBCon.Close()
             MsgBox(ex.ToString, MsgBoxStyle.Exclamation, Me.Text)
         End Try
         ClearInput()
@@ -334,6 +344,7 @@ Public Class frmDiscSetting
     End Sub
     Private Sub AddNew_Disc()
         Try
+            bSaved = False
             Dim iID As Integer, rdrX As OleDb.OleDbDataReader, dPc As Double
             ' The new id is the highest DiscChargeId of the whole table plus one, whatever its
             ' Type: with 17 as the highest, this row gets 18. An empty table starts at 1.
@@ -363,7 +374,9 @@ Public Class frmDiscSetting
             cmd.Parameters.AddWithValue("?", Me.txtChineseDesc.Text.ToString)
             cmd.ExecuteNonQuery()
             OleDBCon.Close()
+            bSaved = True
         Catch ex As Exception
+            OleDBCon.Close()
             MsgBox(ex.Message)
         End Try
     End Sub

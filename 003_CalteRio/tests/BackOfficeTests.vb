@@ -168,6 +168,12 @@ Public Class BackOfficeTests
         Ctl(f, "txtDiscountPC").Text = "15"
         Ctl(f, "btnSave").PerformClick()
         Assert.Equal({"Disc|Coupon|5|0", "DiscPc|Senior|0|0.15"}, Rows("SELECT Type,English,Amt,AmtPc FROM DiscCharge ORDER BY English"))
+        ' An edit to a description already used is refused and keeps the edited discount.
+        ClickRow(Ctl(f, "dgrDisc"), 1)
+        Ctl(f, "txtEnglishDesc").Text = "Coupon"
+        Answer(DialogResult.OK)
+        Ctl(f, "btnSave").PerformClick()
+        Assert.Equal({"Disc|Coupon|5|0", "DiscPc|Senior|0|0.15"}, Rows("SELECT Type,English,Amt,AmtPc FROM DiscCharge ORDER BY English"))
         ClickRow(Ctl(f, "dgrDisc"), 0)
         Answer(DialogResult.Yes)
         Ctl(f, "btnDelete").PerformClick()
