@@ -78,10 +78,12 @@ Public Class frmEditMenu
             End If
 
             ' The price is read from a "($" ... ")" suffix in the displayed-language text, so that
-            ' text must carry the same suffix btnAdd_Click writes.
+            ' text must carry the same suffix btnAdd_Click writes. A "DISC:" line (frmDiscItem)
+            ' carries the line discount, which is not part of Price, so it is priced 0.
             iDotIndex = sModifierText.IndexOf("($")
-            If iDotIndex <> -1 Then
-                sPriceText = sModifierText.Substring(iDotIndex + 1)
+            dblPrice = 0
+            If iDotIndex <> -1 AndAlso InStr(sModifierText, "DISC:") = 0 Then
+                sPriceText = sModifierText.Substring(iDotIndex + 2)
                 iCloseBracket = sPriceText.IndexOf(")")
                 dblPrice = CDbl(sPriceText.Substring(0, iCloseBracket))
             End If
@@ -149,18 +151,17 @@ Public Class frmEditMenu
             End If
         Next
         With cItem
-            ' When a discount is present, the discount fields are cleared and Price and Amt keep
-            ' their old values.
+            ' When a discount is present, the discount fields are cleared before Price and Amt are
+            ' set.
             If cItem.DiscAmt > 0 Then
                 .DiscChinese = ""
                 .DiscEnglish = ""
                 .DiscAmt = 0
                 .DiscMO = 0
                 .DiscPC = 0
-            Else
-                .Price = dblPrice
-                .Amt = dblPrice * .Qty
             End If
+            .Price = dblPrice
+            .Amt = dblPrice * .Qty
 
             .English = sEng
             .Chinese = sChi
@@ -200,7 +201,7 @@ Public Class frmEditMenu
         If Trim(txtEnglish.Text) = "" Then Exit Sub
         ' Blank Chinese text falls back to the English text, and a blank price falls back to zero.
         If Trim(txtChinese.Text) = "" Then txtChinese.Text = txtEnglish.Text
-        If Trim(txtPrice.Text) = "" Then txtPrice.Text = "0.00"
+        If Trim(txtPrice.Text) = "" Or Trim(txtPrice.Text) = "." Then txtPrice.Text = "0.00"
 
         Dim sModifierText As String = ""
         Dim cIt As New cEditedModifier

@@ -388,6 +388,25 @@ Public Class TicketTests
     End Sub
 
     <Fact>
+    Public Sub AModifierAddedToADiscountedLineIsPriced()
+        Dim f As frmNewOrder = NewTicket(0)
+        AddCuts(f, 1)
+        SelectLine(f, 0)
+        Answer(Pin, Press("btnDiscItem"), ClickText("10% Off"))
+        Click(f, "btnDisc")
+        SelectLine(f, 0)
+        Answer(Sub(m)
+                   Ctl(m, "txtEnglish").Text = "Color"
+                   Ctl(m, "txtPrice").Text = "2.00"
+                   Click(m, "btnFinish")
+               End Sub, Press("btnFinish"))
+        Click(f, "btnEdit")
+        Click(f, "btnEdit")
+        Click(f, "btnSave")
+        Assert.Equal({"13", "13", "0"}, {"Price", "Amt", "DiscAmt"}.Select(Function(c) CStr(Details(1)(0)(c))))
+    End Sub
+
+    <Fact>
     Public Sub HiddenPriceAndOpenItemAndBarcodeAddOrChangeLines()
         Dim f As frmNewOrder = NewTicket(0)
         AddCuts(f, 2)
