@@ -51,6 +51,7 @@ Public Class frmFindClient
             da.SelectCommand = cmd
             da.Fill(dsCustomers, "Customers")
         Catch ex As Exception
+            MsgBox("The customer search could not be completed." + vbCrLf + ex.Message, vbExclamation, "Find Customer")
         Finally
             ' The shared connection is closed whether or not the fill succeeds.
             OleDBCon.Close()
@@ -171,6 +172,8 @@ Public Class frmFindClient
         ' draw column header text
         font = New System.Drawing.Font("Arial", 8.0F, System.Drawing.FontStyle.Bold)
         e.Graphics.DrawString(e.Header.Text, font, System.Drawing.Brushes.White, e.Bounds, strFormat)
+        font.Dispose()
+        strFormat.Dispose()
 
     End Sub
 #End Region
@@ -193,6 +196,8 @@ Public Class frmFindClient
                 If iResponse = MsgBoxResult.Yes Then    ' User chose Yes.
                     sSQL = "DELETE FROM Customers WHERE CustomerID=" & iCustID
                     ExecuteNonQuery(sSQL)
+                    iCustID = 0
+                    sTel = ""
 
                     FindCustomer()
 
