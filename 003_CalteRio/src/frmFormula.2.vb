@@ -21,9 +21,9 @@ Partial Public Class frmFormula
 #End Region
     Private Sub Delete_Facial()
         Try
-            ' The grid's current row index is used as the table row position, so both must stay in
-            ' the same order.
-            Dim dR As DataRow = ds.Tables("FacialFormula").Rows(dgrFacial.CurrentRowIndex)
+            ' The row is taken from the grid's current item, so it matches the shown order even
+            ' after the grid is sorted.
+            Dim dR As DataRow = CType(Me.BindingContext(dgrFacial.DataSource, dgrFacial.DataMember).Current, DataRowView).Row
             Dim lID As Integer = CInt(dR.Item("ID"))
             sSQL = "Delete from FacialFormula where ID=" & lID
             OleDBCon.Open()
@@ -31,7 +31,7 @@ Partial Public Class frmFormula
             cmd.ExecuteNonQuery()
             Dim i As Integer = dgrFacial.CurrentRowIndex
             ' The row leaves the list only after the database delete succeeds.
-            ds.Tables("FacialFormula").Rows.RemoveAt(i)
+            ds.Tables("FacialFormula").Rows.Remove(dR)
         Catch ex As Exception
             MessageBox.Show("Database error on deleting disc setting")
         Finally
