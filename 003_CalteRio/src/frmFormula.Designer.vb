@@ -295,7 +295,7 @@ Partial Public Class frmFormula
         '
         Me.txtComments.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtComments.Location = New System.Drawing.Point(103, 327)
-        Me.txtComments.MaxLength = 28
+        Me.txtComments.MaxLength = 255
         Me.txtComments.Multiline = True
         Me.txtComments.Name = "txtComments"
         Me.txtComments.Size = New System.Drawing.Size(838, 76)
@@ -902,7 +902,7 @@ Partial Public Class frmFormula
         '
         Me.cboFacialHair.AutoCompleteCustomSource.AddRange(New String() {"Select", "Normal", "Hyper", "Other"})
         Me.cboFacialHair.FormattingEnabled = True
-        Me.cboFacialHair.Items.AddRange(New Object() {"", "Normal/Comb", "Sensitive", "Dry", "Mature", "Couperose", "Oily", "Acne"})
+        Me.cboFacialHair.Items.AddRange(New Object() {"", "Normal", "Hyper", "Other"})
         Me.cboFacialHair.Location = New System.Drawing.Point(183, 203)
         Me.cboFacialHair.Name = "cboFacialHair"
         Me.cboFacialHair.Size = New System.Drawing.Size(266, 21)
@@ -962,7 +962,7 @@ Partial Public Class frmFormula
         '
         Me.txtNotes.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtNotes.Location = New System.Drawing.Point(183, 263)
-        Me.txtNotes.MaxLength = 28
+        Me.txtNotes.MaxLength = 255
         Me.txtNotes.Multiline = True
         Me.txtNotes.Name = "txtNotes"
         Me.txtNotes.Size = New System.Drawing.Size(610, 96)
