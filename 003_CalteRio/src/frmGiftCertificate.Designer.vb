@@ -929,7 +929,7 @@ Partial Class frmGiftCertificate
         '
         Me.txtAmtReceive.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtAmtReceive.Location = New System.Drawing.Point(352, 208)
-        Me.txtAmtReceive.MaxLength = 4
+        Me.txtAmtReceive.MaxLength = 32767
         Me.txtAmtReceive.Name = "txtAmtReceive"
         Me.txtAmtReceive.Size = New System.Drawing.Size(240, 29)
         Me.txtAmtReceive.TabIndex = 238
