@@ -56,16 +56,16 @@ Public Class frmGiftCertificate
             cmd.Parameters.AddWithValue("@CardId", Trim(txtMSR.Text))
             Dim dr As OleDbDataReader = cmd.ExecuteReader()
             If dr.Read Then
-                ' A row with a blank f1 is handled like a missing card: bNew is True and the
-                ' balance shows 0.00.
+                ' A row with a blank f1 shows the new-card message, but keeps its stored balance
+                ' and is updated in place.
                 If dr("f1") & "" = "" Then
-                    bNew = True
+                    bNew = False
                     If Language = "Chinese" Then
                         lblMsg.Text = "建新的禮物卡"
                     Else
                         lblMsg.Text = "Create a new giftcard"
                     End If
-                    txtTotAmt.Text = "0.00"
+                    txtTotAmt.Text = String.Format("{0:f2}", If(dr("Balance") & "" <> "", Double.Parse(dr("Balance") & ""), 0.0))
                 Else
                     bNew = False
                     If Language = "Chinese" Then
