@@ -198,6 +198,8 @@ Public Class frmGiftDisc
             Me.btnDiscNext.Visible = False
 
             Me.btnDiscPreview.Visible = False
+        Else
+            Me.btnDiscPreview.Visible = True
         End If
         ' Next is shown only while a later page exists.
         If Pg < iDiscPages - 1 Then
