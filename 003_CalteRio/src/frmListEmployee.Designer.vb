@@ -239,7 +239,7 @@ Partial Class frmListEmployee
         Me.btnEmployeeDown.Image = CType(resources.GetObject("btnEmployeeDown.Image"), System.Drawing.Image)
         Me.btnEmployeeDown.ImageAlign = System.Drawing.ContentAlignment.TopCenter
         Me.btnEmployeeDown.ImageSize = New System.Drawing.Size(64, 64)
-        Me.btnEmployeeDown.Location = New System.Drawing.Point(490, 338)
+        Me.btnEmployeeDown.Location = New System.Drawing.Point(490, 428)
         Me.btnEmployeeDown.Name = "btnEmployeeDown"
         Me.btnEmployeeDown.Size = New System.Drawing.Size(80, 80)
         Me.btnEmployeeDown.TabIndex = 208
