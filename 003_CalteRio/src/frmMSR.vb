@@ -32,6 +32,7 @@ Public Class frmMSR
             da.SelectCommand = cmd
             da.Fill(dsVIP, "VIP")
         Catch ex As Exception
+            dsVIP = New DataSet
             MessageBox.Show(ex.Message, "DataBase error")
         End Try
         OleDBCon.Close()
@@ -117,6 +118,7 @@ Public Class frmMSR
         If Trim(txtVIPNo.Text) = "" Then Exit Sub
         sSQL = "SELECT * FROM VIP WHERE VIPNo = '" & SqlText(Trim(txtVIPNo.Text)) & "' "
         FillTables(sSQL)
+        If dsVIP.Tables("VIP") Is Nothing Then Exit Sub
         Dim count As Integer
         count = dsVIP.Tables("VIP").Rows.Count
         If count > 0 Then
@@ -167,7 +169,7 @@ Public Class frmMSR
 
     Private Sub txtName_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtName.TextChanged
         If txtName.TextLength > 13 Then
-            txtName.Text = txtName.Text.Substring(0, 12)
+            txtName.Text = txtName.Text.Substring(0, 13)
         End If
     End Sub
 
