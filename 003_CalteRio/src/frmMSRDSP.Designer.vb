@@ -231,7 +231,7 @@ Partial Class frmMSRDSP
         '
         Me.txtPayAmt.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtPayAmt.Location = New System.Drawing.Point(112, 49)
-        Me.txtPayAmt.MaxLength = 3
+        Me.txtPayAmt.MaxLength = 32767
         Me.txtPayAmt.Name = "txtPayAmt"
         Me.txtPayAmt.Size = New System.Drawing.Size(232, 22)
         Me.txtPayAmt.TabIndex = 238
