@@ -2,12 +2,14 @@ Public Class frmMSRDSP
     Dim VIP As New cVIP
     Dim dsVIP As New DataSet
     Dim bNew As Boolean
+    Dim sReqAmt As String
     Public Shared sAction, sMSR, sPayAmt As String
 
     Sub New(ByVal sPayAmt)
         MyBase.New()
         InitializeComponent()
         txtPayAmt.Text = sPayAmt
+        sReqAmt = txtPayAmt.Text
     End Sub
 
     Private Sub frmMSRDSP_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -34,6 +36,7 @@ Public Class frmMSRDSP
                 txtBalance.Text = String.Format("{0:f2}", Double.Parse(NullToZero(oReader(0))))
                 ' Caps the payment at the card's balance, e.g. balance 50.00 and pay 80 gives pay
                 ' 50.00.
+                txtPayAmt.Text = sReqAmt
                 If Val(txtBalance.Text) < Val(txtPayAmt.Text) Then
                     txtPayAmt.Text = txtBalance.Text
                 End If
@@ -75,6 +78,7 @@ Public Class frmMSRDSP
         If Trim(txtVIPNo.Text) = "" Then Exit Sub
         Dim sSql As String = "SELECT * FROM VIP WHERE VIPNo = ? "
         Call FillTables(sSql, Trim(txtVIPNo.Text))
+        If dsVIP.Tables("VIP") Is Nothing Then Exit Sub
         iDataCount = dsVIP.Tables("VIP").Rows.Count
         ' A fresh object for each lookup means myVIP never keeps an earlier member's fields. When
         ' the member is not found it becomes Nothing.
