@@ -315,9 +315,9 @@ Public Class frmMSRManage
 
         Try
 
-            ' The grid row index is used directly as the DataTable row index, so this relies on
-            ' the grid showing the table rows in their stored order.
-            drTemp = [Global].ds.Tables("Customers").Rows(dgrMSR.CurrentRowIndex)
+            ' The grid row index is read through the table's default view, which follows the
+            ' order the grid shows the rows in.
+            drTemp = [Global].ds.Tables("Customers").DefaultView(dgrMSR.CurrentRowIndex).Row
             sCustNo = (drTemp("PhoneNumber"))
             [Global].sSQL = "DELETE FROM GiftCard " & _
                           " WHERE PhoneNumber=?"
@@ -326,7 +326,7 @@ Public Class frmMSRManage
             [Global].cmd.Parameters.AddWithValue("?", sCustNo)
             [Global].cmd.ExecuteNonQuery()
 
-            iIndex = dgrMSR.CurrentRowIndex
+            iIndex = [Global].ds.Tables("Customers").Rows.IndexOf(drTemp)
             ' Only GiftCard rows are deleted in the database. The customer row leaves the
             ' in-memory table only, and RemoveAt leaves no Deleted row for an adapter to send
             ' back. This runs only if the delete command succeeded.
