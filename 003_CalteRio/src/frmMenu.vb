@@ -13,6 +13,7 @@ Partial Public Class frmMenu
        Dim cID, menuID As Integer
 
        Dim ControlKey As Boolean = False
+       Dim bDuplicate As Boolean
 
 	Public Sub New()
 		MyBase.New()
@@ -108,6 +109,7 @@ Partial Public Class frmMenu
 		txtCode.Text = ""
 		txtEnglish.Text = ""
 		txtChinese.Text = ""
+		txtPrice.Text = ""
 
            ' New or cleared entries default to taxable.
            ChkTax.Checked = True
@@ -125,6 +127,7 @@ Partial Public Class frmMenu
 			txtCode.Text = .Item("Code") & ""
 			txtEnglish.Text = .Item("English") & ""
 			txtChinese.Text = .Item("Chinese") & ""
+			txtPrice.Text = .Item("Price") & ""
 
                If LTrim(.Item("Tax") & "") = "Y" Then
                    ChkTax.Checked = True
@@ -324,9 +327,11 @@ Partial Public Class frmMenu
            Catch ex As Exception
                MsgBox(ex.ToString, MsgBoxStyle.Exclamation, Me.Text)
            End Try
+           OleDBCon.Close()
+           If bNew AndAlso bDuplicate Then Exit Sub
 
-           ' This runs whether or not the save succeeded, and it resets bNew so the next Save
-           ' inserts.
+           ' Apart from a rejected duplicate, this runs whether or not the save succeeded, and
+           ' it resets bNew so the next Save inserts.
            clearInput()
            grpMenuDetail.Enabled = False
            btnSave.Enabled = False
@@ -336,7 +341,8 @@ Partial Public Class frmMenu
 
            ' Only new items are checked for duplicates. The check uses the category selected in
            ' the grid and the trimmed English text.
-           If ChkDuplicate() Then
+           bDuplicate = ChkDuplicate()
+           If bDuplicate Then
                MessageBox.Show("Duplicate English Item", "Invalid Input", MessageBoxButtons.OK)
                txtEnglish.Focus()
                Exit Sub
@@ -572,7 +578,7 @@ Partial Public Class frmMenu
            Refresh_Menu(cID, "")
 
            Clear_ShowMenu()
-           If dgrMenu.CurrentRowIndex > 0 Then LoadMenuGrid(dgrMenu.CurrentRowIndex)
+           If dgrMenu.CurrentRowIndex >= 0 AndAlso ds.Tables("Menu").Rows.Count > 0 Then LoadMenuGrid(dgrMenu.CurrentRowIndex)
 
 	End Sub
 
