@@ -495,6 +495,7 @@ Public Class frmModifier
                     DelCategory()
                 End If
             Case "Create New Category Modifier", "建立副类别"
+                EnableModifierInput()
                 tabCategory.Enabled = False
                 tabModifier.Enabled = True
                 tabMenu.Enabled = False
@@ -973,6 +974,7 @@ Public Class frmModifier
                 txtModifierChinese.Text = dr("Chinese")
                 txtMInPrice.Text = String.Format("{0:f2}", dr("InPrice"))
                 txtMOutPrice.Text = String.Format("{0:f2}", dr("OutPrice"))
+                chkMTax.Checked = (LTrim(dr("Tax") & "") = "Y")
                 If CBool(dr("LPReceipt")) = True Then
                     chkMReceipt.Checked = True
                 Else
@@ -1128,7 +1130,7 @@ Public Class frmModifier
             sSQL = sSQL & "Chinese='" & txtModifierChinese.Text & "',"
             sSQL = sSQL & "InPrice=" & Val(txtMInPrice.Text) & ","
             sSQL = sSQL & "OutPrice=" & Val(txtMOutPrice.Text) & ","
-            sSQL = sSQL & "Tax='" & YNValue(ChkTax.Checked) & "',"
+            sSQL = sSQL & "Tax='" & YNValue(chkMTax.Checked) & "',"
             sSQL = sSQL & "LPReceipt=" & bValue(chkMReceipt.Checked) & ","
             sSQL = sSQL & "LPFryer=" & bValue(chkMFryer.Checked) & ","
             sSQL = sSQL & "LPChef=" & bValue(chkMChef.Checked) & ","
@@ -1218,16 +1220,16 @@ Public Class frmModifier
                    txtModifierChinese.Text & "'," & _
                    Val(txtMInPrice.Text) & "," & _
                    Val(txtMOutPrice.Text) & "," & _
-                   bValue(chkReceipt.Checked) & "," & _
-                   bValue(chkFryer.Checked) & "," & _
-                   bValue(chkChef.Checked) & "," & _
-                   bValue(chkPackage.Checked) & "," & _
-                   bValue(chkSushi.Checked) & "," & _
-                   bValue(chkWine.Checked) & "," & _
-                   bValue(chkPRT7.Checked) & "," & _
-                   bValue(chkPRT8.Checked) & "," & _
-                   bValue(chkPRT9.Checked) & "," & _
-                   bValue(chkPRT10.Checked) & ")"
+                   bValue(chkMReceipt.Checked) & "," & _
+                   bValue(chkMFryer.Checked) & "," & _
+                   bValue(chkMChef.Checked) & "," & _
+                   bValue(chkMPackage.Checked) & "," & _
+                   bValue(chkMSushi.Checked) & "," & _
+                   bValue(chkMWine.Checked) & "," & _
+                   bValue(chkMPRT7.Checked) & "," & _
+                   bValue(chkMPRT8.Checked) & "," & _
+                   bValue(chkMPRT9.Checked) & "," & _
+                   bValue(chkMPRT10.Checked) & ")"
             OleDBCon.Open()
             cmd = New OleDb.OleDbCommand(sSQL, OleDBCon)
             cmd.ExecuteNonQuery()
