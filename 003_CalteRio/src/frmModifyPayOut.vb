@@ -176,9 +176,9 @@ Public Class frmModifyPayOut
     Private Sub Delete_PayOut()
         Dim dr As DataRow
         Try
-            ' The grid's current row index is used as the row index in the DataTable, so both must
-            ' list rows in the same order.
-            dr = ds.Tables("PayOut").Rows(dgrPayOut.CurrentRowIndex)
+            ' The grid's current row index is used as the row index in the table's default view,
+            ' which is the list the grid shows, in the same order.
+            dr = ds.Tables("PayOut").DefaultView(dgrPayOut.CurrentRowIndex).Row
             Dim Id As Integer = dr.Item("PayId")
             sSQL = "DELETE FROM PayOut WHERE PayId=" & Id
             OleDBCon.Open()
@@ -188,7 +188,7 @@ Public Class frmModifyPayOut
             intDel = dgrPayOut.CurrentRowIndex
             ' The row is removed locally after the database delete, so the grid updates without
             ' reloading the table.
-            ds.Tables("PayOut").Rows.RemoveAt(intDel)
+            ds.Tables("PayOut").Rows.Remove(dr)
         Catch ex As Exception
             MessageBox.Show("Database error on deleting disc setting")
         Finally
@@ -222,7 +222,7 @@ Public Class frmModifyPayOut
             If bNew = True Then
                 Save_New()
             Else
-                iPayId = ds.Tables("PayOut").Rows(dgrPayOut.CurrentRowIndex)("PayId")
+                iPayId = ds.Tables("PayOut").DefaultView(dgrPayOut.CurrentRowIndex)("PayId")
                 ' OleDb binds "?" placeholders by position, not by name, so the parameters below
                 ' must be added in the same order as they appear in this statement.
                 sSQL = "UPDATE PayOut SET PayDate=?,PayTo=?,Description=?,Amount=? WHERE PayId=?"
@@ -242,6 +242,8 @@ Public Class frmModifyPayOut
             txtPayTo.Focus()
         Catch ex As Exception
             MsgBox(ex.ToString, MsgBoxStyle.Exclamation, Text)
+        Finally
+            OleDBCon.Close()
         End Try
 
         ' The fields are cleared, and bNew is reset to True, even when the save failed.
@@ -337,9 +339,13 @@ Public Class frmModifyPayOut
             txtPayTo.Text = myDataGrid.Item(myHitTest.Row, 2)
             If Trim(myDataGrid.Item(myHitTest.Row, 3)) <> "" Then
                 txtAmt.Text = myDataGrid.Item(myHitTest.Row, 3)
+            Else
+                txtAmt.Text = ""
             End If
             If Trim(myDataGrid.Item(myHitTest.Row, 4)) <> "" Then
                 txtDescription.Text = myDataGrid.Item(myHitTest.Row, 4)
+            Else
+                txtDescription.Text = ""
             End If
             ' From here on Save updates the row with this PayId instead of inserting a new one.
             bNew = False
