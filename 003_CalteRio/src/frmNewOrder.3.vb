@@ -38,14 +38,16 @@ Partial Public Class frmNewOrder
 			sPrintString = c.Chinese.Replace(Chr(13) & Chr(10), "|")
 			Dim Chinese() As String = sPrintString.Split("|"c)
 
-			' Lines are paired by index, so the Chinese text must split into at least as many
-			' lines as the English text. A literal "|" in either text also starts a new line.
+			' Lines are paired by index; a Chinese text with fewer lines than the English text is
+			' padded with empty lines. A literal "|" in either text also starts a new line.
+			If Chinese.Length < English.Length Then ReDim Preserve Chinese(English.Length - 1)
 			For j As Integer = 0 To English.Length - 1
 				English(j) = English(j).Trim
-				Chinese(j) = Chinese(j).Trim
+				Chinese(j) = Trim(Chinese(j))
 
 				If j = 0 Then
 
+					If the_font IsNot Nothing Then the_font.Dispose()
 					the_font = New Font("Arial", 15, FontStyle.Bold, GraphicsUnit.Point)
 					' The dashes are drawn at the same y as the item text, so the item prints
 					' struck through.
@@ -85,6 +87,7 @@ Partial Public Class frmNewOrder
 								' identical texts are not printed twice.
 								If Chinese(j) <> English(j) Then
 									ymin += 1
+									If the_font IsNot Nothing Then the_font.Dispose()
 									the_font = New Font("Arial", 13, FontStyle.Regular, GraphicsUnit.Point)
 									sCPrintType = English(j)
 									GetArea(sCPrintType, e)
@@ -102,6 +105,7 @@ Partial Public Class frmNewOrder
 					' the line (0), so only lines with "Discount" after the first character are
 					' skipped. "Discount 10%" prints; "Staff Discount" does not.
 					If English(j).IndexOf("Discount") < 1 Then
+						If the_font IsNot Nothing Then the_font.Dispose()
 						the_font = New Font("Arial", 13, FontStyle.Regular, GraphicsUnit.Point)
 						Select Case sPLanguage
 							Case "Chinese"
@@ -129,6 +133,7 @@ Partial Public Class frmNewOrder
 									e.Graphics.DrawString(sCPrintType, the_font, Brushes.Red, layout_rect, string_format)
 								End If
 								If Chinese(j) <> English(j) Then
+									If the_font IsNot Nothing Then the_font.Dispose()
 									the_font = New Font("Arial", 13, FontStyle.Regular, GraphicsUnit.Point)
 									sCPrintType = English(j)
 									GetArea1(sCPrintType, e)
@@ -260,8 +265,9 @@ Partial Public Class frmNewOrder
 			oPrinterDoc.Print()
 		Catch exp As Exception
 			MessageBox.Show(exp.ToString())
+			Exit Sub
 		Finally
-			' The handler is removed even when Print throws. MarkPrintCheck still runs after a
+			' The handler is removed even when Print throws. MarkPrintCheck is skipped after a
 			' caught print error.
 			RemoveHandler oPrinterDoc.PrintPage, AddressOf ToReceipt
 		End Try
@@ -337,9 +343,10 @@ Partial Public Class frmNewOrder
 			sPrintString = c.Chinese.Replace(Chr(13) & Chr(10), "|")
 			arrayPrint = "|"
 			Chinese = sPrintString.Split(arrayPrint)
+			If Chinese.Length < english.Length Then ReDim Preserve Chinese(english.Length - 1)
 			k = 0
 			For k = 0 To english.Length - 1
-				Chinese(k) = Chinese(k).Trim
+				Chinese(k) = Trim(Chinese(k))
 				english(k) = english(k).Trim
 
 
