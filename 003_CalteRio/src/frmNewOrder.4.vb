@@ -369,9 +369,9 @@ Partial Public Class frmNewOrder
                         ' A scanned item always starts at quantity 1, whatever iOrderQty holds.
                         .Qty = 1
                         .Price = NullToZero(nReader("Price"))
-                        .English = CStr(nReader("English")) & ""
-                        .Chinese = CStr(nReader("Chinese")) & ""
-                        .SaleWithComm = CStr(nReader("EmpCommission")) & ""
+                        .English = nReader("English") & ""
+                        .Chinese = nReader("Chinese") & ""
+                        .SaleWithComm = nReader("EmpCommission") & ""
                         'If an employee is logged on, do sales on behalf of him/her
                         If (Not sgEmployeeName Is Nothing) And sgEmployeeName <> "" Then
                             .Employee = sgEmployeeName
@@ -487,6 +487,9 @@ Partial Public Class frmNewOrder
             End If
         ElseIf Pg = iEmpPages - 1 Then
             btnEmpNext.Visible = False
+            btnEmpPreview.Visible = True
+        Else
+            btnEmpNext.Visible = True
             btnEmpPreview.Visible = True
         End If
 
