@@ -41,6 +41,7 @@ Public Class frmPCChargeConfig
             f.Close()
         Else
             SaveConfigDefault()
+            Load_Config()
         End If
 
     End Sub
