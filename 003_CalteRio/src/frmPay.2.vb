@@ -287,7 +287,7 @@ Partial Public Class frmPay
                 ' index, so it gives the gift card charged by that payment, if any.
                 If lblPay(i).Name = pBtn.Tag Then
                     lblRevc = lblPay(i)
-                    RemovePayGiftCard(txtGift(i).Text, lblPay(i).Text)
+                    RemovePayGiftCard(txtGift(i).Text, Trim(lblPay(i).Text.Substring(lblPay(i).Text.IndexOf("$") + 1)))
                     txtGift(i).Text = ""
                     txtGift(i).Visible = False
                     Exit For
