@@ -168,17 +168,18 @@ Partial Public Class frmPay
 
                 strString = myItem.Chinese.Replace(vbCrLf, "|")
                 strArray = strString.Split("|")
+                If strArray.Length < strArray_Eng.Length Then ReDim Preserve strArray(strArray_Eng.Length - 1)
 
                 j = 0
                 If myItem.Status <> "Void" Then
 
 
-                    ' Runs over the English lines but indexes the Chinese array with the same j,
-                    ' so each item's Chinese text needs at least as many lines as its English
-                    ' text; fewer raises IndexOutOfRangeException.
+                    ' Runs over the English lines but indexes the Chinese array with the same j;
+                    ' a shorter Chinese array was extended above and its missing lines are
+                    ' treated as empty.
                     For j = 0 To strArray_Eng.Length - 1
 
-                        strArray(j) = strArray(j).Trim()
+                        strArray(j) = If(strArray(j), String.Empty).Trim()
                         strArray_Eng(j) = strArray_Eng(j).Trim()
                         If j = 0 Then
 
