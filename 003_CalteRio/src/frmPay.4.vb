@@ -78,6 +78,7 @@ Partial Public Class frmPay
             aCreditCardNum.Add(sCCreditCardNum) ' Add credit card number in the list
             EnterAmt()
         End If
+        frm.Dispose()
         txtPayAmt.Focus()
 
     End Sub
