@@ -861,7 +861,7 @@ Partial Class frmPayGiftCard
         '
         Me.txtPayAmt.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtPayAmt.Location = New System.Drawing.Point(208, 120)
-        Me.txtPayAmt.MaxLength = 3
+        Me.txtPayAmt.MaxLength = 32767
         Me.txtPayAmt.Name = "txtPayAmt"
         Me.txtPayAmt.Size = New System.Drawing.Size(232, 29)
         Me.txtPayAmt.TabIndex = 238
