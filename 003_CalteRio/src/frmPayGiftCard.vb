@@ -89,6 +89,7 @@ Public Class frmPayGiftCard
     End Sub
 
     Private Sub btnDone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDone.Click
+        showInfo()
         sPayAmt = txtPayAmt.Text
         sMSR = txtMSR.Text
         Me.Close()
@@ -114,6 +115,8 @@ Public Class frmPayGiftCard
             OleDBCon.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Data base error")
+        Finally
+            OleDBCon.Close()
         End Try
     End Function
 
@@ -128,6 +131,7 @@ Public Class frmPayGiftCard
             BackSpace(txtMSR)
         Else
             BackSpace(txtPayAmt)
+            If Len(sTmp) > 0 Then sTmp = sTmp.Substring(0, sTmp.Length - 1)
         End If
     End Sub
 
@@ -276,6 +280,8 @@ Public Class frmPayGiftCard
     End Sub
 
     Private Sub txtMSR_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtMSR.TextChanged
+        Panel1.Visible = False
+        btnDone.Visible = False
         If txtMSR.Text <> "" Then
             ' A trailing "?" submits the card the same way as the Enter button, so typing the ?
             ' key on the keypad also runs the card check.
