@@ -58,6 +58,7 @@ Public Class frmPrinterSetting
 
     Private Sub Load_Printer(ByVal strSQL As String)
         OleDBCon.Open()
+        Try
         cmd = New OleDb.OleDbCommand(strSQL, OleDBCon)
         Dim myReader As OleDb.OleDbDataReader = cmd.ExecuteReader()
         While myReader.Read
@@ -69,7 +70,10 @@ Public Class frmPrinterSetting
                     cboOfficePRT.Text = myReader("PrinterName") & ""
             End Select
         End While
-        OleDBCon.Close()
+        myReader.Close()
+        Finally
+            OleDBCon.Close()
+        End Try
     End Sub
 
     Private Sub findPrinter()
@@ -123,7 +127,14 @@ Public Class frmPrinterSetting
                 Exit Sub
             End If
         End If
-        ExecuteNonQuery("DELETE FROM PrinterSetting")
+        OleDBCon.Open()
+        Try
+            cmd = New OleDb.OleDbCommand("DELETE FROM PrinterSetting WHERE ComputerName=?", OleDBCon)
+            cmd.Parameters.AddWithValue("@ComputerName", txtComputerName.Text)
+            cmd.ExecuteNonQuery()
+        Finally
+            OleDBCon.Close()
+        End Try
         For i = 0 To awaystring.Length - 1
             If Trim(txtCopy.Text) = "" Then
                 txtCopy.Text = "0"

@@ -186,6 +186,8 @@ Public Class BackOfficeTests
         Dim sFooter As String = Path.Combine(Application.StartupPath, "ReceiptMsg.text")
         Dim sKept As String = If(File.Exists(sFooter), File.ReadAllText(sFooter), Nothing)
         Try
+            ' Another till on the same database keeps its own rows.
+            Exec("INSERT INTO PrinterSetting(ComputerName,PrintType,PrinterName,[Language],Copy) VALUES('POS2','Receipt','Other','English','0')")
             Dim f As frmPrinterSetting = Shown(Of frmPrinterSetting)()
             Dim cbo As ComboBox = Ctl(f, "cboReceiptPRT")
             cbo.SelectedIndex = cbo.Items.Count - 1
@@ -196,7 +198,7 @@ Public Class BackOfficeTests
             Ctl(f, "btnSave").PerformClick()
             f.Close()
             Dim sPC As String = Environment.GetEnvironmentVariable("COMPUTERNAME") & ""
-            Assert.Equal({sPC & "|Receipt|" & cbo.Text & "|English", sPC & "|Office||"}, Rows("SELECT ComputerName,PrintType,PrinterName,[Language] FROM PrinterSetting ORDER BY PrintType DESC"))
+            Assert.Equal({sPC & "|Receipt|" & cbo.Text & "|English", sPC & "|Office||", "POS2|Receipt|Other|English"}, Rows("SELECT ComputerName,PrintType,PrinterName,[Language] FROM PrinterSetting ORDER BY ComputerName, PrintType DESC"))
             Assert.Equal({sPC & "|USB|EPSON|Y"}, Rows("SELECT * FROM CashDrawerSetting"))
             Assert.Equal(vbCrLf & "Thank you" & vbCrLf & "See you soon", File.ReadAllText(sFooter))
             [Global].GetCashDrawerSetting()
