@@ -170,12 +170,13 @@ Partial Public Class frmQuickInput
             Else
                 txtBarCode.Text = ""
                 txtBarCode.Focus()
+                Exit Sub
             End If
         Catch ex As Exception
             MsgBox("frmOpenFood.btnEnter " & ex.Message)
+            Exit Sub
         Finally
-            ' Runs on a match, a miss and an error, so the connection is closed before the dialog
-            ' closes.
+            ' Runs on a match, a miss and an error, so the connection is always closed.
             OleDBCon.Close()
         End Try
         Close()
