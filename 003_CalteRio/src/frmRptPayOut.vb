@@ -3,6 +3,20 @@ Imports CrystalDecisions.CrystalReports.Engine
 Imports System.Data.OleDb
 
 Public Class frmRptPayOut
+    Private ObjLastReport As ReportDocument
+
+    Private Sub ReleaseReport()
+        If ObjLastReport IsNot Nothing Then
+            ObjLastReport.Close()
+            ObjLastReport.Dispose()
+            ObjLastReport = Nothing
+        End If
+    End Sub
+
+    Private Sub frmRptPayOut_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        Call ReleaseReport()
+    End Sub
+
     Private Sub frmRptPayOut_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         pMain.Left = (Me.Width - pMain.Width) / 2
         pMain.Top = (Me.Height - pMain.Height) / 2
@@ -30,7 +44,7 @@ Public Class frmRptPayOut
         ' The window runs from the From day at the daily start time to one second before that time
         ' on the day after To. With a 06:00 start and both days 1/5, it covers 1/5 06:00 to 1/6
         ' 05:59:59. Date and time are joined and compared as text.
-        sSQL = sSQL & " WHERE PayDate+ ' ' + f1 BETWEEN '" & Trim(DateTimeFrom.Text) & " " & gDailyStartTime & "' AND '" & CDate(Trim(DateTimeTo.Text)).AddDays(1) & " " & CDate(gDailyStartTime).AddSeconds(-1) & "'"
+        sSQL = sSQL & " WHERE PayDate+ ' ' + f1 BETWEEN '" & Trim(DateTimeFrom.Text) & " " & gDailyStartTime & "' AND '" & CDate(Trim(DateTimeTo.Text)).AddDays(1).Add(CDate(gDailyStartTime).TimeOfDay).AddSeconds(-1) & "'"
         Call ExecuteNonQuery(sSQL)
 
         Dim Addr As String = sgCompanyName & vbNewLine & Trim(sgAddress) & vbNewLine & Trim(sgCity) & "," & Trim(sgState) & " " & Trim(sgZip) & vbNewLine
@@ -60,6 +74,8 @@ Public Class frmRptPayOut
         ObjParameterValues.Add(ObjDiscreteParameterValue)
         ObjCrParameterFieldDefinition.ApplyCurrentValues(ObjParameterValues)
         CrystalReportViewer1.ReportSource = ObjReport
+        Call ReleaseReport()
+        ObjLastReport = ObjReport
         CrystalReportViewer1.Refresh()
     End Sub
 
