@@ -114,6 +114,15 @@ Public Class frmRptSales
         Me.Close()
     End Sub
 
+    Private Sub frmRptSales_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        Dim oOldRpt As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(Me.CrystalReportViewer1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        Me.CrystalReportViewer1.ReportSource = Nothing
+        If oOldRpt IsNot Nothing Then
+            oOldRpt.Close()
+            oOldRpt.Dispose()
+        End If
+    End Sub
+
     ''' <summary>
     ''' Must run after InsertItemSale, since the report shows whatever is in T1 at this point.
     ''' </summary>
@@ -160,7 +169,12 @@ Public Class frmRptSales
         crParameterFieldDefinition.ApplyCurrentValues(oParams)
 
 
+        Dim oOldRpt As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(Me.CrystalReportViewer1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
         Me.CrystalReportViewer1.ReportSource = oRpt
+        If oOldRpt IsNot Nothing Then
+            oOldRpt.Close()
+            oOldRpt.Dispose()
+        End If
         CrystalReportViewer1.Refresh()
 
     End Sub
@@ -193,7 +207,7 @@ Public Class frmRptSales
         ' day. With a 06:00 start and both dates 3/1, the window is 3/1 06:00:00 to 3/2 05:59:59.
         ' The bounds are built as text and compared with the joined OrderDate and OrderTime text.
         ' Only rows with f10 null or empty count.
-        sSQL = sSQL & " AND ((f10 is null) or f10='') AND OrderDate+ ' ' + OrderTime BETWEEN '" & sStartDate & " " & gDailyStartTime & "' AND '" & CDate(sEndDate).AddDays(1) & " " & CDate(gDailyStartTime).AddSeconds(-1) & "'"
+        sSQL = sSQL & " AND ((f10 is null) or f10='') AND OrderDate+ ' ' + OrderTime BETWEEN '" & sStartDate & " " & gDailyStartTime & "' AND '" & CDate(sEndDate).AddDays(1).Add(CDate(gDailyStartTime).TimeOfDay).AddSeconds(-1) & "'"
         sSQL = sSQL & " GROUP BY CategoryId, MenuId"
 
         ' btnQty and btnAmt each clear the other flag, so only one ORDER BY is added. init starts
