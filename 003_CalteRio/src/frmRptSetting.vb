@@ -99,9 +99,16 @@ Public Class frmRptSetting
             .Filter = "Icon files (*.gif)|*.gif|All files|*.*"
 
             If .ShowDialog() = DialogResult.OK Then
-                sPictureDir = .FileName
-                PictureBox1.Image = System.Drawing.Image.FromFile(sPictureDir)
-                PictureBox1.Visible = True
+                Try
+                    Dim newImage As System.Drawing.Image = System.Drawing.Image.FromFile(.FileName)
+                    Dim oldImage As System.Drawing.Image = PictureBox1.Image
+                    PictureBox1.Image = newImage
+                    If oldImage IsNot Nothing Then oldImage.Dispose()
+                    sPictureDir = .FileName
+                    PictureBox1.Visible = True
+                Catch ex As Exception
+                    MessageBox.Show(ex.Message, "Loading image error")
+                End Try
             End If
         End With
 
