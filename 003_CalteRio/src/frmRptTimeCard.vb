@@ -50,7 +50,7 @@ Public Class frmRptTimeCard
         ' Window runs from the start date at gDailyStartTime to one second before that time on the
         ' day after the end date, e.g. start 6:00 AM, 1/5 to 1/5 gives 1/5 6:00:00 AM to 1/6
         ' 5:59:59 AM.
-        sSQL = "INSERT INTO TimeCardRpt SELECT * FROM TimeCard WHERE CDate(ClockTime)>=#" & sStartDate & " " & gDailyStartTime & "# " & "AND CDate(ClockTime)<=#" & CStr(CDate(sEndDate).AddDays(1)) & " " & CStr(CDate(gDailyStartTime).AddSeconds(-1)) & "#"
+        sSQL = "INSERT INTO TimeCardRpt SELECT * FROM TimeCard WHERE CDate(ClockTime)>=#" & sStartDate & " " & gDailyStartTime & "# " & "AND CDate(ClockTime)<=#" & CStr(CDate(sEndDate).AddDays(1).Add(CDate(gDailyStartTime).TimeOfDay).AddSeconds(-1)) & "#"
         If cboEmployee.Text <> "All" Then
             ' Doubling quotes keeps names with apostrophes from ending the SQL literal.
             sSQL = sSQL & " AND Name='" & Replace(cboEmployee.Text, "'", "''") & "'"
@@ -83,8 +83,13 @@ Public Class frmRptTimeCard
         PValues.Clear()
         PValues.Add(DValue)
         ParamDef.ApplyCurrentValues(PValues)
+        Dim oldDoc As ReportDocument = TryCast(CrystalReportViewer1.ReportSource, ReportDocument)
         CrystalReportViewer1.ReportSource = rptDoc
         CrystalReportViewer1.Refresh()
+        If oldDoc IsNot Nothing Then
+            oldDoc.Close()
+            oldDoc.Dispose()
+        End If
     End Sub
 
     Private Sub LanguageSwitch()
