@@ -70,6 +70,12 @@ Public Class frmRptVIP
         oParameterValues.Add(oParameterDiscreteValue)
         oParameterField.ApplyCurrentValues(oParameterValues)
 
+        If TypeOf CrystalReportViewer1.ReportSource Is ReportDocument Then
+            Dim oOldRpt As ReportDocument = CType(CrystalReportViewer1.ReportSource, ReportDocument)
+            CrystalReportViewer1.ReportSource = Nothing
+            oOldRpt.Close()
+            oOldRpt.Dispose()
+        End If
         CrystalReportViewer1.ReportSource = oRpt
         CrystalReportViewer1.Refresh()
 
@@ -84,7 +90,7 @@ Public Class frmRptVIP
     Private Sub btnShow_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnShow.Click
         ' Input of only spaces shows all customers.
         If Not Trim(txtVIPNo.Text) = "" Then
-            LoadReport(txtVIPNo.Text, "", "")
+            LoadReport(Trim(txtVIPNo.Text), "", "")
         Else
             LoadReport("", "", "")
         End If
