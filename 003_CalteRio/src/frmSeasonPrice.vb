@@ -63,6 +63,7 @@ Public Class frmSeasonPrice
             Me.Close()
         Catch ex As Exception
             txtAmount.Text = ""
+            sAmt = ""
             txtAmount.Focus()
             lblMessage.Text = "Error.Please reenter amount:"
 
