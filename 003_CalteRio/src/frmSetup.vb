@@ -12,6 +12,7 @@ Public Class frmSetup
     ''' </summary>
     Private dDateUpBound As Date
     Private dDateLowBound As Date
+    Private bClosing As Boolean
 
     Public Sub New()
         MyBase.New()
@@ -74,6 +75,8 @@ Public Class frmSetup
         Next child
     End Sub
     Private Sub Form1_Closing(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+        If bClosing Then Exit Sub
+        bClosing = True
         Me.Close()
     End Sub
     Private Sub MenuItemHandler(ByVal Sender As System.Object, ByVal e As System.EventArgs)
@@ -243,13 +246,13 @@ Public Class frmSetup
         Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
         ExecuteNonQuery("DELETE FROM OrderHeader")
         ExecuteNonQuery("DELETE FROM OrderDetail")
-        ExecuteNonQuery("DELETE FROM Payment WHERE OrderDate")
-        ExecuteNonQuery("DELETE FROM Void WHERE OrderDate")
-        ExecuteNonQuery("DELETE FROM VoidOrder WHERE OrderDate")
-        ExecuteNonQuery("DELETE FROM VoidOrDelete WHERE OrderDate")
-        ExecuteNonQuery("DELETE FROM IncomeTax WHERE OrderDate")
-        ExecuteNonQuery("DELETE FROM ReOpenPayment WHERE OrderDate")
-        ExecuteNonQuery("DELETE FROM TimeCard WHERE ClockTime")
+        ExecuteNonQuery("DELETE FROM Payment")
+        ExecuteNonQuery("DELETE FROM Void")
+        ExecuteNonQuery("DELETE FROM VoidOrder")
+        ExecuteNonQuery("DELETE FROM VoidOrDelete")
+        ExecuteNonQuery("DELETE FROM IncomeTax")
+        ExecuteNonQuery("DELETE FROM ReOpenPayment")
+        ExecuteNonQuery("DELETE FROM TimeCard")
 
         sSQL = "DELETE FROM GiftCard"
         ExecuteNonQuery(sSQL)
