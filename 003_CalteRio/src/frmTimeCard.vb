@@ -56,6 +56,8 @@ Public Class frmTimeCard
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Data base error")
+            If ds Is Nothing Then ds = New DataSet()
+            If Not ds.Tables.Contains(sTableName) Then ds.Tables.Add(sTableName)
         End Try
         ' Runs after the Catch, so the connection is closed on success and on failure.
         OleDBCon.Close()
@@ -176,7 +178,7 @@ Public Class frmTimeCard
         Dim drCur As DataRow
         Dim iTimeCardId As Integer
         Try
-            drCur = ds.Tables("TimeCard").Rows(dgrTimeCard.CurrentRowIndex)
+            drCur = ds.Tables("TimeCard").DefaultView(dgrTimeCard.CurrentRowIndex).Row
             iTimeCardId = drCur("TimeCardID")
             sSQL = "DELETE FROM TimeCard WHERE TimeCardID=" & iTimeCardId
             OleDBCon.Open()
@@ -222,7 +224,7 @@ Public Class frmTimeCard
                 Save_New()
             Else
                 ' An edit updates the record in the grid's current row.
-                iTimeCardId = ds.Tables("TimeCard").Rows(dgrTimeCard.CurrentRowIndex).Item("TimeCardId")
+                iTimeCardId = ds.Tables("TimeCard").DefaultView(dgrTimeCard.CurrentRowIndex).Row.Item("TimeCardId")
                 Dim sHH, sMM As String
                 ' Pads hour and minute to two digits, so the stored ClockTime reads like
                 ' "MM/dd/yyyy 07:05 AM". AddNew does not pad.
@@ -287,6 +289,8 @@ Public Class frmTimeCard
             cboName.Focus()
         Catch ex As Exception
             MsgBox(ex.ToString, MsgBoxStyle.Exclamation, Me.Text)
+        Finally
+            OleDBCon.Close()
         End Try
     End Sub
     Private Sub Save_New()
@@ -409,10 +413,10 @@ Public Class frmTimeCard
                     Dim s11() As String
                     Dim s2() As String
                     txtWorkDate.Value = dt.ToShortDateString
-                    sTimeIn = dt.ToShortTimeString
-                    ' Splits the short time text, such as "9:05 AM", into hour, minute and AM/PM.
-                    ' If the culture's pattern has no designator, s2(1) is out of range. The empty
-                    ' Catch then skips the rest, so bNew and btnSave keep their old state.
+                    sTimeIn = dt.ToString("h:mm tt", System.Globalization.CultureInfo.InvariantCulture)
+                    ' Splits the time text, such as "9:05 AM", into hour, minute and AM/PM.
+                    ' The invariant format always has the designator. On an error the Catch
+                    ' shows it and turns off Save, so a half-filled row is not saved.
                     s11 = sTimeIn.Split(":")
                     txtINHH.Text = s11(0)
                     s2 = s11(1).Split(" ")
@@ -432,7 +436,9 @@ Public Class frmTimeCard
                 bNew = False
                 btnSave.Enabled = True
             End If
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            btnSave.Enabled = False
         End Try
     End Sub
     Private Sub LanguageSwitch()
