@@ -34,6 +34,11 @@ Namespace CrystalDecisions.CrystalReports.Engine
             _dataSource = dataTable
         End Sub
 
+        ' Lets go of the rows, as the engine lets go of the loaded report.
+        Public Sub Close()
+            _dataSource = Nothing
+        End Sub
+
         ' The rows the report shows: those handed to SetDataSource.
         Public ReadOnly Property DataSource() As DataTable
             Get
