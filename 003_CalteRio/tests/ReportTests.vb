@@ -179,6 +179,18 @@ Public Class ReportTests
         Dates(per, #5/1/2024#, #5/1/2024#)
         Click(per, "btnTickets_Click")
         Assert.Equal({"1", "1", "2", "5", "6"}, Rows(per, "Ticket#").OrderBy(Function(s) s).ToArray())
+
+        ' A day that starts at midnight ends at 11:59:59 PM on the same day.
+        Exec("UPDATE Store SET DailyStartTime='12:00:00 AM'")
+        [Global].GetDefault()
+        Click(f, "btnShow_Click")
+        Assert.Equal({"Haircut;3;60", "Color;2;100"}, Rows(f, "f2", "f3", "f4"))
+        Click(per, "btnTickets_Click")
+        Assert.Equal({"1", "1", "2", "5", "6"}, Rows(per, "Ticket#").OrderBy(Function(s) s).ToArray())
+        Dim sum As frmRptDaySum = Open(New frmRptDaySum)
+        Dates(sum, #5/1/2024#, #5/1/2024#)
+        Click(sum, "btnAll_Click")
+        Assert.Equal({"4"}, Rows(sum, "TotOrderNum"))
     End Sub
 
     <Fact>
