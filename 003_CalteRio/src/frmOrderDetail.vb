@@ -352,10 +352,11 @@ Public Class frmOrderDetail
             Dim sDetail1() As String = sDetail.Split("|")
             sDetail = orderItem.Chinese.Replace(vbCrLf, "|")
             Dim sDetail2() As String = sDetail.Split("|")
-            ' The loop runs over the English lines and indexes the Chinese array with the same j,
-            ' so each item's Chinese text needs at least as many lines as its English text.
+            ' The loop runs over the English lines and indexes the Chinese array with the same j;
+            ' a Chinese text with fewer lines is padded with empty lines.
+            If sDetail2.Length < sDetail1.Length Then ReDim Preserve sDetail2(sDetail1.Length - 1)
             For j = 0 To sDetail1.Length - 1
-                sDetail2(j) = sDetail2(j).Trim
+                sDetail2(j) = Trim(sDetail2(j))
                 sDetail1(j) = sDetail1(j).Trim
 
                 If j = 0 Then 'description
