@@ -104,6 +104,9 @@ Partial Public Class frmNewOrder
         ElseIf Pg = iCategoryPages - 1 Then
             btnCategoryNext.Visible = False
             btnCategoryPreview.Visible = True
+        Else
+            btnCategoryNext.Visible = True
+            btnCategoryPreview.Visible = True
         End If
     End Sub
 
@@ -178,6 +181,9 @@ Partial Public Class frmNewOrder
             btnMenuNext.Visible = iMenuPages > 1
         ElseIf Pg = iMenuPages - 1 Then
             btnMenuNext.Visible = False
+            btnMenuPreview.Visible = True
+        Else
+            btnMenuNext.Visible = True
             btnMenuPreview.Visible = True
         End If
     End Sub
