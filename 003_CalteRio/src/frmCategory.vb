@@ -244,6 +244,7 @@ Public Class frmCategory
             da.Fill(ds, sTableName)
 
         Catch myEx As Exception
+            If ds IsNot Nothing AndAlso Not ds.Tables.Contains(sTableName) Then ds.Tables.Add(sTableName)
             MessageBox.Show(myEx.Message, "Data base error")
         End Try
 

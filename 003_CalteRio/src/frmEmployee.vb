@@ -37,6 +37,7 @@ Public Class frmEmployee
             ds = New DataSet
             da.Fill(ds, sTableName)
         Catch ex As Exception
+            If ds IsNot Nothing AndAlso Not ds.Tables.Contains(sTableName) Then ds.Tables.Add(sTableName)
             MessageBox.Show(ex.Message, "Data base error")
         Finally
             OleDBCon.Close()

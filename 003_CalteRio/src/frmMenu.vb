@@ -74,6 +74,7 @@ Partial Public Class frmMenu
                ds = New System.Data.DataSet
                da.Fill(ds, sTableName)
            Catch ex As Exception
+               If ds IsNot Nothing AndAlso Not ds.Tables.Contains(sTableName) Then ds.Tables.Add(sTableName)
                MessageBox.Show(ex.Message, "Data base error")
            End Try
            OleDBCon.Close()

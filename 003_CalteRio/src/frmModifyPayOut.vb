@@ -33,6 +33,7 @@ Public Class frmModifyPayOut
             ds = New DataSet
             da.Fill(ds, sTableName)
         Catch Exp As Exception
+            If ds IsNot Nothing AndAlso Not ds.Tables.Contains(sTableName) Then ds.Tables.Add(sTableName)
             MessageBox.Show(Exp.Message, "Data base error")
         Finally
             OleDBCon.Close()
