@@ -38,6 +38,7 @@ Public Class frmDisc
     End Sub
     Private Sub PopulateDiscount()
         OleDBCon.Open()
+        Try
         cmd = New Data.OleDb.OleDbCommand("SELECT * FROM DiscCharge WHERE Type LIKE 'Disc%'", OleDBCon)
         Dim rd As Data.OleDb.OleDbDataReader = cmd.ExecuteReader()
 
@@ -66,7 +67,9 @@ Public Class frmDisc
             OleDBCon.Close()
             Exit Sub
         End If
-        OleDBCon.Close()
+        Finally
+            OleDBCon.Close()
+        End Try
 
         iTotalDisc = DiscLst.Count
         ' Page count is the ceiling of total over 24, so 24 discounts give 1 page and 25 give 2.

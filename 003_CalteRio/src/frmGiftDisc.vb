@@ -78,6 +78,7 @@ Public Class frmGiftDisc
         sSQL = "SELECT * FROM DiscCharge WHERE Type LIKE 'Disc%'"
 
         OleDBCon.Open()
+        Try
         cmd = New OleDb.OleDbCommand(sSQL, OleDBCon)
         Dim reader As OleDb.OleDbDataReader = cmd.ExecuteReader()
         If reader.HasRows = True Then
@@ -113,7 +114,9 @@ Public Class frmGiftDisc
             OleDBCon.Close()
             Exit Sub
         End If
-        OleDBCon.Close()
+        Finally
+            OleDBCon.Close()
+        End Try
         iTotalDisc = DiscLst.Count
         ' This is a ceiling division: 24 discounts give 1 page and 25 give 2. Zero discounts never
         ' get here because the empty branch exits first.
