@@ -253,8 +253,6 @@ Public Class frmDiscSetting
             OleDBCon.Open()
             cmd = New OleDb.OleDbCommand(sSQL, OleDBCon)
             cmd.ExecuteNonQuery()
-            Dim iRowCnt As Integer
-            iRowCnt = dgrDisc.CurrentRowIndex
             ' The row is also removed from the local table so the grid updates without another
             ' query.
             ds.Tables("Disc").Rows.Remove(xRow)

@@ -185,8 +185,6 @@ Public Class frmModifyPayOut
             OleDBCon.Open()
             cmd = New OleDbCommand(sSQL, OleDBCon)
             cmd.ExecuteNonQuery()
-            Dim intDel As Integer
-            intDel = dgrPayOut.CurrentRowIndex
             ' The row is removed locally after the database delete, so the grid updates without
             ' reloading the table.
             ds.Tables("PayOut").Rows.Remove(dr)
