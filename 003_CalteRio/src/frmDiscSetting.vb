@@ -130,13 +130,13 @@ Public Class frmDiscSetting
             Dim rdrX As OleDb.OleDbDataReader
             rdrX = cmd.ExecuteReader
             If rdrX.Read Then
-                ' On a database error the message is shown and the result is True.
                 chkDuplicate = True
             Else
                 chkDuplicate = False
             End If
             OleDBCon.Close()
         Catch ex As Exception
+            ' On a database error the message is shown and the result is True.
             OleDBCon.Close()
             chkDuplicate = True
             MessageBox.Show(ex.Message, "Data base error")
