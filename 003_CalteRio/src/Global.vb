@@ -79,6 +79,15 @@ Public Module [Global]
         Return CDbl(value)
     End Function
 
+    ''' <summary>
+    ''' The last second of the business days up to sEndDate: one second before the daily start
+    ''' time on the next day, e.g. 5/2/2024 8:59:59 AM for 5/1/2024 and a 9:00 AM start. It is
+    ''' worked out from the whole date and time, so a midnight start gives 11:59:59 PM on sEndDate.
+    ''' </summary>
+    Public Function BusinessDayEnd(ByVal sEndDate As String) As Date
+        Return CDate(sEndDate).AddDays(1).Add(CDate(gDailyStartTime).TimeOfDay).AddSeconds(-1)
+    End Function
+
     Public Function NullToBoolean(ByVal value As Object) As Boolean
         If IsDBNull(value) OrElse value Is Nothing OrElse Trim(value & "") = "" Then Return False
         Return CBool(value)

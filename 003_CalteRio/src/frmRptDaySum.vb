@@ -183,7 +183,7 @@ Public Class frmRptDaySum
         ' so each date covers one business day. With a start time of 6:00 AM and both dates 5/1,
         ' the window is 5/1 6:00:00 AM to 5/2 5:59:59 AM. Every query in this form uses the same
         ' bounds.
-        cmd.Parameters.AddWithValue("@DateTo", CStr(CDate(sEndDate).AddDays(1).Add(CDate(gDailyStartTime).TimeOfDay).AddSeconds(-1)))
+        cmd.Parameters.AddWithValue("@DateTo", CStr(BusinessDayEnd(sEndDate)))
         OleDBCon.Open()
 
         rdr = cmd.ExecuteReader(CommandBehavior.SingleRow)
@@ -217,7 +217,7 @@ Public Class frmRptDaySum
         ' sumGiftCardSold it is added after them, because f2=? follows the BETWEEN there.
         If sPayType <> "Credit" Then cmd.Parameters.AddWithValue("@PayType", sPayType)
         cmd.Parameters.AddWithValue("@DateFrom", sStartDate & " " & gDailyStartTime)
-        cmd.Parameters.AddWithValue("@DateTo", CStr(CDate(sEndDate).AddDays(1).Add(CDate(gDailyStartTime).TimeOfDay).AddSeconds(-1)))
+        cmd.Parameters.AddWithValue("@DateTo", CStr(BusinessDayEnd(sEndDate)))
         OleDBCon.Open()
 
         rdr = cmd.ExecuteReader(CommandBehavior.SingleRow)
@@ -242,7 +242,7 @@ Public Class frmRptDaySum
 
         cmd = New OleDbCommand(sSQL, OleDBCon)
         cmd.Parameters.AddWithValue("@DateFrom", sStartDate & " " & gDailyStartTime)
-        cmd.Parameters.AddWithValue("@DateTo", CStr(CDate(sEndDate).AddDays(1).Add(CDate(gDailyStartTime).TimeOfDay).AddSeconds(-1)))
+        cmd.Parameters.AddWithValue("@DateTo", CStr(BusinessDayEnd(sEndDate)))
         If sPayType <> "" Then cmd.Parameters.AddWithValue("@PayType", sPayType)
         OleDBCon.Open()
 
@@ -262,7 +262,7 @@ Public Class frmRptDaySum
 
         cmd = New OleDbCommand(sSQL, OleDBCon)
         cmd.Parameters.AddWithValue("@DateFrom", sStartDate & " " & gDailyStartTime)
-        cmd.Parameters.AddWithValue("@DateTo", CStr(CDate(sEndDate).AddDays(1).Add(CDate(gDailyStartTime).TimeOfDay).AddSeconds(-1)))
+        cmd.Parameters.AddWithValue("@DateTo", CStr(BusinessDayEnd(sEndDate)))
         OleDBCon.Open()
 
         rdr = cmd.ExecuteReader(CommandBehavior.SingleRow)
@@ -294,7 +294,7 @@ Public Class frmRptDaySum
 
         cmd = New OleDbCommand(sSelect, OleDBCon)
         cmd.Parameters.AddWithValue("@DateFrom", sStartDate & " " & gDailyStartTime)
-        cmd.Parameters.AddWithValue("@DateTo", CStr(CDate(sEndDate).AddDays(1).Add(CDate(gDailyStartTime).TimeOfDay).AddSeconds(-1)))
+        cmd.Parameters.AddWithValue("@DateTo", CStr(BusinessDayEnd(sEndDate)))
         OleDBCon.Open()
 
         rdr = cmd.ExecuteReader(CommandBehavior.SingleRow)
@@ -315,7 +315,7 @@ Public Class frmRptDaySum
 
         cmd = New OleDbCommand(sSelect, OleDBCon)
         cmd.Parameters.AddWithValue("@DateFrom", sStartDate & " " & gDailyStartTime)
-        cmd.Parameters.AddWithValue("@DateTo", CStr(CDate(sEndDate).AddDays(1).Add(CDate(gDailyStartTime).TimeOfDay).AddSeconds(-1)))
+        cmd.Parameters.AddWithValue("@DateTo", CStr(BusinessDayEnd(sEndDate)))
         OleDBCon.Open()
         rdr = cmd.ExecuteReader(CommandBehavior.SingleRow)
 
@@ -403,7 +403,7 @@ Public Class frmRptDaySum
         ' written into the SQL text here rather than passed as parameters.
         sSQL = "INSERT INTO T15(f1,f2) SELECT paytype,COUNT(paytype) FROM payment"
         sSQL &= " WHERE (Paytype='Amex' OR Paytype='Discover' OR Paytype='Master' OR Paytype='Visa')"
-        sSQL &= " AND (OrderDate+ ' ' + OrderTime BETWEEN '" & sStartDate & " " & gDailyStartTime & "' AND '" & CDate(sEndDate).AddDays(1).Add(CDate(gDailyStartTime).TimeOfDay).AddSeconds(-1) & "')"
+        sSQL &= " AND (OrderDate+ ' ' + OrderTime BETWEEN '" & sStartDate & " " & gDailyStartTime & "' AND '" & BusinessDayEnd(sEndDate) & "')"
         sSQL &= " GROUP BY PayType"
 
         ExecuteNonQuery(sSQL)
@@ -445,7 +445,7 @@ Public Class frmRptDaySum
 
         cmd = New OleDbCommand(sSQL, OleDBCon)
         cmd.Parameters.AddWithValue("@DateFrom", sStartDate & " " & gDailyStartTime)
-        cmd.Parameters.AddWithValue("@DateTo", CStr(CDate(sEndDate).AddDays(1).Add(CDate(gDailyStartTime).TimeOfDay).AddSeconds(-1)))
+        cmd.Parameters.AddWithValue("@DateTo", CStr(BusinessDayEnd(sEndDate)))
         OleDBCon.Open()
         rdr = cmd.ExecuteReader(CommandBehavior.SingleRow)
 
@@ -483,7 +483,7 @@ Public Class frmRptDaySum
 
             cmd = New OleDbCommand(sSQL, OleDBCon)
             cmd.Parameters.AddWithValue("@DateFrom", sStartDate & " " & gDailyStartTime)
-            cmd.Parameters.AddWithValue("@DateTo", CStr(CDate(sEndDate).AddDays(1).Add(CDate(gDailyStartTime).TimeOfDay).AddSeconds(-1)))
+            cmd.Parameters.AddWithValue("@DateTo", CStr(BusinessDayEnd(sEndDate)))
             rdr = cmd.ExecuteReader()
 
             If rdr.HasRows Then
@@ -565,7 +565,7 @@ Public Class frmRptDaySum
             OleDBCon.Open()
             cmd = New OleDbCommand(sSQL, OleDBCon)
             cmd.Parameters.AddWithValue("@DateFrom", sStartDate & " " & gDailyStartTime)
-            cmd.Parameters.AddWithValue("@DateTo", CStr(CDate(sEndDate).AddDays(1).Add(CDate(gDailyStartTime).TimeOfDay).AddSeconds(-1)))
+            cmd.Parameters.AddWithValue("@DateTo", CStr(BusinessDayEnd(sEndDate)))
             rdr = cmd.ExecuteReader()
 
             If rdr.HasRows Then

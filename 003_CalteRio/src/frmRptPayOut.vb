@@ -44,7 +44,7 @@ Public Class frmRptPayOut
         ' The window runs from the From day at the daily start time to one second before that time
         ' on the day after To. With a 06:00 start and both days 1/5, it covers 1/5 06:00 to 1/6
         ' 05:59:59. Date and time are joined and compared as text.
-        sSQL = sSQL & " WHERE PayDate+ ' ' + f1 BETWEEN '" & Trim(DateTimeFrom.Text) & " " & gDailyStartTime & "' AND '" & CDate(Trim(DateTimeTo.Text)).AddDays(1).Add(CDate(gDailyStartTime).TimeOfDay).AddSeconds(-1) & "'"
+        sSQL = sSQL & " WHERE PayDate+ ' ' + f1 BETWEEN '" & Trim(DateTimeFrom.Text) & " " & gDailyStartTime & "' AND '" & BusinessDayEnd(Trim(DateTimeTo.Text)) & "'"
         Call ExecuteNonQuery(sSQL)
 
         Dim Addr As String = sgCompanyName & vbNewLine & Trim(sgAddress) & vbNewLine & Trim(sgCity) & "," & Trim(sgState) & " " & Trim(sgZip) & vbNewLine

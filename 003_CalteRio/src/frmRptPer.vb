@@ -276,7 +276,7 @@ Partial Public Class frmRptPer
         ' time on the day after the end date, so a business day that runs past midnight stays in
         ' one report. With a daily start of 4:00 AM and both dates 1/5, rows from 1/5 4:00:00 AM
         ' to 1/6 3:59:59 AM are taken.
-        sSQL = sSQL & " WHERE CDATE(OrderDate+ ' ' + OrderTime) BETWEEN #" & sStartDate & " " & gDailyStartTime & "# AND #" & CDate(sEndDate).AddDays(1).Add(CDate(gDailyStartTime).TimeOfDay).AddSeconds(-1) & "#"
+        sSQL = sSQL & " WHERE CDATE(OrderDate+ ' ' + OrderTime) BETWEEN #" & sStartDate & " " & gDailyStartTime & "# AND #" & BusinessDayEnd(sEndDate) & "#"
 
         If sgServer <> "" Then
             sSQL = sSQL & " AND Employee='" & Replace(sgServer, "'", "''") & "'"
@@ -329,7 +329,7 @@ Partial Public Class frmRptPer
         sSQL = sSQL & " FROM OrderDetail"
         ' Uses the same business-day window as the commission split report, so both reports cover
         ' the same tickets.
-        sSQL = sSQL & " WHERE CDATE(OrderDate+ ' ' + OrderTime) BETWEEN #" & sStartDate & " " & gDailyStartTime & "# AND #" & CDate(sEndDate).AddDays(1).Add(CDate(gDailyStartTime).TimeOfDay).AddSeconds(-1) & "#"
+        sSQL = sSQL & " WHERE CDATE(OrderDate+ ' ' + OrderTime) BETWEEN #" & sStartDate & " " & gDailyStartTime & "# AND #" & BusinessDayEnd(sEndDate) & "#"
 
         If sgServer <> "" Then
             sSQL = sSQL & " AND Employee='" & Replace(sgServer, "'", "''") & "'"

@@ -207,7 +207,7 @@ Public Class frmRptSales
         ' day. With a 06:00 start and both dates 3/1, the window is 3/1 06:00:00 to 3/2 05:59:59.
         ' The bounds are built as text and compared with the joined OrderDate and OrderTime text.
         ' Only rows with f10 null or empty count.
-        sSQL = sSQL & " AND ((f10 is null) or f10='') AND OrderDate+ ' ' + OrderTime BETWEEN '" & sStartDate & " " & gDailyStartTime & "' AND '" & CDate(sEndDate).AddDays(1).Add(CDate(gDailyStartTime).TimeOfDay).AddSeconds(-1) & "'"
+        sSQL = sSQL & " AND ((f10 is null) or f10='') AND OrderDate+ ' ' + OrderTime BETWEEN '" & sStartDate & " " & gDailyStartTime & "' AND '" & BusinessDayEnd(sEndDate) & "'"
         sSQL = sSQL & " GROUP BY CategoryId, MenuId"
 
         ' btnQty and btnAmt each clear the other flag, so only one ORDER BY is added. init starts

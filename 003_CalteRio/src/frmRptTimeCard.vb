@@ -50,7 +50,7 @@ Public Class frmRptTimeCard
         ' Window runs from the start date at gDailyStartTime to one second before that time on the
         ' day after the end date, e.g. start 6:00 AM, 1/5 to 1/5 gives 1/5 6:00:00 AM to 1/6
         ' 5:59:59 AM.
-        sSQL = "INSERT INTO TimeCardRpt SELECT * FROM TimeCard WHERE CDate(ClockTime)>=#" & sStartDate & " " & gDailyStartTime & "# " & "AND CDate(ClockTime)<=#" & CStr(CDate(sEndDate).AddDays(1).Add(CDate(gDailyStartTime).TimeOfDay).AddSeconds(-1)) & "#"
+        sSQL = "INSERT INTO TimeCardRpt SELECT * FROM TimeCard WHERE CDate(ClockTime)>=#" & sStartDate & " " & gDailyStartTime & "# " & "AND CDate(ClockTime)<=#" & CStr(BusinessDayEnd(sEndDate)) & "#"
         If cboEmployee.Text <> "All" Then
             ' Doubling quotes keeps names with apostrophes from ending the SQL literal.
             sSQL = sSQL & " AND Name='" & Replace(cboEmployee.Text, "'", "''") & "'"
