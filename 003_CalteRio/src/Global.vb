@@ -88,6 +88,19 @@ Public Module [Global]
         Return CDate(sEndDate).AddDays(1).Add(CDate(gDailyStartTime).TimeOfDay).AddSeconds(-1)
     End Function
 
+    ''' <summary>
+    ''' Takes the report the viewer shows off it, then closes and disposes it, so report jobs do
+    ''' not pile up as a report screen loads new reports.
+    ''' </summary>
+    Public Sub ReleaseReport(ByVal viewer As CrystalDecisions.Windows.Forms.CrystalReportViewer)
+        Dim oOldRpt As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(viewer.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        viewer.ReportSource = Nothing
+        If oOldRpt IsNot Nothing Then
+            oOldRpt.Close()
+            oOldRpt.Dispose()
+        End If
+    End Sub
+
     Public Function NullToBoolean(ByVal value As Object) As Boolean
         If IsDBNull(value) OrElse value Is Nothing OrElse Trim(value & "") = "" Then Return False
         Return CBool(value)

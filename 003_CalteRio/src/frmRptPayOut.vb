@@ -3,18 +3,8 @@ Imports CrystalDecisions.CrystalReports.Engine
 Imports System.Data.OleDb
 
 Public Class frmRptPayOut
-    Private ObjLastReport As ReportDocument
-
-    Private Sub ReleaseReport()
-        If ObjLastReport IsNot Nothing Then
-            ObjLastReport.Close()
-            ObjLastReport.Dispose()
-            ObjLastReport = Nothing
-        End If
-    End Sub
-
-    Private Sub frmRptPayOut_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
-        Call ReleaseReport()
+    Private Sub frmRptPayOut_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        ReleaseReport(CrystalReportViewer1)
     End Sub
 
     Private Sub frmRptPayOut_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -73,9 +63,8 @@ Public Class frmRptPayOut
         ObjParameterValues.Clear()
         ObjParameterValues.Add(ObjDiscreteParameterValue)
         ObjCrParameterFieldDefinition.ApplyCurrentValues(ObjParameterValues)
+        ReleaseReport(CrystalReportViewer1)
         CrystalReportViewer1.ReportSource = ObjReport
-        Call ReleaseReport()
-        ObjLastReport = ObjReport
         CrystalReportViewer1.Refresh()
     End Sub
 

@@ -115,12 +115,7 @@ Public Class frmRptSales
     End Sub
 
     Private Sub frmRptSales_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        Dim oOldRpt As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(Me.CrystalReportViewer1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
-        Me.CrystalReportViewer1.ReportSource = Nothing
-        If oOldRpt IsNot Nothing Then
-            oOldRpt.Close()
-            oOldRpt.Dispose()
-        End If
+        ReleaseReport(Me.CrystalReportViewer1)
     End Sub
 
     ''' <summary>
@@ -169,12 +164,8 @@ Public Class frmRptSales
         crParameterFieldDefinition.ApplyCurrentValues(oParams)
 
 
-        Dim oOldRpt As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(Me.CrystalReportViewer1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        ReleaseReport(Me.CrystalReportViewer1)
         Me.CrystalReportViewer1.ReportSource = oRpt
-        If oOldRpt IsNot Nothing Then
-            oOldRpt.Close()
-            oOldRpt.Dispose()
-        End If
         CrystalReportViewer1.Refresh()
 
     End Sub

@@ -83,13 +83,9 @@ Public Class frmRptTimeCard
         PValues.Clear()
         PValues.Add(DValue)
         ParamDef.ApplyCurrentValues(PValues)
-        Dim oldDoc As ReportDocument = TryCast(CrystalReportViewer1.ReportSource, ReportDocument)
+        ReleaseReport(CrystalReportViewer1)
         CrystalReportViewer1.ReportSource = rptDoc
         CrystalReportViewer1.Refresh()
-        If oldDoc IsNot Nothing Then
-            oldDoc.Close()
-            oldDoc.Dispose()
-        End If
     End Sub
 
     Private Sub LanguageSwitch()

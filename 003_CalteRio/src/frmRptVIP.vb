@@ -70,12 +70,7 @@ Public Class frmRptVIP
         oParameterValues.Add(oParameterDiscreteValue)
         oParameterField.ApplyCurrentValues(oParameterValues)
 
-        If TypeOf CrystalReportViewer1.ReportSource Is ReportDocument Then
-            Dim oOldRpt As ReportDocument = CType(CrystalReportViewer1.ReportSource, ReportDocument)
-            CrystalReportViewer1.ReportSource = Nothing
-            oOldRpt.Close()
-            oOldRpt.Dispose()
-        End If
+        ReleaseReport(CrystalReportViewer1)
         CrystalReportViewer1.ReportSource = oRpt
         CrystalReportViewer1.Refresh()
 
