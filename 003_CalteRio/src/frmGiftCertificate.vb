@@ -65,7 +65,7 @@ Public Class frmGiftCertificate
                     Else
                         lblMsg.Text = "Create a new giftcard"
                     End If
-                    txtTotAmt.Text = String.Format("{0:f2}", If(dr("Balance") & "" <> "", Double.Parse(dr("Balance") & ""), 0.0))
+                    txtTotAmt.Text = String.Format("{0:f2}", NullToZero(dr("Balance")))
                 Else
                     bNew = False
                     If Language = "Chinese" Then
