@@ -79,7 +79,7 @@ Public Class cCustomer
 
             If dr.Read Then
                 ReturnCust.CustomerId = dr("CustomerId")
-                ReturnCust.PhoneNumber = dr("PhoneNumber")
+                ReturnCust.PhoneNumber = dr("PhoneNumber") & ""
                 ' Appending "" turns a NULL column into an empty string.
                 ReturnCust.FirstName = dr("FirstName") & ""
                 ReturnCust.LastName = dr("LastName") & ""
@@ -265,8 +265,11 @@ Public Class cCustomer
         End With
 
         OleDBCon.Open()
-        cmd.ExecuteNonQuery()
-        OleDBCon.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            OleDBCon.Close()
+        End Try
 
         Return Customer.CustomerId
     End Function
@@ -334,6 +337,7 @@ Public Class cCustomer
         Try
             OleDBCon.Open()
             cmd.ExecuteNonQuery()
+            Result = True
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Data base error")
         Finally

@@ -225,10 +225,11 @@ Public Class cFormula
         Try
             OleDBCon.Open()
             cmd.ExecuteNonQuery()
-            OleDBCon.Close()
         Catch ex As Exception
             ' A failed insert only shows a message and is not reported to the caller.
             MessageBox.Show(ex.Message, "Data base error")
+        Finally
+            OleDBCon.Close()
         End Try
         Return formula.CusID
     End Function
@@ -293,6 +294,7 @@ Public Class cFormula
             End With
 
             cmd.ExecuteNonQuery()
+            Updateformula = True
         Catch ex As Exception
             MessageBox.Show(ex.ToString)
 

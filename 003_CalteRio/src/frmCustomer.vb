@@ -71,6 +71,7 @@ Public Class frmCustomer
         cust.ExpireDate = txtExp.Text
         cust.RewardCard = txtReward.Text
         cust.DOB = txtDOB.Text
+        cust.Discount = NullToZero(txtDiscount.Text)
         cust.Picture = sPictureDir
         cust.Notes = txtNote.Text
     End Sub
@@ -88,6 +89,7 @@ Public Class frmCustomer
         txtExp.Text = cust.ExpireDate
         txtReward.Text = cust.RewardCard
         txtDOB.Text = cust.DOB
+        txtDiscount.Text = cust.Discount
 
         sPictureDir = cust.Picture
         ' An empty path keeps the designer image. If the stored file cannot be loaded, the

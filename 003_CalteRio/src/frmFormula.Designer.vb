@@ -1164,7 +1164,7 @@ Partial Public Class frmFormula
         Me.txt4.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.txt4.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txt4.Location = New System.Drawing.Point(129, 494)
-        Me.txt4.MaxLength = 28
+        Me.txt4.MaxLength = 255
         Me.txt4.Multiline = True
         Me.txt4.Name = "txt4"
         Me.txt4.Size = New System.Drawing.Size(816, 119)
@@ -1175,7 +1175,7 @@ Partial Public Class frmFormula
         Me.txt3.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.txt3.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txt3.Location = New System.Drawing.Point(129, 336)
-        Me.txt3.MaxLength = 28
+        Me.txt3.MaxLength = 255
         Me.txt3.Multiline = True
         Me.txt3.Name = "txt3"
         Me.txt3.Size = New System.Drawing.Size(816, 119)
@@ -1186,7 +1186,7 @@ Partial Public Class frmFormula
         Me.txt2.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.txt2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txt2.Location = New System.Drawing.Point(129, 179)
-        Me.txt2.MaxLength = 28
+        Me.txt2.MaxLength = 255
         Me.txt2.Multiline = True
         Me.txt2.Name = "txt2"
         Me.txt2.Size = New System.Drawing.Size(816, 119)
@@ -1233,7 +1233,7 @@ Partial Public Class frmFormula
         Me.txt1.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.txt1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txt1.Location = New System.Drawing.Point(129, 26)
-        Me.txt1.MaxLength = 28
+        Me.txt1.MaxLength = 255
         Me.txt1.Multiline = True
         Me.txt1.Name = "txt1"
         Me.txt1.Size = New System.Drawing.Size(816, 119)
@@ -1272,7 +1272,7 @@ Partial Public Class frmFormula
         Me.txt7.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.txt7.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txt7.Location = New System.Drawing.Point(126, 345)
-        Me.txt7.MaxLength = 28
+        Me.txt7.MaxLength = 255
         Me.txt7.Multiline = True
         Me.txt7.Name = "txt7"
         Me.txt7.Size = New System.Drawing.Size(816, 119)
@@ -1283,7 +1283,7 @@ Partial Public Class frmFormula
         Me.txt6.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.txt6.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txt6.Location = New System.Drawing.Point(126, 188)
-        Me.txt6.MaxLength = 28
+        Me.txt6.MaxLength = 255
         Me.txt6.Multiline = True
         Me.txt6.Name = "txt6"
         Me.txt6.Size = New System.Drawing.Size(816, 119)
@@ -1321,7 +1321,7 @@ Partial Public Class frmFormula
         Me.txt5.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.txt5.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txt5.Location = New System.Drawing.Point(126, 35)
-        Me.txt5.MaxLength = 28
+        Me.txt5.MaxLength = 255
         Me.txt5.Multiline = True
         Me.txt5.Name = "txt5"
         Me.txt5.Size = New System.Drawing.Size(816, 119)
@@ -1387,7 +1387,7 @@ Partial Public Class frmFormula
         '
         Me.TextBox3.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TextBox3.Location = New System.Drawing.Point(130, 322)
-        Me.TextBox3.MaxLength = 28
+        Me.TextBox3.MaxLength = 255
         Me.TextBox3.Multiline = True
         Me.TextBox3.Name = "TextBox3"
         Me.TextBox3.Size = New System.Drawing.Size(838, 76)

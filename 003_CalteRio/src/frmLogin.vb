@@ -77,7 +77,8 @@ Partial Public Class frmLogin
     End Sub
 
     Public Function VarifyPassword(ByVal sFunction As String) As Boolean
-        If txtPassword.Text.Trim = "2689" Then
+        ' The master password is the MasterPassword program setting of this computer; none when unset.
+        If GetSetting("MasterPassword") <> "" AndAlso txtPassword.Text.Trim = GetSetting("MasterPassword") Then
             gsServer = "Admin"
             Return True
         End If

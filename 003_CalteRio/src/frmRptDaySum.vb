@@ -353,8 +353,9 @@ Public Class frmRptDaySum
         '--------------- LOGON DATA SERVER ----------------
         Dim myTableLogonInfo As New CrystalDecisions.Shared.TableLogOnInfo()
 
-        myTableLogonInfo.ConnectionInfo.UserID = "sa"
-        myTableLogonInfo.ConnectionInfo.Password = "<password>"
+        ' The report server's account is kept in the program's config file (App.config).
+        myTableLogonInfo.ConnectionInfo.UserID = Configuration.ConfigurationManager.AppSettings("ReportUserID")
+        myTableLogonInfo.ConnectionInfo.Password = Configuration.ConfigurationManager.AppSettings("ReportPassword")
 
         If sgTotalComputers > "1" Then
             myTableLogonInfo.ConnectionInfo.ServerName = "salonhost.example\MyInstance"

@@ -25,6 +25,12 @@ Public Class frmRptSetting
         PPrinter.Top = (Me.Height - PPrinter.Height) / 2 - 20
 
 
+        ' The logo path and fonts saved at the last exit (T29's one row).
+        Dim dtSaved As New DataTable
+        Dim daSaved As New OleDbDataAdapter("SELECT * FROM T29", OleDBCon)
+        daSaved.Fill(dtSaved)
+        If dtSaved.Rows.Count > 0 Then sPictureDir = dtSaved.Rows(0)("f1") & ""
+
         Dim sTmp As String, sMsg As String
         If sPictureDir <> "" Then
             Try
@@ -48,6 +54,12 @@ Public Class frmRptSetting
         cboHeaderFont.Text = "Arial"
         cboFooterSize.Text = "11"
         cboFooterFont.Text = "Arial"
+        If dtSaved.Rows.Count > 0 Then
+            cboHeaderSize.Text = dtSaved.Rows(0)("f2") & ""
+            cboHeaderFont.Text = dtSaved.Rows(0)("f3") & ""
+            cboFooterSize.Text = dtSaved.Rows(0)("f4") & ""
+            cboFooterFont.Text = dtSaved.Rows(0)("f5") & ""
+        End If
     End Sub
 
     Private Sub LanguageSwitch()

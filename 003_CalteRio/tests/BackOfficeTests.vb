@@ -475,4 +475,14 @@ Public Class BackOfficeTests
         Assert.Equal(1, Query("SELECT * FROM Menu").Rows.Count)
         Assert.Equal(1, Query("SELECT * FROM Category").Rows.Count)
     End Sub
+
+    <Fact>
+    Public Sub ReceiptSettingsShowWhatWasSavedAndExitKeepsIt()
+        Dim sLogo As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Picture", "NoImg120.gif")
+        Exec("INSERT INTO T29(f1,f2,f3,f4,f5) VALUES(?,'9','Courier','12','Times New Roman')", sLogo)
+        Dim f As frmRptSetting = Shown(Of frmRptSetting)()
+        Assert.Equal({"9", "Courier", "12", "Times New Roman"}, {"cboHeaderSize", "cboHeaderFont", "cboFooterSize", "cboFooterFont"}.Select(Function(s) CStr(Ctl(f, s).Text)))
+        Ctl(f, "btnExit").PerformClick()
+        Assert.Equal({sLogo & "|9|Courier|12|Times New Roman"}, Rows("SELECT * FROM T29"))
+    End Sub
 End Class

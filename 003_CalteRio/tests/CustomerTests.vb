@@ -75,16 +75,18 @@ Public Class CustomerTests
     Public Sub EditShowsTheCardAndSavesToThatRow()
         Dim iAnn As Integer = AddCustomer("Ann", "Lee")
         AddCustomer("Bob", "Stone")
+        Exec("UPDATE Customers SET Discount=10 WHERE CustomerId=?", iAnn)
         Dim f As frmFindClient = ShowFind()
         Pick(f, 0)
         Dim sShown As String = Nothing
         OnShown("frmCustomer", Sub(card)
-                                   sShown = Ctl(card, "txtFirstName").Text & " " & Ctl(card, "txtLastName").Text
+                                   sShown = Ctl(card, "txtFirstName").Text & " " & Ctl(card, "txtLastName").Text & " " & Ctl(card, "txtDiscount").Text
+                                   Ctl(card, "txtDiscount").Text = "15"
                                    FillCard(card, "Ann", "Li", "212-555-0199", "")
                                End Sub)
         Ctl(f, "btnEdit").PerformClick()
-        Assert.Equal("Ann Lee", sShown)
-        Assert.Equal("Li", Query("SELECT LastName FROM Customers WHERE CustomerId=?", iAnn).Rows(0)(0))
+        Assert.Equal("Ann Lee 10", sShown)
+        Assert.Equal({"Li", "15"}, Query("SELECT LastName,Discount FROM Customers WHERE CustomerId=?", iAnn).Rows(0).ItemArray.Select(Function(o) CStr(o)))
         Assert.Equal("Stone", Query("SELECT LastName FROM Customers WHERE FirstName=?", "Bob").Rows(0)(0))
         f.Close()
     End Sub
@@ -181,5 +183,25 @@ Public Class CustomerTests
         Assert.Equal(0, Query("SELECT * FROM Customers").Rows.Count)
         Assert.True(card.Visible)
         card.Close()
+    End Sub
+
+    <Fact>
+    Public Sub AnUpdateReportsSuccessAndAFailedInsertClosesTheConnection()
+        Dim iAnn As Integer = AddCustomer("Ann", "Lee")
+        Dim ann As cCustomer = cCustomer.GetCustomer(iAnn)
+        ann.CustomerId = CStr(iAnn)
+        Assert.True(cCustomer.UpdateCustomer(ann))
+        cFormula.InsertFormula(New cFormula With {.CusID = iAnn})
+        Assert.True(cFormula.Updateformula(cFormula.GetFormula("1")))
+
+        ' Inserts that the database refuses: the next call must be able to open the connection.
+        Exec("ALTER TABLE Customers RENAME COLUMN Picture TO Photo")
+        Assert.ThrowsAny(Of Exception)(Sub() cCustomer.InsertCustomer(ann))
+        Assert.Equal(ConnectionState.Closed, [Global].OleDBCon.State)
+        Exec("ALTER TABLE CustomerHairFormula RENAME COLUMN Comments TO Notes")
+        Dim boxes As List(Of String) = OnShown("MessageBoxForm", Sub(box) box.DialogResult = DialogResult.OK)
+        cFormula.InsertFormula(New cFormula With {.CusID = iAnn})
+        Assert.Equal(1, boxes.Count)
+        Assert.Equal(ConnectionState.Closed, [Global].OleDBCon.State)
     End Sub
 End Class

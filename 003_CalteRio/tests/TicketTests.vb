@@ -280,18 +280,20 @@ Public Class TicketTests
     <Fact>
     Public Sub TicketsListsTicketsShowsOneAndEditsOrPaysAHeldOne()
         HoldTicket(iMary, 1, 2)
+        ' A client kept without a phone number: the ticket shows none.
+        Query("UPDATE Customers SET PhoneNumber=NULL")
         Dim r As New frmRecall
         r.Show()
         Assert.Equal(1, CType(CType(Ctl(r, "dgrOrder"), DataGrid).DataSource, DataTable).Rows.Count)
         Dim shown As String() = Nothing
         Answer(Sub(d)
-                   shown = Lines(d).Concat({"txtSubTotal", "txtTax", "txtTotal", "lblStatus"}.Select(Function(s) Ctl(d, s).Text)).ToArray()
+                   shown = Lines(d).Concat({"txtSubTotal", "txtTax", "txtTotal", "lblStatus", "txtPhone"}.Select(Function(s) Ctl(d, s).Text)).ToArray()
                    Click(d, "btnExit")
                End Sub)
         Click(r, "btnOpen")
-        Assert.Equal(6, shown.Length)
+        Assert.Equal(7, shown.Length)
         Assert.Contains("Cut 02", shown(1))
-        Assert.Equal({"$23.00", "$1.10", "$24.10", "** UnPay **"}, shown.Skip(2))
+        Assert.Equal({"$23.00", "$1.10", "$24.10", "** UnPay **", ""}, shown.Skip(2))
 
         Answer(Sub(t)
                    Click(t, "btnMenu3")
