@@ -78,7 +78,8 @@ Partial Public Class frmLogin
 
     Public Function VarifyPassword(ByVal sFunction As String) As Boolean
         ' The master password is the MasterPassword program setting of this computer; none when unset.
-        If GetSetting("MasterPassword") <> "" AndAlso txtPassword.Text.Trim = GetSetting("MasterPassword") Then
+        Dim sMaster As String = GetSetting("MasterPassword")
+        If sMaster <> "" AndAlso txtPassword.Text.Trim = sMaster Then
             gsServer = "Admin"
             Return True
         End If
